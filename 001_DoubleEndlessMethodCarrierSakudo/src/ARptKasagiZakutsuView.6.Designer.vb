@@ -1,0 +1,4 @@
+Partial Public Class ARptKasagiZakutsuView
+    Inherits DataDynamics.ActiveReports.ActiveReport3
+
+End Class

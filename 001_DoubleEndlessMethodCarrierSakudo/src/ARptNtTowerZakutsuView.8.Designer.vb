@@ -1,0 +1,5 @@
+Partial Public Class ARptNtTowerZakutsuView
+
+    Inherits DataDynamics.ActiveReports.ActiveReport3
+
+End Class

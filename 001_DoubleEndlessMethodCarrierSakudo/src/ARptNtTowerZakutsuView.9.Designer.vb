@@ -1,0 +1,4 @@
+Partial Public Class ARptNtTowerZakutsuView
+    Inherits DataDynamics.ActiveReports.ActiveReport3
+
+End Class

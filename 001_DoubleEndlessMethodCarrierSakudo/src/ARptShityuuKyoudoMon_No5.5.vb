@@ -1,0 +1,4 @@
+Partial Public Class ARptShityuuKyoudoMon_No5
+    Inherits DataDynamics.ActiveReports.ActiveReport3
+
+End Class

@@ -1,0 +1,63 @@
+Partial Public Class ARptShityuuKyoudoMon_No5
+    Inherits DataDynamics.ActiveReports.ActiveReport3
+#Region "ActiveReports デザイナで生成されたコード "
+    Friend WithEvents GroupFooter3 As DataDynamics.ActiveReports.GroupFooter
+    Friend WithEvents no5_1b_AssyukuOuryokudoCGS As DataDynamics.ActiveReports.GroupHeader
+    Friend WithEvents GroupFooter4 As DataDynamics.ActiveReports.GroupFooter
+    Friend WithEvents no5_1b_AssyukuOuryokudoSI As DataDynamics.ActiveReports.GroupHeader
+    Friend WithEvents GroupFooter5 As DataDynamics.ActiveReports.GroupFooter
+    Friend WithEvents txtShigumaCShikiA_SG_CGS As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtShigumaCResultSG_CGS As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtShigumaCHikakuResultSG_CGS As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents TextBox18 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents TextBox19 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents TextBox20 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents TextBox21 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents TextBox22 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtShigumaCShiki1SG_SI As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtShigumaCShikiA_SG_SI As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtShigumaCResultSG_SI As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtShigumaCHikakuResultSG_SI As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents no5_2a_SuityokuKajyuuBF As DataDynamics.ActiveReports.GroupHeader
+    Friend WithEvents TextBox27 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents TextBox28 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents GroupFooter6 As DataDynamics.ActiveReports.GroupFooter
+    Friend WithEvents no5_2b_MageMomentBF_CGS As DataDynamics.ActiveReports.GroupHeader
+    Friend WithEvents GroupFooter7 As DataDynamics.ActiveReports.GroupFooter
+    Friend WithEvents no5_2b_MageMomentBF_SI As DataDynamics.ActiveReports.GroupHeader
+    Friend WithEvents GroupFooter8 As DataDynamics.ActiveReports.GroupFooter
+    Friend WithEvents TextBox17 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtADashShikiBF As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents TextBox29 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtADashResultBF As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents TextBox30 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents TextBox31 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents TextBox32 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtRvbTeigiShiki As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents TextBox34 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtRvbShiki1BF As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtRvbShikiLkBF As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtRvbResultBF As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents TextBox36 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents TextBox37 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents TextBox54 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents TextBox66 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents TextBox106 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtM1Shiki1BF_CGS As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents TextBox108 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtM1ResultBF_CGS As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents TextBox111 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents TextBox112 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents TextBox113 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents TextBox114 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents TextBox115 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtM1Shiki1BF_SI As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents TextBox117 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtM1ResultBF_SI As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents no5_2c_AssyukuOuryokudoBF_CGS As DataDynamics.ActiveReports.GroupHeader
+    Friend WithEvents TextBox110 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents GroupFooter9 As DataDynamics.ActiveReports.GroupFooter
+    Friend WithEvents no5_2c_AssyukuOuryokudoBF_SI As DataDynamics.ActiveReports.GroupHeader
+    Friend WithEvents GroupFooter10 As DataDynamics.ActiveReports.GroupFooter
+#End Region
+End Class

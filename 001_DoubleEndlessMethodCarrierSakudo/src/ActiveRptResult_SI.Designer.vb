@@ -1,0 +1,86 @@
+Imports DataDynamics.ActiveReports
+Imports DataDynamics.ActiveReports.Document
+
+Partial Public Class ActiveRptResult_SI
+    Inherits DataDynamics.ActiveReports.ActiveReport3
+
+    Friend WithEvents Label106 As DataDynamics.ActiveReports.Label
+    Friend WithEvents Label107 As DataDynamics.ActiveReports.Label
+    Friend WithEvents Label108 As DataDynamics.ActiveReports.Label
+    Friend WithEvents Label109 As DataDynamics.ActiveReports.Label
+    Friend WithEvents Label110 As DataDynamics.ActiveReports.Label
+    Friend WithEvents Label111 As DataDynamics.ActiveReports.Label
+    Friend WithEvents a_i_ℓ As DataDynamics.ActiveReports.Label
+    Friend WithEvents a_i_β1 As DataDynamics.ActiveReports.Label
+    Friend WithEvents Label112 As DataDynamics.ActiveReports.Label
+    Friend WithEvents Label113 As DataDynamics.ActiveReports.Label
+    Friend WithEvents Label114 As DataDynamics.ActiveReports.Label
+    Friend WithEvents Label115 As DataDynamics.ActiveReports.Label
+    Friend WithEvents Label116 As DataDynamics.ActiveReports.Label
+    Friend WithEvents Label117 As DataDynamics.ActiveReports.Label
+    Friend WithEvents a_ii_W01 As DataDynamics.ActiveReports.Label
+    Friend WithEvents Label118 As DataDynamics.ActiveReports.Label
+    Friend WithEvents Label119 As DataDynamics.ActiveReports.Label
+    Friend WithEvents Label120 As DataDynamics.ActiveReports.Label
+    Friend WithEvents Label121 As DataDynamics.ActiveReports.Label
+    Friend WithEvents a_i_β2 As DataDynamics.ActiveReports.Label
+    Friend WithEvents Label122 As DataDynamics.ActiveReports.Label
+    Friend WithEvents a_i_β3 As DataDynamics.ActiveReports.Label
+    Friend WithEvents a_ii_W02 As DataDynamics.ActiveReports.Label
+    Friend WithEvents Label123 As DataDynamics.ActiveReports.Label
+    Friend WithEvents Label124 As DataDynamics.ActiveReports.Label
+    Friend WithEvents a_ii_W03 As DataDynamics.ActiveReports.Label
+    Friend WithEvents a_i_L As DataDynamics.ActiveReports.Label
+    Friend WithEvents Label125 As DataDynamics.ActiveReports.Label
+    Friend WithEvents Label126 As DataDynamics.ActiveReports.Label
+    Friend WithEvents Label127 As DataDynamics.ActiveReports.Label
+    Friend WithEvents Label128 As DataDynamics.ActiveReports.Label
+    Friend WithEvents a_iii_w1 As DataDynamics.ActiveReports.Label
+    Friend WithEvents Label130 As DataDynamics.ActiveReports.Label
+    Friend WithEvents Label131 As DataDynamics.ActiveReports.Label
+    Friend WithEvents a_iii_w2 As DataDynamics.ActiveReports.Label
+    Friend WithEvents Label129 As DataDynamics.ActiveReports.Label
+    Friend WithEvents Label132 As DataDynamics.ActiveReports.Label
+    Friend WithEvents Label133 As DataDynamics.ActiveReports.Label
+    Friend WithEvents Line11 As DataDynamics.ActiveReports.Line
+    Friend WithEvents Label134 As DataDynamics.ActiveReports.Label
+    Friend WithEvents Label135 As DataDynamics.ActiveReports.Label
+    Friend WithEvents Label136 As DataDynamics.ActiveReports.Label
+    Friend WithEvents Line109 As DataDynamics.ActiveReports.Line
+    Friend WithEvents Line110 As DataDynamics.ActiveReports.Line
+    Friend WithEvents Line111 As DataDynamics.ActiveReports.Line
+    Friend WithEvents Line112 As DataDynamics.ActiveReports.Line
+    Friend WithEvents Line15 As DataDynamics.ActiveReports.Line
+    Friend WithEvents Line16 As DataDynamics.ActiveReports.Line
+    Friend WithEvents Line17 As DataDynamics.ActiveReports.Line
+    Friend WithEvents Line18 As DataDynamics.ActiveReports.Line
+    Friend WithEvents Label137 As DataDynamics.ActiveReports.Label
+    Friend WithEvents Line19 As DataDynamics.ActiveReports.Line
+    Friend WithEvents iv_φ01 As DataDynamics.ActiveReports.Label
+    Friend WithEvents Label138 As DataDynamics.ActiveReports.Label
+    Friend WithEvents iv_φ02 As DataDynamics.ActiveReports.Label
+    Friend WithEvents Label139 As DataDynamics.ActiveReports.Label
+    Friend WithEvents iv_φ03 As DataDynamics.ActiveReports.Label
+    Friend WithEvents Label140 As DataDynamics.ActiveReports.Label
+    Friend WithEvents Label141 As DataDynamics.ActiveReports.Label
+    Friend WithEvents Label142 As DataDynamics.ActiveReports.Label
+    Friend WithEvents Label144 As DataDynamics.ActiveReports.Label
+    Friend WithEvents Label145 As DataDynamics.ActiveReports.Label
+    Friend WithEvents Label146 As DataDynamics.ActiveReports.Label
+    Friend WithEvents Label147 As DataDynamics.ActiveReports.Label
+    Friend WithEvents Line20 As DataDynamics.ActiveReports.Line
+    Friend WithEvents Line21 As DataDynamics.ActiveReports.Line
+    Friend WithEvents Line23 As DataDynamics.ActiveReports.Line
+    Friend WithEvents Line24 As DataDynamics.ActiveReports.Line
+    Friend WithEvents Label148 As DataDynamics.ActiveReports.Label
+    Friend WithEvents Line25 As DataDynamics.ActiveReports.Line
+    Friend WithEvents Line26 As DataDynamics.ActiveReports.Line
+    Friend WithEvents Line27 As DataDynamics.ActiveReports.Line
+    Friend WithEvents Line28 As DataDynamics.ActiveReports.Line
+    Friend WithEvents Label143 As DataDynamics.ActiveReports.Label
+    Friend WithEvents Label149 As DataDynamics.ActiveReports.Label
+    Friend WithEvents b_i_w1 As DataDynamics.ActiveReports.Label
+    Friend WithEvents b_i_w2 As DataDynamics.ActiveReports.Label
+    Friend WithEvents Label150 As DataDynamics.ActiveReports.Label
+    Friend WithEvents Label151 As DataDynamics.ActiveReports.Label
+End Class

@@ -1,0 +1,52 @@
+Partial Class FrmWireSakuRikakuJoken
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents tsmStrCut As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tsmStrCopy As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tsmStrPaste As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ツールTToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tsmTaniTrans As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents tsmTaniTransCalc As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator6 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents tsmWireMainte As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tsmSaveSetting As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tsmAutoSaveSetting As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ヘルプHToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tsmVersion As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents grpTani As System.Windows.Forms.GroupBox
+    Friend WithEvents rdoKn As System.Windows.Forms.RadioButton
+    Friend WithEvents rdoKgf As System.Windows.Forms.RadioButton
+    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents txtht As TextBox_Cust
+    Friend WithEvents txtP2 As TextBox_Cust
+    Friend WithEvents txtN As TextBox_Cust
+    Friend WithEvents txtS As TextBox_Cust
+    Friend WithEvents txtL0 As TextBox_Cust
+    Friend WithEvents txtv As TextBox_Cust
+    Friend WithEvents txtuv As TextBox_Cust
+    Friend WithEvents txtAr As TextBox_Cust
+    Friend WithEvents txtI As TextBox_Cust
+    Friend WithEvents txtP1 As TextBox_Cust
+    Friend WithEvents txtη As TextBox_Cust
+    Friend WithEvents txtAh As TextBox_Cust
+    Friend WithEvents txtt As TextBox_Cust
+    Friend WithEvents txth As TextBox_Cust
+    Friend WithEvents txtP3 As TextBox_Cust
+    Friend WithEvents GroupBox5 As System.Windows.Forms.GroupBox
+    Friend WithEvents txtSakudoumei As TextBox_Cust
+    Friend WithEvents btnPre As System.Windows.Forms.Button
+    Friend WithEvents GroupBox6 As System.Windows.Forms.GroupBox
+    Friend WithEvents NiageAnzen As TextBox_Cust
+    Friend WithEvents MakiageAnzen As TextBox_Cust
+    Friend WithEvents OukouAnzen As TextBox_Cust
+    Friend WithEvents SyusakuAnzen As TextBox_Cust
+    Friend WithEvents tsmWireSankou As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents toolStripSeparator5 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripSeparator2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents colD1 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents colW1 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents colA1 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents colT1 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Col_S_dansei As System.Windows.Forms.DataGridViewTextBoxColumn
+End Class

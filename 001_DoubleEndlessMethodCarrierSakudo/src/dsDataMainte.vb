@@ -1,0 +1,2 @@
+Partial Class dsDataMainte
+End Class
