@@ -18,6 +18,8 @@ Namespace Sys
             Miss
             ''' <summary>処理がキャンセルされた時</summary>
             Cancel
+            ''' <summary>処理に失敗した時 (Miss の別名)</summary>
+            NG = Miss
         End Enum
 
 #Region " BinaryFile "
