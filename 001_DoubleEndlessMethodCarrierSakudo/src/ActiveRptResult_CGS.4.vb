@@ -39,15 +39,15 @@ Partial Public Class ActiveRptResult_CGS
                 MsgBox("データベースエラー")
         End Select
         SyuWire.Text = cmbWiredt.Rows(0)("種別") & Sansyou
-        r_Ds.Text = Format(ToRoundDown(CDec(cmbWiredt.Rows(0)("径")), 1), "0.0")
-        r_As.Text = Format(ToRoundDown(CDec(cmbWiredt.Rows(0)("計算断面積")), 2), "##0.00")
-        r_Ws.Text = Format(ToRoundDown(CDec(cmbWiredt.Rows(0)("単位重量_CGS")), 4), "##0.0000")
+        r_Ds.Text = Format(Sys.MathSn.MyRoundDown(CDec(cmbWiredt.Rows(0)("径")), 1), "0.0")
+        r_As.Text = Format(Sys.MathSn.MyRoundDown(CDec(cmbWiredt.Rows(0)("計算断面積")), 2), "##0.00")
+        r_Ws.Text = Format(Sys.MathSn.MyRoundDown(CDec(cmbWiredt.Rows(0)("単位重量_CGS")), 4), "##0.0000")
         ' This rounds down to two decimals, but the format shows none, so Format rounds again to a
         ' whole number. For example, 1234.56 prints as 1235.
-        r_Ts.Text = Format(ToRoundDown(CDec(cmbWiredt.Rows(0)("切断荷重_CGS")), 2), "######0")
+        r_Ts.Text = Format(Sys.MathSn.MyRoundDown(CDec(cmbWiredt.Rows(0)("切断荷重_CGS")), 2), "######0")
         ' The same two-step rounding applies here, so the integer shown can be one higher than the
         ' rounded-down value.
-        r_Es.Text = Format(ToRoundDown(CDec(cmbWiredt.Rows(0)("弾性係数_CGS")), 2), "######0")
+        r_Es.Text = Format(Sys.MathSn.MyRoundDown(CDec(cmbWiredt.Rows(0)("弾性係数_CGS")), 2), "######0")
 
         '支索  -------------------------------
         Select Case cmbWiredt.Rows(1)("線種")
@@ -67,11 +67,11 @@ Partial Public Class ActiveRptResult_CGS
                 MsgBox("データベースエラー")
         End Select
         OuWire.Text = cmbWiredt.Rows(1)("種別") & Sansyou
-        r_Do.Text = Format(ToRoundDown(CDec(cmbWiredt.Rows(1)("径")), 1), "0.0")
-        r_Ao.Text = Format(ToRoundDown(CDec(cmbWiredt.Rows(1)("計算断面積")), 2), "##0.00")
-        r_Wo.Text = Format(ToRoundDown(CDec(cmbWiredt.Rows(1)("単位重量_CGS")), 4), "##0.0000")
-        r_To.Text = Format(ToRoundDown(CDec(cmbWiredt.Rows(1)("切断荷重_CGS")), 2), "######0")
-        r_Eo.Text = Format(ToRoundDown(CDec(cmbWiredt.Rows(1)("弾性係数_CGS")), 2), "######0")
+        r_Do.Text = Format(Sys.MathSn.MyRoundDown(CDec(cmbWiredt.Rows(1)("径")), 1), "0.0")
+        r_Ao.Text = Format(Sys.MathSn.MyRoundDown(CDec(cmbWiredt.Rows(1)("計算断面積")), 2), "##0.00")
+        r_Wo.Text = Format(Sys.MathSn.MyRoundDown(CDec(cmbWiredt.Rows(1)("単位重量_CGS")), 4), "##0.0000")
+        r_To.Text = Format(Sys.MathSn.MyRoundDown(CDec(cmbWiredt.Rows(1)("切断荷重_CGS")), 2), "######0")
+        r_Eo.Text = Format(Sys.MathSn.MyRoundDown(CDec(cmbWiredt.Rows(1)("弾性係数_CGS")), 2), "######0")
 
         '曲引  -------------------------------
         Select Case cmbWiredt.Rows(2)("線種")
@@ -91,11 +91,11 @@ Partial Public Class ActiveRptResult_CGS
                 MsgBox("データベースエラー")
         End Select
         MakiWire.Text = cmbWiredt.Rows(2)("種別") & Sansyou
-        r_Dm.Text = Format(ToRoundDown(CDec(cmbWiredt.Rows(2)("径")), 1), "0.0")
-        r_Am.Text = Format(ToRoundDown(CDec(cmbWiredt.Rows(2)("計算断面積")), 2), "##0.00")
-        r_Wm.Text = Format(ToRoundDown(CDec(cmbWiredt.Rows(2)("単位重量_CGS")), 4), "##0.0000")
-        r_Tm.Text = Format(ToRoundDown(CDec(cmbWiredt.Rows(2)("切断荷重_CGS")), 2), "######0")
-        r_Em.Text = Format(ToRoundDown(CDec(cmbWiredt.Rows(2)("弾性係数_CGS")), 2), "######0")
+        r_Dm.Text = Format(Sys.MathSn.MyRoundDown(CDec(cmbWiredt.Rows(2)("径")), 1), "0.0")
+        r_Am.Text = Format(Sys.MathSn.MyRoundDown(CDec(cmbWiredt.Rows(2)("計算断面積")), 2), "##0.00")
+        r_Wm.Text = Format(Sys.MathSn.MyRoundDown(CDec(cmbWiredt.Rows(2)("単位重量_CGS")), 4), "##0.0000")
+        r_Tm.Text = Format(Sys.MathSn.MyRoundDown(CDec(cmbWiredt.Rows(2)("切断荷重_CGS")), 2), "######0")
+        r_Em.Text = Format(Sys.MathSn.MyRoundDown(CDec(cmbWiredt.Rows(2)("弾性係数_CGS")), 2), "######0")
 
         '控索  -------------------------------
         Select Case cmbWiredt.Rows(3)("線種")
@@ -115,11 +115,11 @@ Partial Public Class ActiveRptResult_CGS
                 MsgBox("データベースエラー")
         End Select
         NiWire.Text = cmbWiredt.Rows(3)("種別") & Sansyou
-        r_Dn.Text = Format(ToRoundDown(CDec(cmbWiredt.Rows(3)("径")), 1), "0.0")
-        r_An.Text = Format(ToRoundDown(CDec(cmbWiredt.Rows(3)("計算断面積")), 2), "##0.00")
-        r_Wn.Text = Format(ToRoundDown(CDec(cmbWiredt.Rows(3)("単位重量_CGS")), 4), "##0.0000")
-        r_Tn.Text = Format(ToRoundDown(CDec(cmbWiredt.Rows(3)("切断荷重_CGS")), 2), "######0")
-        r_En.Text = Format(ToRoundDown(CDec(cmbWiredt.Rows(3)("弾性係数_CGS")), 2), "######0")
+        r_Dn.Text = Format(Sys.MathSn.MyRoundDown(CDec(cmbWiredt.Rows(3)("径")), 1), "0.0")
+        r_An.Text = Format(Sys.MathSn.MyRoundDown(CDec(cmbWiredt.Rows(3)("計算断面積")), 2), "##0.00")
+        r_Wn.Text = Format(Sys.MathSn.MyRoundDown(CDec(cmbWiredt.Rows(3)("単位重量_CGS")), 4), "##0.0000")
+        r_Tn.Text = Format(Sys.MathSn.MyRoundDown(CDec(cmbWiredt.Rows(3)("切断荷重_CGS")), 2), "######0")
+        r_En.Text = Format(Sys.MathSn.MyRoundDown(CDec(cmbWiredt.Rows(3)("弾性係数_CGS")), 2), "######0")
 
         '間隔  -------------------------------
         r_N.Text = SekkeiJokendt.Rows(0)("N")

@@ -102,8 +102,8 @@ Partial Public Class ActiveRptResult_CGS
         ' These two rope weights pass through ModKansuu.ToRoundDown before printing. wc_w prints
         ' the same cmbWiredt rows without it, so when changing precision, edit both places
         ' together.
-        Wc_wo.Text = Format(ModKansuu.ToRoundDown(Sengen_Mod.cmbWiredt.Rows(1).Item("単位重量_CGS"), 3), "#0.0000")
-        Wc_wm.Text = Format(ModKansuu.ToRoundDown(Sengen_Mod.cmbWiredt.Rows(2).Item("単位重量_CGS"), 3), "#0.0000")
+        Wc_wo.Text = Format(Sys.MathSn.MyRoundDown(Sengen_Mod.cmbWiredt.Rows(1).Item("単位重量_CGS"), 3), "#0.0000")
+        Wc_wm.Text = Format(Sys.MathSn.MyRoundDown(Sengen_Mod.cmbWiredt.Rows(2).Item("単位重量_CGS"), 3), "#0.0000")
 
         c_i_w23n.Text = Format(Sengen_Mod.WireRikakuResult.Rows(0).Item("W23N"), "####0.000") + "  (kgf/m)"
 
@@ -121,8 +121,8 @@ Partial Public Class ActiveRptResult_CGS
 
         c_i_AH.Text = Format(Sengen_Mod.SekkeiJokendt.Rows(0).Item("Ah"), "##0.00")
 
-        ww_do.Text = Format(ModKansuu.ToRoundDown(Sengen_Mod.cmbWiredt.Rows(1).Item("径"), 1), "0.0")
-        ww_dm.Text = Format(ModKansuu.ToRoundDown(Sengen_Mod.cmbWiredt.Rows(2).Item("径"), 1), "0.0")
+        ww_do.Text = Format(Sys.MathSn.MyRoundDown(Sengen_Mod.cmbWiredt.Rows(1).Item("径"), 1), "0.0")
+        ww_dm.Text = Format(Sys.MathSn.MyRoundDown(Sengen_Mod.cmbWiredt.Rows(2).Item("径"), 1), "0.0")
 
         c_i_D23N.Text = Format(Sengen_Mod.WireRikakuResult.Rows(0).Item("D23N"), "####0.000") + "  (kgf/m)"
 

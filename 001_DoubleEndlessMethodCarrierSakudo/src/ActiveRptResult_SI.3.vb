@@ -38,11 +38,11 @@ Partial Public Class ActiveRptResult_SI
         SyuWire.Text = cmbWiredt.Rows(0).Item("種別") & szstr
         ' Each value goes through ModKansuu.ToRoundDown with the same number of decimals its
         ' format string shows, for example 径 at 1 with "0.0". Change both together.
-        r_Ds.Text = Format(ModKansuu.ToRoundDown(cmbWiredt.Rows(0).Item("径"), 1), "0.0")
-        r_As.Text = Format(ModKansuu.ToRoundDown(cmbWiredt.Rows(0).Item("計算断面積"), 2), "##0.00")
-        r_Ws.Text = Format(ModKansuu.ToRoundDown(cmbWiredt.Rows(0).Item("単位重量_CGS"), 4), "#0.0000")
-        r_Ts.Text = Format(ModKansuu.ToRoundDown(cmbWiredt.Rows(0).Item("切断荷重_SI"), 3), "##0.000")
-        r_Es.Text = Format(ModKansuu.ToRoundDown(cmbWiredt.Rows(0).Item("弾性係数_SI"), 2), "##0.00")
+        r_Ds.Text = Format(Sys.MathSn.MyRoundDown(cmbWiredt.Rows(0).Item("径"), 1), "0.0")
+        r_As.Text = Format(Sys.MathSn.MyRoundDown(cmbWiredt.Rows(0).Item("計算断面積"), 2), "##0.00")
+        r_Ws.Text = Format(Sys.MathSn.MyRoundDown(cmbWiredt.Rows(0).Item("単位重量_CGS"), 4), "#0.0000")
+        r_Ts.Text = Format(Sys.MathSn.MyRoundDown(cmbWiredt.Rows(0).Item("切断荷重_SI"), 3), "##0.000")
+        r_Es.Text = Format(Sys.MathSn.MyRoundDown(cmbWiredt.Rows(0).Item("弾性係数_SI"), 2), "##0.00")
 
         Select Case cmbWiredt.Rows(1).Item("線種")
             Case 0
@@ -61,11 +61,11 @@ Partial Public Class ActiveRptResult_SI
                 MsgBox("データベースエラー")
         End Select
         OuWire.Text = cmbWiredt.Rows(1).Item("種別") & szstr
-        r_Do.Text = Format(ModKansuu.ToRoundDown(cmbWiredt.Rows(1).Item("径"), 1), "0.0")
-        r_Ao.Text = Format(ModKansuu.ToRoundDown(cmbWiredt.Rows(1).Item("計算断面積"), 2), "##0.00")
-        r_Wo.Text = Format(ModKansuu.ToRoundDown(cmbWiredt.Rows(1).Item("単位重量_CGS"), 4), "#0.0000")
-        r_To.Text = Format(ModKansuu.ToRoundDown(cmbWiredt.Rows(1).Item("切断荷重_SI"), 3), "##0.000")
-        r_Eo.Text = Format(ModKansuu.ToRoundDown(cmbWiredt.Rows(1).Item("弾性係数_SI"), 2), "##0.00")
+        r_Do.Text = Format(Sys.MathSn.MyRoundDown(cmbWiredt.Rows(1).Item("径"), 1), "0.0")
+        r_Ao.Text = Format(Sys.MathSn.MyRoundDown(cmbWiredt.Rows(1).Item("計算断面積"), 2), "##0.00")
+        r_Wo.Text = Format(Sys.MathSn.MyRoundDown(cmbWiredt.Rows(1).Item("単位重量_CGS"), 4), "#0.0000")
+        r_To.Text = Format(Sys.MathSn.MyRoundDown(cmbWiredt.Rows(1).Item("切断荷重_SI"), 3), "##0.000")
+        r_Eo.Text = Format(Sys.MathSn.MyRoundDown(cmbWiredt.Rows(1).Item("弾性係数_SI"), 2), "##0.00")
 
         Select Case cmbWiredt.Rows(2).Item("線種")
             Case 0
@@ -84,11 +84,11 @@ Partial Public Class ActiveRptResult_SI
                 MsgBox("データベースエラー")
         End Select
         MakiWire.Text = cmbWiredt.Rows(2).Item("種別") & szstr
-        r_Dm.Text = Format(ModKansuu.ToRoundDown(cmbWiredt.Rows(2).Item("径"), 1), "0.0")
-        r_Am.Text = Format(ModKansuu.ToRoundDown(cmbWiredt.Rows(2).Item("計算断面積"), 2), "##0.00")
-        r_Wm.Text = Format(ModKansuu.ToRoundDown(cmbWiredt.Rows(2).Item("単位重量_CGS"), 4), "#0.0000")
-        r_Tm.Text = Format(ModKansuu.ToRoundDown(cmbWiredt.Rows(2).Item("切断荷重_SI"), 3), "##0.000")
-        r_Em.Text = Format(ModKansuu.ToRoundDown(cmbWiredt.Rows(2).Item("弾性係数_SI"), 2), "##0.00")
+        r_Dm.Text = Format(Sys.MathSn.MyRoundDown(cmbWiredt.Rows(2).Item("径"), 1), "0.0")
+        r_Am.Text = Format(Sys.MathSn.MyRoundDown(cmbWiredt.Rows(2).Item("計算断面積"), 2), "##0.00")
+        r_Wm.Text = Format(Sys.MathSn.MyRoundDown(cmbWiredt.Rows(2).Item("単位重量_CGS"), 4), "#0.0000")
+        r_Tm.Text = Format(Sys.MathSn.MyRoundDown(cmbWiredt.Rows(2).Item("切断荷重_SI"), 3), "##0.000")
+        r_Em.Text = Format(Sys.MathSn.MyRoundDown(cmbWiredt.Rows(2).Item("弾性係数_SI"), 2), "##0.00")
 
         Select Case cmbWiredt.Rows(3).Item("線種")
             Case 0
@@ -107,11 +107,11 @@ Partial Public Class ActiveRptResult_SI
                 MsgBox("データベースエラー")
         End Select
         NiWire.Text = cmbWiredt.Rows(3).Item("種別") & szstr
-        r_Dn.Text = Format(ModKansuu.ToRoundDown(cmbWiredt.Rows(3).Item("径"), 1), "0.0")
-        r_An.Text = Format(ModKansuu.ToRoundDown(cmbWiredt.Rows(3).Item("計算断面積"), 2), "##0.00")
-        r_Wn.Text = Format(ModKansuu.ToRoundDown(cmbWiredt.Rows(3).Item("単位重量_CGS"), 4), "#0.0000")
-        r_Tn.Text = Format(ModKansuu.ToRoundDown(cmbWiredt.Rows(3).Item("切断荷重_SI"), 3), "##0.000")
-        r_En.Text = Format(ModKansuu.ToRoundDown(cmbWiredt.Rows(3).Item("弾性係数_SI"), 2), "##0.00")
+        r_Dn.Text = Format(Sys.MathSn.MyRoundDown(cmbWiredt.Rows(3).Item("径"), 1), "0.0")
+        r_An.Text = Format(Sys.MathSn.MyRoundDown(cmbWiredt.Rows(3).Item("計算断面積"), 2), "##0.00")
+        r_Wn.Text = Format(Sys.MathSn.MyRoundDown(cmbWiredt.Rows(3).Item("単位重量_CGS"), 4), "#0.0000")
+        r_Tn.Text = Format(Sys.MathSn.MyRoundDown(cmbWiredt.Rows(3).Item("切断荷重_SI"), 3), "##0.000")
+        r_En.Text = Format(Sys.MathSn.MyRoundDown(cmbWiredt.Rows(3).Item("弾性係数_SI"), 2), "##0.00")
 
         '設計条件
         r_N.Text = SekkeiJokendt.Rows(1).Item("N")

@@ -83,11 +83,11 @@ Partial Public Class ActiveRptResult_SI
       Pc_p2.Text = Format(SekkeiJokendt.Rows(0).Item("P2"), "###0")
       c_i_p8n.Text = Format(WireRikakuResult.Rows(1).Item("P8N"), "##0.0#") & "  (kN)"
 
-      ' The unit weights of rows 1 and 2 pass through ToRoundDown(…, 3) here. wc_w, Tq_w1 and
+      ' The unit weights of rows 1 and 2 pass through Sys.MathSn.MyRoundDown(…, 3) here. wc_w, Tq_w1 and
       ' Th_w1 format the same weights directly, so one weight can print with different last digits
       ' on the same page.
-      Wc_wo.Text = Format(ToRoundDown(cmbWiredt.Rows(1)("単位重量_CGS"), 3), "#0.0000")
-      Wc_wm.Text = Format(ToRoundDown(cmbWiredt.Rows(2)("単位重量_CGS"), 3), "#0.0000")
+      Wc_wo.Text = Format(Sys.MathSn.MyRoundDown(cmbWiredt.Rows(1)("単位重量_CGS"), 3), "#0.0000")
+      Wc_wm.Text = Format(Sys.MathSn.MyRoundDown(cmbWiredt.Rows(2)("単位重量_CGS"), 3), "#0.0000")
       c_i_w23n.Text = Format(WireRikakuResult.Rows(1).Item("W23N") * 1000.0, "##0.0#")
 
       ' "####.0" has no mandatory integer digit, so a value below 1 prints as ".5" rather than
@@ -100,11 +100,11 @@ Partial Public Class ActiveRptResult_SI
       c_i_Ar.Text = Format(SekkeiJokendt.Rows(1).Item("Ar"), "##0.00")
 
       c_i_AH.Text = Format(SekkeiJokendt.Rows(1).Item("Ah"), "##0.00")
-      ' The rope diameters of rows 1 and 2 pass through ToRoundDown(…, 1) and always print with
+      ' The rope diameters of rows 1 and 2 pass through Sys.MathSn.MyRoundDown(…, 1) and always print with
       ' exactly one decimal.
-      ww_do.Text = Format(ToRoundDown(cmbWiredt.Rows(1)("径"), 1), "0.0")
+      ww_do.Text = Format(Sys.MathSn.MyRoundDown(cmbWiredt.Rows(1)("径"), 1), "0.0")
 
-      ww_dm.Text = Format(ToRoundDown(cmbWiredt.Rows(2)("径"), 1), "0.0")
+      ww_dm.Text = Format(Sys.MathSn.MyRoundDown(cmbWiredt.Rows(2)("径"), 1), "0.0")
       c_i_D23N.Text = Format(WireRikakuResult.Rows(1).Item("D23N") * 1000.0, "##0.0#")
 
       P_I.Text = Format(WireRikakuResult.Rows(1).Item("IDK"), "0.00")
