@@ -15,67 +15,67 @@ Partial Public Class FrmWireSakuRikakuJoken
     ''' Each Enter handler only shows the help message for its field and does not change any value.
     ''' </summary>
     Private Sub txtN_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtN.Enter
-        MSG.S008DblEndless.msgN()
+        msgN()
 
     End Sub
 
     Private Sub txtP1_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtP1.Enter
-        MSG.S008DblEndless.msgP1()
+        msgP1()
 
     End Sub
 
     Private Sub txtP2_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtP2.Enter
-        MSG.S008DblEndless.msgP2()
+        msgP2()
 
     End Sub
 
 
     Private Sub txtP3_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtP3.Enter
-        MSG.S008DblEndless.msgP3()
+        msgP3()
 
     End Sub
 
     Private Sub txtht_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtht.Enter
-        MSG.S008DblEndless.msght()
+        msght()
 
     End Sub
 
     Private Sub txth_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles txth.Enter
-        MSG.S008DblEndless.msgh()
+        msgh()
 
     End Sub
 
     Private Sub txtL0_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtL0.Enter
-        MSG.S008DblEndless.msgL0()
+        msgL0()
 
     End Sub
 
     Private Sub txtt_Enter1(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtt.Enter
-        MSG.S008DblEndless.msgt()
+        msgt()
 
     End Sub
 
     Private Sub txtAr_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtAr.Enter
-        MSG.S008DblEndless.msgAr()
+        msgAr()
 
     End Sub
 
     Private Sub txtAh_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtAh.Enter
-        MSG.S008DblEndless.msgAh()
+        msgAh()
 
     End Sub
 
     Private Sub txtuv_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtuv.Enter
-        MSG.S008DblEndless.msgUv()
+        msgUv()
 
     End Sub
 
     Private Sub txtv_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtv.Enter
-        MSG.S008DblEndless.msgv()
+        msgv()
 
     End Sub
     Private Sub txtη_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtη.Enter
-        MSG.S008DblEndless.msgη()
+        msgη()
 
     End Sub
 
@@ -85,15 +85,15 @@ Partial Public Class FrmWireSakuRikakuJoken
         ' Messages are tied to column positions 0 to 4. Reordering the grid columns changes which
         ' message each cell shows.
         If e.ColumnIndex = 0 Then
-            MSG.S008DblEndless.msgDs()
+            msgDs()
         ElseIf e.ColumnIndex = 1 Then
-            MSG.S008DblEndless.msgWs()
+            msgWs()
         ElseIf e.ColumnIndex = 2 Then
-            MSG.S008DblEndless.msgAs()
+            msgAs()
         ElseIf e.ColumnIndex = 3 Then
-            MSG.S008DblEndless.msgTs()
+            msgTs()
         ElseIf e.ColumnIndex = 4 Then
-            MSG.S008DblEndless.msgSyuDan()
+            msgSyuDan()
         End If
 
     End Sub
@@ -101,45 +101,45 @@ Partial Public Class FrmWireSakuRikakuJoken
     Private Sub DataGridView_Yoko_CellEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView_Yoko.CellEnter
 
         If e.ColumnIndex = 0 Then
-            MSG.S008DblEndless.msgdo()
+            msgdo()
         ElseIf e.ColumnIndex = 1 Then
-            MSG.S008DblEndless.msgWo()
+            msgWo()
         ElseIf e.ColumnIndex = 2 Then
-            MSG.S008DblEndless.msgAo()
+            msgAo()
         ElseIf e.ColumnIndex = 3 Then
-            MSG.S008DblEndless.msgTo()
+            msgTo()
         ElseIf e.ColumnIndex = 4 Then
-            MSG.S008DblEndless.msgYokoDan()
+            msgYokoDan()
         End If
 
     End Sub
 
     Private Sub DataGridView_Maki_CellEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView_Maki.CellEnter
         If e.ColumnIndex = 0 Then
-            MSG.S008DblEndless.msgdm()
+            msgdm()
         ElseIf e.ColumnIndex = 1 Then
-            MSG.S008DblEndless.msgWm()
+            msgWm()
         ElseIf e.ColumnIndex = 2 Then
-            MSG.S008DblEndless.msgAm()
+            msgAm()
         ElseIf e.ColumnIndex = 3 Then
-            MSG.S008DblEndless.msgTm()
+            msgTm()
         ElseIf e.ColumnIndex = 4 Then
-            MSG.S008DblEndless.msgMakiDan()
+            msgMakiDan()
         End If
 
     End Sub
 
     Private Sub DataGridView_Ni_CellEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView_Ni.CellEnter
         If e.ColumnIndex = 0 Then
-            MSG.S008DblEndless.msgDn()
+            msgDn()
         ElseIf e.ColumnIndex = 1 Then
-            MSG.S008DblEndless.msgWn()
+            msgWn()
         ElseIf e.ColumnIndex = 2 Then
-            MSG.S008DblEndless.msgAn()
+            msgAn()
         ElseIf e.ColumnIndex = 3 Then
-            MSG.S008DblEndless.msgTn()
+            msgTn()
         ElseIf e.ColumnIndex = 4 Then
-            MSG.S008DblEndless.msgNiDan()
+            msgNiDan()
         End If
 
 
@@ -147,11 +147,11 @@ Partial Public Class FrmWireSakuRikakuJoken
 
     Private Sub DataGridView1_CellEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.CellEnter
         If e.ColumnIndex = 0 Then
-            MSG.S008DblEndless.msgKeikanNo()
+            msgKeikanNo()
         ElseIf e.ColumnIndex = 1 Then
-            MSG.S008DblEndless.msgKeikanL()
+            msgKeikanL()
         ElseIf e.ColumnIndex = 2 Then
-            MSG.S008DblEndless.msgSijitenKoutei()
+            msgSijitenKoutei()
         End If
 
 
@@ -160,14 +160,14 @@ Partial Public Class FrmWireSakuRikakuJoken
     Private Sub DataGridView2_CellEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView2.CellEnter
         Dim nrow As Integer = e.RowIndex
         If e.ColumnIndex = 0 Then
-            MSG.S008DblEndless.KentouKeikan()
+            KentouKeikan()
         ElseIf e.ColumnIndex = 1 Then
             ' Only the length column passes the row index to its message.
-            MSG.S008DblEndless.msgL1(nrow)
+            msgL1(nrow)
         ElseIf e.ColumnIndex = 2 Then
-            MSG.S008DblEndless.msgh1()
+            msgh1()
         ElseIf e.ColumnIndex = 3 Then
-            MSG.S008DblEndless.msgh2()
+            msgh2()
         End If
 
     End Sub
@@ -176,19 +176,19 @@ Partial Public Class FrmWireSakuRikakuJoken
 
     'メッセージコメント
     Private Sub SyusakuAnzen_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles SyusakuAnzen.Enter
-        MSG.S008DblEndless.msgSyuAnzen()
+        msgSyuAnzen()
     End Sub
 
     Private Sub OukouAnzen_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles OukouAnzen.Enter
-        MSG.S008DblEndless.msgOukouAnzen()
+        msgOukouAnzen()
     End Sub
 
     Private Sub MakiageAnzen_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles MakiageAnzen.Enter
-        MSG.S008DblEndless.msgMakiageAnzen()
+        msgMakiageAnzen()
     End Sub
 
     Private Sub NiageAnzen_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles NiageAnzen.Enter
-        MSG.S008DblEndless.msgNiageAnzen()
+        msgNiageAnzen()
 
     End Sub
 
