@@ -130,13 +130,13 @@ Partial Public Class FrmShityuuInput
         '支柱の種類コードを設定
         Select Case Me.cmbShityuSyubetsu.SelectedIndex
             Case 0
-                saveFile.InputShityuSyubetsu() = ClsShityuKajuSaveFile.ShityuSyubetsu.A_BothEnds
+                saveFile.InputShityuSyubetsu = ClsShityuKajuSaveFile.ShityuSyubetsu.A_BothEnds
 
             Case 1
-                saveFile.InputShityuSyubetsu() = ClsShityuKajuSaveFile.ShityuSyubetsu.MON_Middle
+                saveFile.InputShityuSyubetsu = ClsShityuKajuSaveFile.ShityuSyubetsu.MON_Middle
 
             Case 2
-                saveFile.InputShityuSyubetsu() = ClsShityuKajuSaveFile.ShityuSyubetsu.MON_BothEnds
+                saveFile.InputShityuSyubetsu = ClsShityuKajuSaveFile.ShityuSyubetsu.MON_BothEnds
 
         End Select
         Dim getparam As Object = Nothing                    '新規パラメータ

@@ -1,3 +1,4 @@
+Imports DMWire
 Imports System.Windows.Forms
 
 Partial Public Class FrmWireSakuRikakuJoken

@@ -4,7 +4,7 @@ Imports DMNTTower
 Imports DMWire
 Imports ModKitui
 Imports DblEndLessMoveClass
-Imports DoubleEndlessMethodCarrierSakudou.Sys
+Imports Gslsn08.Sys
 Imports MSG = PLCMessage
 
 Partial Public Class FrmWireSakuRikakuJoken

@@ -1,3 +1,4 @@
+Imports Gslsn08.Win.Forms
 Imports System.IO
 Imports System.Runtime.Serialization.Formatters.Binary
 

@@ -1,0 +1,31 @@
+Partial Public Class ARptShityuuKyoudoMon_No3
+    Friend WithEvents Detail As DataDynamics.ActiveReports.Detail
+    Friend WithEvents Picture1 As DataDynamics.ActiveReports.Picture
+    Friend WithEvents TextBox12 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents TextBox13 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents Line17 As DataDynamics.ActiveReports.Line
+    Friend WithEvents Line18 As DataDynamics.ActiveReports.Line
+    Friend WithEvents Line19 As DataDynamics.ActiveReports.Line
+    Friend WithEvents Line9 As DataDynamics.ActiveReports.Line
+    Friend WithEvents Line10 As DataDynamics.ActiveReports.Line
+    Friend WithEvents Line11 As DataDynamics.ActiveReports.Line
+    Friend WithEvents Line12 As DataDynamics.ActiveReports.Line
+    Friend WithEvents Line1 As DataDynamics.ActiveReports.Line
+    Friend WithEvents Line2 As DataDynamics.ActiveReports.Line
+    Friend WithEvents Line3 As DataDynamics.ActiveReports.Line
+    Friend WithEvents Line4 As DataDynamics.ActiveReports.Line
+    Friend WithEvents Line5 As DataDynamics.ActiveReports.Line
+    Friend WithEvents Line6 As DataDynamics.ActiveReports.Line
+    Friend WithEvents Line7 As DataDynamics.ActiveReports.Line
+    Friend WithEvents Line8 As DataDynamics.ActiveReports.Line
+    Friend WithEvents Line13 As DataDynamics.ActiveReports.Line
+    Friend WithEvents TextBox20 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents GroupFooter6 As DataDynamics.ActiveReports.GroupFooter
+    Friend WithEvents TextBox29 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents TextBox37 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents TextBox38 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents TextBox45 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents TextBox46 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents TextBox47 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents GroupFooter7 As DataDynamics.ActiveReports.GroupFooter
+End Class
