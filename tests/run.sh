@@ -2,7 +2,7 @@
 # すべての部分をビルドし、テストを mono と Xvfb の下で実行する
 set -uo pipefail
 cd "$(dirname "$0")/.."
-dotnet build tests/Tests.vbproj -nologo -v q || exit 1
+dotnet build tests/Tests.vbproj -nologo -v q -clp:ErrorsOnly || exit 1
 runner=$(ls ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe)
 out=$(mktemp)
 MONO_IOMAP=all xvfb-run -a mono "$runner" tests/bin/Debug/Tests.dll -noappdomain -parallel none 2>&1 | tee "$out"
