@@ -74,6 +74,17 @@ Public Class FrmMaruSansyo
 
     End Sub
 
+    '*******************************
+    '　　ファイル名行ダブルクリック時
+    '　　　　全荷重Ｔを根枷丸太の入力へ
+    '*******************************
+    Private Sub fileView_CellDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView_Cust1.CellDoubleClick
+        If e.RowIndex >= 0 AndAlso CalDataExist(e.RowIndex) Then
+            CType(Me.Owner, FrmMaruta).txtNegaKajyuu.Text = lblKaju.Text
+            Me.Close()
+        End If
+    End Sub
+
     Public Function GetInsideFolderFilePass(ByVal FolderPass As String, ByRef i As Integer) As String()
         Dim s() As String
         ReDim s(0)

@@ -4,13 +4,13 @@
 Public Class FrmMain
     Inherits Form
 
-    Protected Friend rdoTaniCgs As New RadioButton With {.Text = "CGS単位", .Location = New Point(12, 36), .AutoSize = True}
-    Protected Friend rdoTaniSI As New RadioButton With {.Text = "SI単位", .Location = New Point(100, 36), .AutoSize = True}
-    Protected Friend WithEvents txtNegaKajyuu As New TextBox With {.Location = New Point(160, 70), .Width = 80}
-    Protected Friend rtxtMessage As New RichTextBox With {.Location = New Point(12, 110), .Size = New Size(560, 300)}
-    Protected Friend btnAutoInput As New Button With {.Visible = False}
-    Protected Friend tsmVersion As New ToolStripMenuItem("バージョン情報(&A)...")
-    Protected Friend ヘルプHToolStripMenuItem As New ToolStripMenuItem("ヘルプ(&H)")
+    Public rdoTaniCgs As New RadioButton With {.Text = "CGS単位", .Location = New Point(12, 36), .AutoSize = True}
+    Public rdoTaniSI As New RadioButton With {.Text = "SI単位", .Location = New Point(100, 36), .AutoSize = True}
+    Public WithEvents txtNegaKajyuu As New TextBox With {.Location = New Point(160, 70), .Width = 80}
+    Public rtxtMessage As New RichTextBox With {.Location = New Point(12, 110), .Size = New Size(560, 300)}
+    Public btnAutoInput As New Button With {.Visible = False}
+    Public tsmVersion As New ToolStripMenuItem("バージョン情報(&A)...")
+    Public ヘルプHToolStripMenuItem As New ToolStripMenuItem("ヘルプ(&H)")
 
     ''' <param name="standAlone">単独で起動されたか (FrmMaruta からは False)</param>
     Public Sub New(ByVal standAlone As Boolean)

@@ -8,3 +8,4 @@ Imports System.Runtime.InteropServices
 
 '使用許可の確認 (MyApplication_Startup) が読む
 <Assembly: Guid("b09ad099-246f-4685-b6af-139b2b35a13d")>
+<Assembly: System.Runtime.CompilerServices.InternalsVisibleTo("Tests")>
