@@ -7,7 +7,12 @@ Public Class FrmKasagiSankouzu
     Friend WithEvents btnClose As New Button With {.Text = "閉じる", .Location = New Point(397, 330)}
 
     Public Sub New()
-        Me.Text = "笠木参考図"
+        Me.New("笠木参考図")
+    End Sub
+
+    ''' <param name="title">参考図の題 (門型支柱支線の参考図もこの画面で示す)</param>
+    Protected Sub New(ByVal title As String)
+        Me.Text = title
         Me.FormBorderStyle = FormBorderStyle.FixedDialog
         Me.MaximizeBox = False
         Me.MinimizeBox = False
@@ -22,10 +27,7 @@ Public Class FrmKasagiSankouzu
     '=========================================================
     Public Shared ReadOnly Property IstFrmKasagiSankouzu() As FrmKasagiSankouzu
         Get
-            For Each obj As Form In Application.OpenForms
-                If TypeOf obj Is FrmKasagiSankouzu Then Return CType(obj, FrmKasagiSankouzu)
-            Next
-            Return Nothing
+            Return Application.OpenForms.OfType(Of FrmKasagiSankouzu).FirstOrDefault(Function(f) f.GetType() Is GetType(FrmKasagiSankouzu))
         End Get
     End Property
 
