@@ -12,6 +12,7 @@ Namespace Global.System.Data.OleDb
 
         Friend ReadOnly Inner As New SqliteConnection()
         Private _cnString As String = ""
+        Private _file As String = ""
 
         Public Sub New()
         End Sub
@@ -32,7 +33,10 @@ Namespace Global.System.Data.OleDb
                     Dim kv() As String = part.Split(New Char() {"="c}, 2)
                     If kv.Length = 2 AndAlso kv(0).Trim().Equals("Data Source", StringComparison.OrdinalIgnoreCase) Then source = kv(1).Trim()
                 Next
-                If source <> "" AndAlso Not IO.Path.IsPathRooted(source) Then source = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, source)
+                ' |DataDirectory| と相対パスは AppDomain の DataDirectory (無ければプログラムのフォルダ) を起点にする
+                source = source.Replace("|DataDirectory|", "").Replace("\"c, IO.Path.DirectorySeparatorChar).TrimStart(IO.Path.DirectorySeparatorChar)
+                If source <> "" AndAlso Not IO.Path.IsPathRooted(source) Then source = IO.Path.Combine(If(TryCast(AppDomain.CurrentDomain.GetData("DataDirectory"), String), ProgramFolder), source)
+                _file = source
                 Inner.ConnectionString = "Data Source=" & source & ";Version=3;FailIfMissing=True"
             End Set
         End Property
@@ -69,7 +73,21 @@ Namespace Global.System.Data.OleDb
             Inner.Close()
         End Sub
 
+        Private Shared ReadOnly Property ProgramFolder As String
+            Get
+                Return IO.Path.GetDirectoryName(GetType(OleDbConnection).Assembly.Location)
+            End Get
+        End Property
+
+        ''' <summary>ファイルが無ければ、プログラムのフォルダにある同じ名前の .sql (スキーマと初期データ) から作る</summary>
         Public Overrides Sub Open()
+            Dim sql As String = IO.Path.Combine(ProgramFolder, IO.Path.GetFileNameWithoutExtension(_file) & ".sql")
+            If _file <> "" AndAlso Not IO.File.Exists(_file) AndAlso IO.File.Exists(sql) Then
+                Using cn As New SqliteConnection("Data Source=" & _file & ";Version=3"), cmd As New SqliteCommand(IO.File.ReadAllText(sql), cn)
+                    cn.Open()
+                    cmd.ExecuteNonQuery()
+                End Using
+            End If
             Inner.Open()
         End Sub
 
