@@ -20,6 +20,10 @@ Public Class TextBox_Cust
             Case Inputregulation_Type.RealNumberPlus : allowed &= "."
         End Select
         If Not Char.IsControl(e.KeyChar) AndAlso Not allowed.Contains(e.KeyChar) Then e.Handled = True
+        ' 小数点は一つまで、マイナスは先頭に一つだけ (選択中の文字は置き換わるので数えない)
+        Dim rest As String = Text.Remove(SelectionStart, SelectionLength)
+        If e.KeyChar = "."c AndAlso rest.Contains(".") Then e.Handled = True
+        If e.KeyChar = "-"c AndAlso (SelectionStart > 0 OrElse rest.Contains("-")) Then e.Handled = True
         MyBase.OnKeyPress(e)
     End Sub
 End Class

@@ -298,7 +298,7 @@ Partial Public Class FrmWireSakuRikakuJoken
         Dim C As Integer = e.ColumnIndex
 
         'セルに、値が入力されていなければ中断
-        If DataGridView_Syu.Rows(Row).Cells(C).Value = vbNullString Then Exit Sub
+        If DataGridView_Syu.Rows(e.RowIndex).Cells(C).Value = vbNullString Then Exit Sub
 
         Select Case C
             Case 4
@@ -360,7 +360,7 @@ Partial Public Class FrmWireSakuRikakuJoken
         Dim C As Integer = e.ColumnIndex
 
         'セルに、値が入力されていなければ中断
-        If DataGridView_Yoko.Rows(Row).Cells(C).Value = vbNullString Then Exit Sub
+        If DataGridView_Yoko.Rows(e.RowIndex).Cells(C).Value = vbNullString Then Exit Sub
 
         Select Case C
             Case 4
@@ -416,7 +416,7 @@ Partial Public Class FrmWireSakuRikakuJoken
         Dim C As Integer = e.ColumnIndex
 
         'セルに、値が入力されていなければ中断
-        If DataGridView_Maki.Rows(Row).Cells(C).Value = vbNullString Then Exit Sub
+        If DataGridView_Maki.Rows(e.RowIndex).Cells(C).Value = vbNullString Then Exit Sub
 
         Select Case C
             Case 4
@@ -472,7 +472,7 @@ Partial Public Class FrmWireSakuRikakuJoken
         Dim C As Integer = e.ColumnIndex
 
         'セルに、値が入力されていなければ中断
-        If DataGridView_Ni.Rows(Row).Cells(C).Value = vbNullString Then Exit Sub
+        If DataGridView_Ni.Rows(e.RowIndex).Cells(C).Value = vbNullString Then Exit Sub
 
         Select Case C
             Case 4

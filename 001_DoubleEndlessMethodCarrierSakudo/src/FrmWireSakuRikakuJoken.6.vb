@@ -430,7 +430,7 @@ Partial Public Class FrmWireSakuRikakuJoken
         'トロリの走行速度
         Check.CheckValueScope(txtv, 1, 300, False, True)
         If txtv.Text <> "" Then
-            MathSn.MyRoundDown(txtv.Text, 0, False, txtv.Tag.ToString())
+            txtv.Text = MathSn.MyRoundDown(txtv.Text, 0, False, txtv.Tag.ToString())
         End If
     End Sub
 
@@ -438,7 +438,7 @@ Partial Public Class FrmWireSakuRikakuJoken
         '機械効率　
         Check.CheckValueScope(txtη, 50, 100, False, True)
         If txtη.Text <> "" Then
-            MathSn.MyRoundDown(txtη.Text, 0, False, txtη.Tag.ToString())
+            txtη.Text = MathSn.MyRoundDown(txtη.Text, 0, False, txtη.Tag.ToString())
         End If
     End Sub
 

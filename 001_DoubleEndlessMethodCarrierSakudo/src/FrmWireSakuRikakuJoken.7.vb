@@ -60,6 +60,9 @@ Partial Class FrmWireSakuRikakuJoken
                 Next
             Next
 
+            '登録データのワイヤ (一覧で選ばれていないワイヤは WireInputData がここから読む)
+            TourokuWire = DS.Tables("入力ワイヤデータ").Copy()
+
             '主索等の線種
             cmbWireSyu.SelectedIndex = -1
             ' Row 0 of 入力ワイヤデータ is the main rope. Codes 1 to 5 give A, B, C, G and 特種. Any other

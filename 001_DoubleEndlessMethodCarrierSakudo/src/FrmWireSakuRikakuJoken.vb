@@ -30,7 +30,7 @@ Partial Public Class FrmWireSakuRikakuJoken
 
     ''' <summary>
     ''' Row, dtgv and DataGridFlag are public fields with no initializer except DataGridFlag's
-    ''' False. An unset Integer reads as 0, the same value as a real first index.
+    ''' False. The CellValidated handlers take the row from e.RowIndex, not from Row.
     ''' </summary>
     Public Row As Integer
     Public dtgv As Integer

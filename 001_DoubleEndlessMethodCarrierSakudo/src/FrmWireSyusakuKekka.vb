@@ -80,7 +80,7 @@ Public Class FrmWireSyusakuKekka
                     FrmWireRikakuKentouMenu1 = New FrmWireRikakuKentouMenu()
                 End If
                 Me.Hide()       'フォームを非表示
-                FrmWireRikakuKentouMenu.Show()  'メインメニュー開く
+                FrmWireRikakuKentouMenu1.Show()  'メインメニュー開く
 
             '前へ
             Case 1

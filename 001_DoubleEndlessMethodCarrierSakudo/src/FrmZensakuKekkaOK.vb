@@ -187,6 +187,8 @@ Public Class FrmZensakuKekkaOK
     Public Sub TaniServe(ByRef Taniflg As Boolean)
         ' True selects kgf (CGS), False selects kN (SI). Call this before either Load method.
         tani = Taniflg
+        rdoKgf.Checked = Taniflg
+        rdoKn.Checked = Not Taniflg
     End Sub
 
     ''' <summary>

@@ -6,7 +6,7 @@ Module Keisan
     ''' columns and tables unbuilt, so callers must read the return code before reading results. Row
     ''' 0 of every result holds the CGS figures and row 1 the SI figures.
     ''' </summary>
-    Public Function WireKeisanKekka(ByVal strMsg As String) As Integer
+    Public Function WireKeisanKekka(ByRef strMsg As String) As Integer
         ' Any runtime error jumps to the handler, including a Decimal column that cannot hold an
         ' infinite or NaN result. The return value is then whatever was set before the failure.
         On Error GoTo DoubleEndlessPlus_WireKeisanKekka_Error

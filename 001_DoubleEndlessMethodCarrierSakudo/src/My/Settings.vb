@@ -34,6 +34,28 @@ Namespace My
             End Set
         End Property
 
+        ''' <summary>ワイヤ及び離隔検討入力の「設定の自動保存」</summary>
+        <Global.System.Configuration.UserScopedSettingAttribute(), Global.System.Configuration.DefaultSettingValueAttribute("False")>
+        Public Property tsmAutoSaveSetting() As Boolean
+            Get
+                Return CType(Me("tsmAutoSaveSetting"), Boolean)
+            End Get
+            Set(ByVal value As Boolean)
+                Me("tsmAutoSaveSetting") = value
+            End Set
+        End Property
+
+        ''' <summary>ワイヤ及び離隔検討入力の「設定の保存」で保存した設計条件と安全率 (タブ区切り)</summary>
+        <Global.System.Configuration.UserScopedSettingAttribute(), Global.System.Configuration.DefaultSettingValueAttribute("")>
+        Public Property WireSetting() As String
+            Get
+                Return CType(Me("WireSetting"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("WireSetting") = value
+            End Set
+        End Property
+
     End Class
 
     <Global.Microsoft.VisualBasic.HideModuleNameAttribute()>
