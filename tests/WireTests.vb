@@ -253,6 +253,15 @@ Public Class WireTests
         Assert.True(M(Of RadioButton)(f, "rdoKgf").Checked)
         Assert.Equal("27040 8.000", syu.Cells(3).Value & " " & syu.Cells(4).Value)
 
+        Dim name = M(Of TextBox)(f, "txtSakudoumei")
+        name.Focus()
+        name.SelectAll()
+        Click(f, "tsmStrCut")
+        Assert.Equal("", name.Text)
+        Click(f, "tsmStrPaste")
+        Click(f, "tsmStrPaste")
+        Assert.Equal("試験索道試験索道", name.Text)
+
         Click(f, "tsmTaniTransCalc")
         Click(f, "Button6")
         Dim dentaku = f.OwnedForms.OfType(Of dlgTaniDentaku).Single()
