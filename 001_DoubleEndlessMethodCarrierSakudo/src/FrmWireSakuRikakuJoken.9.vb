@@ -251,7 +251,7 @@ Partial Public Class FrmWireSakuRikakuJoken
         Dim cmbs() As ComboBox = {cmbWireSyu, cmbWireYoko, cmbWireMaki, cmbWireNi}
         Dim dgvs() As DataGridView = {DataGridView_Syu, DataGridView_Yoko, DataGridView_Maki, DataGridView_Ni}
         For i As Integer = 0 To 3
-            If Not kansan OrElse dgvs(i).RowCount = 0 Then Continue For
+            If Not kansan OrElse dgvs(i).RowCount = 0 Then Exit For
             '切断荷重 Ts はワイヤデータから
             If cmbs(i).SelectedIndex <> -1 Then
                 If kn Then
