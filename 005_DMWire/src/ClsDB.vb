@@ -19,9 +19,9 @@ Public Class ClsDB
         Try
             Using cn As New OleDbConnection(My.MySettings.Default.DataMainteConnectionString), _
                   da As New OleDbDataAdapter("SELECT 種別 || ' ' || CASE 線種 WHEN 1 THEN 'A種' WHEN 2 THEN 'B種' WHEN 3 THEN 'C種' " & _
-                                             "WHEN 4 THEN 'G種' WHEN 5 THEN '特種' ELSE '' END || ' φ' || 径 || 'mm' AS 合成種別名, " & _
+                                             "WHEN 4 THEN 'G種' WHEN 5 THEN '特種' ELSE '' END || ' ' || 径 || '[mm]' AS 合成種別名, " & _
                                              """Key"" AS No, 種別, 径, 単位重量, 計算断面積, 切断荷重_CGS, 切断荷重_SI, 線種 " & _
-                                             "FROM WireData ORDER BY 線種, 種別, 径", cn)
+                                             "FROM WireData ORDER BY 線種, 径", cn)
                 da.Fill(dt)
             End Using
         Catch ex As Exception
