@@ -2,6 +2,11 @@
 Partial Public Class S_ActReptMainCGS
     Inherits DataDynamics.ActiveReports.ActiveReport3
 
+    Public Sub New()
+        MyBase.New()
+        InitializeComponent()
+    End Sub
+
     'ActiveReport3 overrides Dispose Method to clean up your component list.
     Protected Overloads Overrides Sub Dispose(ByVal disposing As Boolean)
         MyBase.Dispose(disposing)
