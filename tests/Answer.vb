@@ -22,14 +22,16 @@ Public Class Answer
     End Sub
 
     Private Sub Tick(sender As Object, e As EventArgs)
-        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+        ' 重なったダイアログには、いちばん上 (最後に開いたもの) から答える
+        For Each f As Form In Application.OpenForms.Cast(Of Form).Reverse().ToList()
             If Not f.Modal OrElse Not f.Visible OrElse _answers.Count = 0 Then Continue For
             Seen.Add(f.Text & ":" & String.Join(" ", Texts(f)))
             If Fill IsNot Nothing Then Fill(f)
             Dim want As Object = _answers.Dequeue()
             Dim btn As Button = Buttons(f).FirstOrDefault(Function(b) If(TypeOf want Is String, b.Text.Contains(CStr(want)), b.DialogResult = CType(want, DialogResult)))
             If btn IsNot Nothing Then
-                btn.PerformClick()
+                ' 押したボタンが次のダイアログを開いても答えられるよう、タイマーの処理を終えてから押す
+                f.BeginInvoke(New MethodInvoker(AddressOf btn.PerformClick))
             ElseIf TypeOf want Is DialogResult Then
                 f.DialogResult = CType(want, DialogResult)
             End If

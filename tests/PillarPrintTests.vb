@@ -74,22 +74,140 @@ Public Class PillarPrintTests
         CalcKumitatezaiSeinou()
         If ss <> Syubetsu.A_BothEnds Then
             KasagiZakutsuKeisuuList()
-            g_sShityuKyoudJoken.KasagiHosongahi = Convert.ToInt32((g_sShityuKyoudJoken.KasagiShijitenLength / 3D).ToString("0"))
+            g_sShityuKyoudJoken.KasagiHosongahi = Convert.ToInt32((k.KasagiShijitenLength / Math.Min(kasagi.Danmen2RadiusIx, kasagi.Danmen2RadiusIy)).ToString("0"))
             g_sShityuKyoudJoken.KasagiZakutsuKeisuu = ZakutsuKeisuu(g_sShityuKyoudJoken.KasagiHosongahi, ZakutsuType.Kasagi)
         End If
         ShityuKyoudoKeisan()
         PINF_setCalcFin(calcType.SHITUKYOUDO, True)
     End Sub
 
+    ' 結果画面の印刷 → 注釈 (単位を選ぶ) → 印刷プレビュー。プレビューの文書を読んで閉じる。
+    Private Shared Function PrintFrom(ByVal f As FrmShityuuKajyuuResult, ByVal cgs As Boolean) As DataDynamics.ActiveReports.Document.Document
+        Dim doc As DataDynamics.ActiveReports.Document.Document = Nothing
+        f.Show()
+        Application.DoEvents()
+        Using a As New Answer("印刷", DialogResult.Cancel)
+            a.Fill = Sub(d)
+                         If TypeOf d Is dlgTyuusyaku Then CType(d, dlgTyuusyaku).txtTyuusyaku.Text = "注釈のテスト" : CType(d, dlgTyuusyaku).rdoKgf.Checked = cgs
+                         If TypeOf d Is FrmActRpt Then doc = CType(d, FrmActRpt).Viewer1.Document
+                     End Sub
+            Btn(f, "btnPrint").PerformClick()
+        End Using
+        f.Close()
+        Return doc
+    End Function
+
+    ' 画面のボタン (フォームの中で保護されたものも) を名前で探す
+    Private Shared Function Btn(ByVal f As Control, ByVal name As String) As Button
+        Return CType(f.Controls.Find(name, True)(0), Button)
+    End Function
+
+    Private Shared Function Texts(ByVal doc As DataDynamics.ActiveReports.Document.Document) As String
+        Return String.Join(vbLf, doc.Pages.SelectMany(Function(p) p.Texts))
+    End Function
+
     <Fact>
-    Public Sub Scratch()
+    Public Sub 門型の支柱の印刷は荷重と強度の検討を選んだ単位で出す()
+        Calc(Syubetsu.MON_Middle, True)
+        Dim r = g_sShityuKekkaSI
+        Dim doc = PrintFrom(New FrmShityuuKyoudoResultMon(True), False)
+        Dim all = Texts(doc)
+        Assert.Equal(5 + 7, doc.Pages.Count)
+        Assert.Contains("(支柱の荷重検討)", doc.Pages(0).Texts)
+        Assert.Contains("注釈のテスト", doc.Pages(5).Texts)
+        Assert.Contains("3.笠木の強度検討", doc.Pages(7).Texts)
+        Assert.Contains("Vs  " & r.SVS.ToString("0.00"), all)
+        Assert.Contains("Hys " & r.SHYSC.ToString("0.00"), all)
+        Assert.Contains(r.shityuuSGAssyukuOuryoku.ToString("0.00") & " [N/mm²]", all)
+        Assert.Contains(String.Format("∴　sf1(= {0} ) > sf(= 2.5 ) ・・・・・ OK", r.shisenSGAnritsuHor.ToString("0.00")), all)
+        Assert.Contains("[kN]", all)
+        Assert.DoesNotContain("[kgf]", all)
+    End Sub
+
+    <Fact>
+    Public Sub A型の支柱の印刷は支線の安全率までCGS単位で出す()
         Calc(Syubetsu.A_BothEnds, True)
-        For Each t In {True, False}
-            Dim r As DataDynamics.ActiveReports.ActiveReport3 = If(t, New S_ActReptMainSI, CType(New S_ActReptMainCGS, DataDynamics.ActiveReports.ActiveReport3))
-            r.Run()
-            Console.WriteLine(String.Join(vbLf, r.Document.Pages.Select(Function(p, i) "---- " & i & vbLf & String.Join(" | ", p.Texts))))
+        Dim r = g_sshityukekkaCGS
+        Dim doc = PrintFrom(New FrmShityuuKyoudoResultA(True), True)
+        Dim all = Texts(doc)
+        Assert.Equal(5 + 5, doc.Pages.Count)
+        Assert.Contains("Vs  " & r.SVS.ToString("0.00"), all)
+        Assert.Contains(r.shityuuSGAssyukuKajyuu.ToString("0.00") & " [kgf]", all)
+        Assert.Contains(r.shityuuBFAssyukuOuryoku.ToString("0.0") & " [kgf/cm²]", all)
+        Assert.Contains(String.Format("∴　sf1(= {0} ) > sf(= 2.5 ) ・・・・・ OK", r.shisenSGAnritsuVer.ToString("0.00")), all)
+        Assert.DoesNotContain("[kN]", all)
+    End Sub
+
+    <Fact>
+    Public Sub 強度検討をしないと荷重検討だけを印刷する()
+        Calc(Syubetsu.MON_BothEnds, False)
+        Dim doc = PrintFrom(New FrmShityuuKajyuuResult(False), False)
+        Assert.Equal(5, doc.Pages.Count)
+        Assert.Contains("Hys " & g_sShityuKekkaSI.SHYSE.ToString("0.00"), Texts(doc))
+    End Sub
+
+    <Fact>
+    Public Sub 座屈係数一覧表は計算した細長比の欄に色を付ける()
+        Calc(Syubetsu.MON_Middle, True)
+        Dim main As New ARptShityuuKyoudoMain(True)
+        main.Run()
+        For Each t In {Tuple.Create(main.sRptNTTowerZakutsuView.Report, g_sShityuKyoudJoken.NtTowerToukaHosonagahi),
+                       Tuple.Create(main.sRptKasagiZakutsuView.Report, g_sShityuKyoudJoken.KasagiHosongahi)}
+            Dim cells = t.Item1.Sections.OfType(Of DataDynamics.ActiveReports.Detail)().First().Controls.OfType(Of DataDynamics.ActiveReports.TextBox)()
+            Assert.Equal({"txt" & t.Item2}, cells.Where(Function(c) c.BackColor = Color.Yellow).Select(Function(c) c.Name))
         Next
-        Console.WriteLine(g_sShityuKekkaSI.IsAllResult(True) & " " & g_sShityuKekkaSI.IsAllResult(False))
+    End Sub
+
+    <Fact>
+    Public Sub 結果画面の一括印刷はワイヤの頁の後に支柱の荷重と強度の頁を並べる()
+        Calc(Syubetsu.A_BothEnds, True)
+        Dim doc As DataDynamics.ActiveReports.Document.Document = Nothing
+        Dim ticks As String = ""
+        Using f As New FrmShityuuKyoudoResultA(True)
+            f.Show()
+            Application.DoEvents()
+            Using a As New Answer("印刷", "印刷", DialogResult.Cancel)
+                a.Fill = Sub(d)
+                             If TypeOf d Is FrmAllPrint Then
+                                 Dim ap = CType(d, FrmAllPrint)
+                                 ticks = String.Join(",", ap.chkWire.Enabled, ap.chkShityu.Enabled, ap.rdoKn.Checked, ap.chkShityu.Text)
+                                 ap.chkWire.Checked = True : ap.chkShityu.Checked = True
+                             End If
+                             If TypeOf d Is FrmActRpt Then doc = CType(d, FrmActRpt).Viewer1.Document
+                         End Sub
+                Btn(f, "btnAllPrint").PerformClick()
+                Assert.Equal(3, a.Seen.Count)
+            End Using
+        End Using
+        Assert.Equal("True,True,True,支柱の荷重及び、強度検討", ticks)
+        Dim wire As New ActiveRptResult_SI
+        wire.Run()
+        Dim n = wire.Document.Pages.Count
+        Assert.Equal(n + 5 + 5, doc.Pages.Count)
+        For i = 0 To n - 1
+            Assert.Equal(wire.Document.Pages(i).Texts, doc.Pages(i).Texts)
+        Next
+        Assert.Contains("(支柱の荷重検討)", doc.Pages(n).Texts)
+        Assert.Contains("(支柱及び支線の強度検討)", doc.Pages(n + 5).Texts)
+        Assert.Contains("Vs  " & g_sShityuKekkaSI.SVS.ToString("0.00"), Texts(doc))
+    End Sub
+
+    <Fact>
+    Public Sub 一括印刷は単位か項目を選ばないと断る()
+        Calc(Syubetsu.MON_Middle, False)
+        Using f As New FrmAllPrint(False), a As New Answer(DialogResult.OK, DialogResult.OK)
+            f.Show()
+            Application.DoEvents()
+            Assert.Equal("支柱の荷重計算", f.chkShityu.Text)
+            f.rdoKgf.Checked = False
+            f.chkShityu.Checked = True
+            f.btnPrint.PerformClick()
+            f.rdoKgf.Checked = True
+            f.chkShityu.Checked = False
+            f.btnPrint.PerformClick()
+            Assert.False(f.IsDisposed)
+            Assert.Equal({"単位未選択:印刷する単位を選択してください。", "印刷項目未選択:印刷する項目を選択してください。"}, a.Seen)
+        End Using
     End Sub
 
 End Class
