@@ -22,14 +22,16 @@ Public Class Answer
     End Sub
 
     Private Sub Tick(sender As Object, e As EventArgs)
-        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+        ' 後から開いたダイアログ (ダイアログの上のメッセージボックスなど) から答える
+        For Each f As Form In Application.OpenForms.Cast(Of Form).Reverse().ToList()
             If Not f.Modal OrElse Not f.Visible OrElse _answers.Count = 0 Then Continue For
             Seen.Add(f.Text & ":" & String.Join(" ", Texts(f)))
             If Fill IsNot Nothing Then Fill(f)
             Dim want As Object = _answers.Dequeue()
             Dim btn As Button = Buttons(f).FirstOrDefault(Function(b) If(TypeOf want Is String, b.Text.Contains(CStr(want)), b.DialogResult = CType(want, DialogResult)))
             If btn IsNot Nothing Then
-                btn.PerformClick()
+                ' 押した後に開くダイアログにも答えられるよう、Tick を抜けてから押す
+                f.BeginInvoke(New MethodInvoker(AddressOf btn.PerformClick))
             ElseIf TypeOf want Is DialogResult Then
                 f.DialogResult = CType(want, DialogResult)
             End If
