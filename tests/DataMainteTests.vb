@@ -75,8 +75,8 @@ Public Class DataMainteTests
         Assert.True(Edit(Ctl(Of DataGridView)(frm, "dgvWireMainte"), 0, "clm径:11"))
         SaveAndClose(frm)
         Using joken As FrmWireSakuRikakuJoken = Shown(New FrmWireSakuRikakuJoken)
-            Assert.Contains("6×7 A種 φ11mm", joken.cmbWireSyu.Items.Cast(Of Object).Select(Function(o) o.ToString()))
-            Assert.DoesNotContain("6×7 A種 φ10mm", joken.cmbWireMaki.Items.Cast(Of Object).Select(Function(o) o.ToString()))
+            Assert.Contains("6×7 A種 11[mm]", joken.cmbWireSyu.Items.Cast(Of Object).Select(Function(o) o.ToString()))
+            Assert.DoesNotContain("6×7 A種 10[mm]", joken.cmbWireMaki.Items.Cast(Of Object).Select(Function(o) o.ToString()))
         End Using
     End Sub
 
