@@ -389,6 +389,9 @@ Partial Public Class FrmShityuuInput
         taKasagi.FillCust(dsMainte.Kasagi)
         taNTTower.FillCust(dsMainte.NTTower)
 
+        '画面を初期状態に設定 (一覧は先頭を選ぶ)
+        Me.ClearAllControlInputData()
+
     End Sub
 
     Private Sub FrmShityuuInput_VisibleChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.VisibleChanged
@@ -746,11 +749,11 @@ Partial Public Class FrmShityuuInput
             ' consistent.
             If msg = TANI_SI Then
                 If Convert.ToBoolean(rdoSi.Tag) = False Then
-                    rdoCgs.Select()
+                    rdoCgs.Checked = True
                 End If
             ElseIf msg = TANI_CGS Then
                 If Convert.ToBoolean(rdoCgs.Tag) = False Then
-                    rdoSi.Select()
+                    rdoSi.Checked = True
                 End If
             End If
         End If

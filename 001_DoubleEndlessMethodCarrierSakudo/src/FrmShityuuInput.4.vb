@@ -357,7 +357,7 @@ Partial Public Class FrmShityuuInput
                     'ビューコンボボックスにインデックスは設定されている
                     Me.drOpenFileKasagi = loadFile.DrKasagi
                     Me.cmbKasagi.SelectedIndex = -1
-                    Me.cmbKasagi.Text = loadFile.DrKasagi(Me.dsMainte.Kasagi.NameColumn.ColumnName).ToString
+                    Me.cmbKasagi.Text = loadFile.DrKasagi(Me.dsMainte.Kasagi.KasagiViewNameColumn.ColumnName).ToString
 
                     '笠木の支持点間距離の設定をコントロールにコレクト
                     Me.txtKasagiShijitenLength.Text = loadFile.KasagiShijitenLength
@@ -369,7 +369,7 @@ Partial Public Class FrmShityuuInput
             'ビューコンボボックスにインデックスは設定されている
             Me.drOpenFileNtTower = loadFile.DrShityuuType
             Me.cmbShityuuType.SelectedIndex = -1
-            Me.cmbShityuuType.Text = loadFile.DrShityuuType(Me.dsMainte.NTTower.NameColumn.ColumnName).ToString
+            Me.cmbShityuuType.Text = loadFile.DrShityuuType(Me.dsMainte.NTTower.NtTowerViewNameColumn.ColumnName).ToString
 
 
             '支柱条件をコレクト
@@ -397,7 +397,7 @@ Partial Public Class FrmShityuuInput
 
             fullName = loadFile.DrShisenVertical(Me.dsMainte.WireData.WireViewNameColumn.ColumnName).ToString
 
-            Me.cmbShisenVertical.Text = fullName.Substring(fullName.IndexOf("："c) + 1)
+            Me.cmbShisenVertical.Text = fullName
 
             Select Case loadFile.InputShityuSyubetsu
 
@@ -411,7 +411,7 @@ Partial Public Class FrmShityuuInput
                     Me.cmbShisenHorizontal.SelectedIndex = -1
 
                     fullName = loadFile.DrShisenHorizontal(Me.dsMainte.WireData.WireViewNameColumn.ColumnName).ToString
-                    Me.cmbShisenHorizontal.Text = fullName.Substring(fullName.IndexOf("："c) + 1)
+                    Me.cmbShisenHorizontal.Text = fullName
 
                     'MON支柱時の設定角度をコレクト3
                     If loadFile.InputShityuSyubetsu = ClsShityuKajuSaveFile.ShityuSyubetsu.MON_Middle Then

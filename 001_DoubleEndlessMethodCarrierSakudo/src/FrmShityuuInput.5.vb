@@ -41,7 +41,7 @@ Partial Public Class FrmShityuuInput
         Else
           g_sShityuKyoudJoken.Kasagi = DirectCast(DirectCast(bsKasagi.Current, DataRowView).Row, dsDataMainte.KasagiRow)
         End If
-        g_sShityuKyoudJoken.KasagiZaishitsu = DirectCast(DirectCast(bsMaterial.Current, DataRowView).Row, dsDataMainte.MaterialRow).MaterialName
+        g_sShityuKyoudJoken.KasagiZaishitsu = dsMainte.Material.FindByID(g_sShityuKyoudJoken.Kasagi.Material).MaterialName
         g_sShityuKyoudJoken.KasagiAllLength = Convert.ToInt32(txtKasagiLength.Text)
         g_sShityuKyoudJoken.KasagiShijitenLength = Convert.ToInt32(txtKasagiShijitenLength.Text)
         g_sShityuKyoudJoken.KasagiShijikiSetPoint = Convert.ToInt32(txtShijikiSetPoint.Text)
@@ -335,7 +335,7 @@ Partial Public Class FrmShityuuInput
       If dr = DialogResult.Yes Then
         taKasagi.FillCust(dsMainte.Kasagi)
         ' Material is reloaded together with the crossbeam table because the crossbeam material
-        ' name is read from bsMaterial.
+        ' name is read from the Material table.
         taMaterial.Fill(dsMainte.Material)
       End If
     End Using
