@@ -92,11 +92,11 @@ Public Class ConvertSn
         N_cm2_To_N_mm2  '27
         kN_m2_To_N_mm2  '28
         N_mm2_To_kN_m2  '29
-        NewtonPerSquareMeters_Kgf52 '30 N/m2 → kgf/m2
-        Kgf52_NewtonPerSquareMeters '31 kgf/m2 → N/m2
+        NewtonPerSquareMeters_Kgf52 '30 kN/m2 → kgf/m2 (風圧)
+        Kgf52_NewtonPerSquareMeters '31 kgf/m2 → kN/m2 (風圧)
         kgf_to_Kw       '32 kgf → kN
         KgfSI_N         '33 kgf → N
-        Metoric         '34 kgf → N (SI)
+        Metoric         '34 kgf → kN (SI)
     End Enum
 
     Public Overloads Shared Function TaniTrans(ByVal value As Decimal, ByVal type As TaniTrans_Type) As Decimal
@@ -173,10 +173,10 @@ Public Class ConvertSn
             Case TaniTrans_Type.N_mm2_To_kN_m2
                 retValue = value * 1000
             Case TaniTrans_Type.NewtonPerSquareMeters_Kgf52
-                retValue = value * kgfVal
-            Case TaniTrans_Type.Kgf52_NewtonPerSquareMeters, TaniTrans_Type.KgfSI_N, TaniTrans_Type.Metoric
+                retValue = value * kgfVal * 1000
+            Case TaniTrans_Type.KgfSI_N
                 retValue = value / kgfVal
-            Case TaniTrans_Type.kgf_to_Kw
+            Case TaniTrans_Type.Kgf52_NewtonPerSquareMeters, TaniTrans_Type.kgf_to_Kw, TaniTrans_Type.Metoric
                 retValue = value / kgfVal * 0.001D
         End Select
 
