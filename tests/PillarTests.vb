@@ -1,0 +1,277 @@
+Imports System.IO
+Imports System.Runtime.Serialization.Formatters.Binary
+Imports DoubleEndlessMethodCarrierSakudou
+Imports Xunit
+
+''' <summary>
+''' 支柱の荷重及び強度検討: 計算ファイルの一覧 (FrmShityuSasnsyo) から入力・計算・結果・保存と開くまで。
+''' メインメニューの代わりに空のフォームを一覧の親にする。
+''' </summary>
+Public Class PillarTests
+    Implements IDisposable
+
+    Private ReadOnly _dir As String = Path.Combine(Path.GetTempPath(), "pillar" & Guid.NewGuid().ToString("N"))
+    Private ReadOnly _menu As New Form
+    Private ReadOnly _sansyo As New FrmShityuSasnsyo
+
+    Public Sub New()
+        Directory.CreateDirectory(_dir)
+        MakeCal()
+        File.WriteAllText(Path.Combine(_dir, "壊れ.cal"), "壊れたファイル")
+        _menu.Show()
+        Dim n As Integer
+        _sansyo.SakudouNameShow(_sansyo.GetInsideFolderFilePass(_dir, n), n)
+        _sansyo.Show(_menu)
+        Pump()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        If ModCommonSengen.FrmShitsuInput IsNot Nothing Then ModCommonSengen.FrmShitsuInput.Dispose()
+        ModCommonSengen.FrmShitsuInput = Nothing
+        _sansyo.Dispose()
+        _menu.Dispose()
+        Directory.Delete(_dir, True)
+    End Sub
+
+    ''' <summary>ワイヤ及び離隔検討の計算ファイル (.cal): 支柱の計算が読む表と列 (行 0 が CGS、行 1 が SI)</summary>
+    Private Sub MakeCal()
+        Dim ds As New DataSet
+        Dim t = ds.Tables.Add("索道名") : t.Columns.Add("索道名") : t.Rows.Add("試験索道")
+        t = ds.Tables.Add("計算結果データ")
+        For Each c In "WS1 PCHU HSCHU W1M L3 ARUFA1 TMAX0 OTT THMAX HCHUTMAX W23N".Split(" "c)
+            t.Columns.Add(c, GetType(Decimal))
+        Next
+        t.Rows.Add(305D, 500D, 0.06D, 1D, 300D, 0.1745D, 815D, 300D, 400D, 1800D, 0.6D)
+        t.Rows.Add(2.991D, 4.903D, 0.06D, 0.0098D, 300D, 0.1745D, 7.993D, 2.942D, 3.923D, 17.652D, 0.00588D)
+        t = ds.Tables.Add("設計条件データ") : t.Columns.Add("S", GetType(Decimal)) : t.Rows.Add(0.05D) : t.Rows.Add(0.05D)
+        t = ds.Tables.Add("入力ワイヤデータ")
+        For Each c In "径 計算断面積 弾性係数_SI 弾性係数_CGS 単位重量_SI 単位重量_CGS".Split(" "c)
+            t.Columns.Add(c, GetType(Decimal))
+        Next
+        t.Rows.Add(16D, 104D, 98.0665D, 10000D, 0.0098D, 1D)
+        t.Rows.Add(10D, 39D, 98.0665D, 10000D, 0.00353D, 0.36D)
+        t.Rows.Add(12D, 56D, 98.0665D, 10000D, 0.0052D, 0.53D)
+        Using f As New FileStream(Path.Combine(_dir, "試験.cal"), FileMode.Create)
+            Call New BinaryFormatter().Serialize(f, ds)
+        End Using
+    End Sub
+
+    Private Shared Sub Pump(Optional ms As Integer = 200)
+        Dim sw = Diagnostics.Stopwatch.StartNew()
+        While sw.ElapsedMilliseconds < ms
+            Application.DoEvents()
+            Threading.Thread.Sleep(10)
+        End While
+    End Sub
+
+    Private Shared Function Ctl(Of T As Control)(f As Control, name As String) As T
+        Return CType(f.Controls.Find(name, True)(0), T)
+    End Function
+
+    Private Shared Sub Click(f As Control, name As String)
+        Ctl(Of Button)(f, name).PerformClick()
+    End Sub
+
+    Private Shared Sub Menu(f As Form, name As String)
+        MenuItem(f, name).PerformClick()
+    End Sub
+
+    Private Shared Function MenuItem(f As Form, name As String) As ToolStripMenuItem
+        Return Ctl(Of MenuStrip)(f, "msp").Items.Cast(Of ToolStripMenuItem) _
+            .SelectMany(Function(m) m.DropDownItems.OfType(Of ToolStripMenuItem)()).First(Function(m) m.Name = name)
+    End Function
+
+    ''' <summary>キーを押す (KeyPreview のフォームが先に受ける)</summary>
+    Private Shared Sub Press(f As Form, key As Keys)
+        GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, {New KeyEventArgs(key)})
+        Pump()
+    End Sub
+
+    ''' <summary>"名前=値" の組で入力する (コンボは番号)</summary>
+    Private Shared Sub Enter(f As Form, ParamArray items() As String)
+        For Each it In items
+            Dim kv = it.Split("="c)
+            Dim c = f.Controls.Find(kv(0), True)(0)
+            If TypeOf c Is ComboBox Then CType(c, ComboBox).SelectedIndex = CInt(kv(1)) Else c.Text = kv(1)
+        Next
+    End Sub
+
+    Private Shared ReadOnly APillar() As String = {"txtSuiheiKakudo=10", "txtShortSpanLength=300.0", "txtLongSpanLength=300.0",
+        "txtShortShijitenSa=10.0", "txtLongShijitenSa=20.0", "txtShityuNo=1", "cmbShityuSyubetsu=0"}
+    Private Shared ReadOnly NtTower() As String = {"txtShityuuHeight=10.0", "txtJyuhuuMenseki=0.200", "txtYokoJyuhuuMenseki=0.200",
+        "txtSGWindPress=20", "txtBFWindPress=240", "txtShijikiWeight=50", "txtShisenAnzenritsu=3.5"}
+    Private Shared ReadOnly MonPillar() As String = {"cmbShityuSyubetsu=1", "cmbShityuuType=1", "txtKasagiLength=300", "cmbKasagi=1",
+        "txtKasagiShijitenLength=200", "txtShijikiSetPoint=60", "cmbShisenVertical=2", "cmbShisenHorizontal=1",
+        "txtShisenSetKakudoVertical=45.0", "txtShisenSetKakudoHorizontal=45.0", "cmbShisenHorMonShisenJyousuu=1"}
+
+    ''' <summary>一覧で試験索道のファイルを選び、選択で入力画面を開く</summary>
+    Private Function OpenInput() As FrmShityuuInput
+        Dim grid = Ctl(Of DataGridView)(_sansyo, "fileView")
+        grid.CurrentCell = grid.Rows.Cast(Of DataGridViewRow).First(Function(r) CStr(r.Cells(1).Value) = "試験索道").Cells(0)
+        Click(_sansyo, "btnSansyo")
+        Pump()
+        Return ModCommonSengen.FrmShitsuInput
+    End Function
+
+    ''' <summary>計算し、開いた結果画面のラベルを CGS と SI で読んで前へで閉じる</summary>
+    Private Shared Function Calc(inp As Form, ByRef result As Form) As Dictionary(Of String, String)
+        Dim texts As New Dictionary(Of String, String)
+        Dim shown As Form = Nothing
+        Using a As New Answer("前へ")
+            a.Fill = Sub(f)
+                         shown = f
+                         For Each unit In {"rdoCgs", "rdoSi"}
+                             Ctl(Of RadioButton)(f, unit).Checked = True
+                             For Each l In AllLabels(f)
+                                 texts(unit.Substring(3) & ":" & l.Name) = l.Text
+                             Next
+                         Next
+                         texts("print") = Ctl(Of Button)(f, "btnPrint").Enabled.ToString()
+                     End Sub
+            Click(inp, "btnCalc")
+        End Using
+        result = shown
+        Return texts
+    End Function
+
+    Private Shared Function AllLabels(c As Control) As IEnumerable(Of Control)
+        Return c.Controls.Cast(Of Control).SelectMany(Function(x) If(TypeOf x Is Label, {x}, {}).Concat(AllLabels(x)))
+    End Function
+
+    Private Shared Function Num(s As String) As Double
+        Return Double.Parse(s.Split(" "c)(0))
+    End Function
+
+    <Fact>
+    Public Sub 一覧は計算ファイルを並べ選択で入力画面を開く()
+        Dim grid = Ctl(Of DataGridView)(_sansyo, "fileView")
+        Dim names = grid.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells(0).Value & ":" & r.Cells(1).Value).ToList()
+        Assert.Contains("試験.cal:試験索道", names)
+        Assert.Contains("壊れ.cal:ファイルが壊れています。", names)
+
+        ModPrintFin.PINF_setCalcFin(modPrintFin.calcType.SHITU, True)
+        ModPrintFin.PINF_setCalcFin(modPrintFin.calcType.SHITUKYOUDO, True)
+        Dim inp = OpenInput()
+        Assert.Equal("試験.cal", Ctl(Of Label)(_sansyo, "lblFile").Text)
+        Assert.True(inp.Visible)
+        Assert.False(_sansyo.Visible)
+        Assert.Equal("試験索道", Ctl(Of Label)(inp, "lblSakudouName").Text)
+        Assert.False(modPrintFin.PINF_getCalcFin(modPrintFin.calcType.SHITU))
+        Assert.False(modPrintFin.PINF_getCalcFin(modPrintFin.calcType.SHITUKYOUDO))
+
+        Click(inp, "btnGoBackToPreForm")
+        Assert.True(_sansyo.Visible)
+        Using a As New Answer(DialogResult.No, DialogResult.No)
+            Click(_sansyo, "btnMenu")
+            _sansyo.Close()
+            Pump()
+            Assert.Equal({"メインメニューへ", "プログラムの終了"}, a.Seen.Select(Function(s) s.Split(":"c)(0)))
+        End Using
+        Assert.True(_sansyo.Visible)
+        Click(_sansyo, "btnPre")
+        Assert.False(_sansyo.Visible)
+    End Sub
+
+    <Fact>
+    Public Sub 壊れたファイルの選択は断る()
+        Dim grid = Ctl(Of DataGridView)(_sansyo, "fileView")
+        grid.CurrentCell = grid.Rows.Cast(Of DataGridViewRow).First(Function(r) CStr(r.Cells(0).Value) = "壊れ.cal").Cells(0)
+        Using a As New Answer(DialogResult.OK)
+            Click(_sansyo, "btnSansyo")
+            Assert.StartsWith("読込み失敗", a.Seen.Single())
+        End Using
+        Assert.Null(ModCommonSengen.FrmShitsuInput)
+        Assert.True(_sansyo.Visible)
+    End Sub
+    <Fact>
+    Public Sub 入力画面は一覧に笠木とNTタワーとワイヤを並べヘルプとEnterで案内する()
+        Dim inp = OpenInput()
+        Assert.Equal("H-100×100×6×8 (SS400)", Ctl(Of ComboBox)(inp, "cmbKasagi").GetItemText(Ctl(Of ComboBox)(inp, "cmbKasagi").Items(1)))
+        Assert.Equal(2, Ctl(Of ComboBox)(inp, "cmbShityuuType").Items.Count)
+        Assert.Equal("B種：6×7 9mm", Ctl(Of ComboBox)(inp, "cmbShisenVertical").Text)
+
+        inp.Activate()
+        Ctl(Of TextBox)(inp, "txtShortSpanLength").Focus()
+        Pump()
+        Assert.Contains("<<短径間側径間長>>", Ctl(Of RichTextBox)(inp, "rtxtMessage").Text)
+        Press(inp, Keys.Enter)
+        Assert.Equal("txtShortShijitenSa", inp.ActiveControl.Name)
+        Assert.Contains("<<短径間側支持点高低差>>", Ctl(Of RichTextBox)(inp, "rtxtMessage").Text)
+        Press(inp, Keys.Enter Or Keys.Shift)
+        Assert.Equal("txtShortSpanLength", inp.ActiveControl.Name)
+
+        ' A型: 笠木は使わず、NTタワーの枠はチェックで有効になる
+        Assert.False(Ctl(Of GroupBox)(inp, "gpbKasagiCondition").Enabled)
+        Assert.False(Ctl(Of GroupBox)(inp, "gpbShisenCondition").Enabled)
+        Ctl(Of CheckBox)(inp, "ckbNtTowerKyoudKentou").Checked = True
+        Assert.True(Ctl(Of GroupBox)(inp, "gpbShisenCondition").Enabled)
+        Assert.True(Ctl(Of TextBox)(inp, "txtAShityuuKakudo").Enabled)
+        Assert.False(Ctl(Of Button)(inp, "btnMonShisenSankouzuOpen").Enabled)
+        Enter(inp, "cmbShityuSyubetsu=2")
+        Assert.True(Ctl(Of GroupBox)(inp, "gpbKasagiCondition").Enabled)
+        Assert.False(Ctl(Of TextBox)(inp, "txtAShityuuKakudo").Enabled)
+        Assert.False(Ctl(Of TextBox)(inp, "txtShisenSetKakudoVertical").Enabled)
+        Assert.True(Ctl(Of Button)(inp, "btnMonShisenSankouzuOpen").Enabled)
+        Ctl(Of CheckBox)(inp, "ckbNtTowerKyoudKentou").Checked = False
+        Assert.False(Ctl(Of GroupBox)(inp, "gpbKasagiCondition").Enabled)
+    End Sub
+
+    <Fact>
+    Public Sub 入力欄を離れると範囲を調べ桁を切り捨てる()
+        Dim inp = OpenInput()
+        inp.Activate()
+        Dim span = Ctl(Of TextBox)(inp, "txtShortSpanLength"), kakudo = Ctl(Of TextBox)(inp, "txtSuiheiKakudo")
+        span.Focus() : span.Text = "123.456"
+        kakudo.Focus()
+        Pump()
+        Assert.Equal("123.4", span.Text)
+        kakudo.Text = "95"
+        Using a As New Answer(DialogResult.OK)
+            span.Focus()
+            Pump()
+            Assert.Contains("【入力可能範囲:0～90】", a.Seen.Single())
+        End Using
+        Assert.Equal("", kakudo.Text)
+    End Sub
+
+    <Fact>
+    Public Sub 単位は確かめてから切り替える()
+        Dim inp = OpenInput()
+        Enter(inp, "txtSGWindPress=20")
+        Using a As New Answer(DialogResult.No, DialogResult.Yes)
+            Ctl(Of RadioButton)(inp, "rdoSi").PerformClick()
+            Assert.True(Ctl(Of RadioButton)(inp, "rdoCgs").Checked)
+            Assert.Equal("20", Ctl(Of TextBox)(inp, "txtSGWindPress").Text)
+            Menu(inp, "tsmTaniTrans")
+            Assert.Equal({"単位切替", "単位切替"}, a.Seen.Select(Function(s) s.Split(":"c)(0)))
+        End Using
+        Assert.True(Ctl(Of RadioButton)(inp, "rdoSi").Checked)
+        Assert.Equal("[ kN/m²]", Ctl(Of Label)(inp, "lblSGWindPressTani").Text)
+        Assert.Equal("", Ctl(Of TextBox)(inp, "txtSGWindPress").Text)
+        Assert.Equal("CGS単位系 [ kgf ]に切替", MenuItem(inp, "tsmTaniTrans").Text)
+    End Sub
+
+    <Fact>
+    Public Sub 編集メニューで全消去と切り取り貼り付けができる()
+        Dim inp = OpenInput()
+        Enter(inp, APillar)
+        inp.Activate()
+        Dim kakudo = Ctl(Of TextBox)(inp, "txtSuiheiKakudo"), no = Ctl(Of TextBox)(inp, "txtShityuNo")
+        kakudo.Focus() : kakudo.SelectAll() : Pump()
+        Menu(inp, "tsmStrCut")
+        Assert.Equal("", kakudo.Text)
+        no.Focus() : no.SelectAll() : Pump()
+        Menu(inp, "tsmStrPaste")
+        Assert.Equal("10", no.Text)
+        no.SelectAll()
+        Menu(inp, "tsmStrCopy")
+        kakudo.Focus() : Pump()
+        Menu(inp, "tsmStrPaste")
+        Assert.Equal("10", kakudo.Text)
+        Using a As New Answer(DialogResult.Yes)
+            Menu(inp, "tsmAllInputClear")
+        End Using
+        Assert.Equal("", kakudo.Text)
+        Assert.Equal("", Ctl(Of TextBox)(inp, "txtLongSpanLength").Text)
+    End Sub
+End Class
