@@ -186,7 +186,7 @@ Public Class PillarTests
     <Fact>
     Public Sub 入力画面は一覧に笠木とNTタワーとワイヤを並べヘルプとEnterで案内する()
         Dim inp = OpenInput()
-        Assert.Equal("H-100×100×6×8 (SS400)", Ctl(Of ComboBox)(inp, "cmbKasagi").GetItemText(Ctl(Of ComboBox)(inp, "cmbKasagi").Items(1)))
+        Assert.Equal("H-100×100×6×8 (SM490)", Ctl(Of ComboBox)(inp, "cmbKasagi").GetItemText(Ctl(Of ComboBox)(inp, "cmbKasagi").Items(1)))
         Assert.Equal(2, Ctl(Of ComboBox)(inp, "cmbShityuuType").Items.Count)
         Assert.Equal("B種：6×7 9mm", Ctl(Of ComboBox)(inp, "cmbShisenVertical").Text)
 
@@ -273,5 +273,198 @@ Public Class PillarTests
         End Using
         Assert.Equal("", kakudo.Text)
         Assert.Equal("", Ctl(Of TextBox)(inp, "txtLongSpanLength").Text)
+    End Sub
+    <Fact>
+    Public Sub A型柱はNTタワーの強度検討まで計算して結果を出す()
+        Dim inp = OpenInput()
+        Enter(inp, APillar)
+        Ctl(Of CheckBox)(inp, "ckbNtTowerKyoudKentou").Checked = True
+        Enter(inp, NtTower)
+        Enter(inp, "txtAShityuuKakudo=26")
+        Dim result As Form = Nothing
+        Dim r = Calc(inp, result)
+        Assert.IsType(Of FrmShityuuKyoudoResultA)(result)
+        ' 期待値は計算式を別に手で追ったもの (入力の風圧 20・240 kgf/m² は SI で 0.196・2.35 kN/m²)
+        Assert.Equal({"1296.95", "77.39", "901.77", "1573.64", "3821.53"}, {"lblSagyouSuityokuKajyu", "lblSagyouSuiheiTateKajyu",
+                     "lblSagyouSuiheiYokoKajyu", "lblBouhuSuityokuKajyu", "lblBouhuSuiheiYokoKajyu"}.Select(Function(n) r("Cgs:" & n)))
+        Assert.Equal("35.16", r("Cgs:lblShisenVerHasseiAnritsu"))
+        Assert.Equal("288.3 [kgf/cm²]", r("Cgs:lblShityuuAssyukuOuryokuSG"))
+        Assert.Equal("1284.0 [kgf/cm²]", r("Cgs:lblShityuuAssyukuOuryokuBF"))
+        Assert.Equal("12.72", r("Si:lblSagyouSuityokuKajyu"))
+        Assert.Equal("28.27 [N/mm²]", r("Si:lblShityuuAssyukuOuryokuSG"))
+        Assert.Equal("125.26 [N/mm²]", r("Si:lblShityuuAssyukuOuryokuBF"))
+        Assert.Equal("True", r("print"))
+        Assert.True(modPrintFin.PINF_getCalcFin(modPrintFin.calcType.SHITU) And modPrintFin.PINF_getCalcFin(modPrintFin.calcType.SHITUKYOUDO))
+        Assert.True(inp.Visible)
+    End Sub
+
+    <Fact>
+    Public Sub 門型柱はNTタワーの強度検討まで計算して結果を出す()
+        Dim inp = OpenInput()
+        Enter(inp, APillar)
+        Ctl(Of CheckBox)(inp, "ckbNtTowerKyoudKentou").Checked = True
+        Enter(inp, NtTower)
+        Enter(inp, MonPillar)
+        Dim result As Form = Nothing
+        Dim r = Calc(inp, result)
+        Assert.IsType(Of FrmShityuuKyoudoResultMon)(result)
+        Assert.Equal("H-100×100×6×8 (SM490)", r("Cgs:lblKasagi"))
+        Assert.Equal("168.81", r("Cgs:lblSagyouSuiheiTateKajyu"))
+        Assert.Equal("41.8 [kgf/cm²]", r("Cgs:lblKasagiHasseiSendanOuryoku"))
+        Assert.Equal("2371.3 [kgf/cm²]", r("Cgs:lblKasagiHasseiAssyukuOuryoku"))
+        Assert.EndsWith("Not OK", r("Cgs:lblKasagiAssyukuOuryokuResult"))
+        Assert.Equal({"46.04", "5.51", "2.41"}, {r("Cgs:lblShisenVerHasseiAnritsu"), r("Cgs:lblShisenHorHasseiAnritsuSG"), r("Cgs:lblShisenHorHasseiAnritsuBF")})
+        Assert.Equal({"99.8 [kgf/cm²]", "303.9 [kgf/cm²]"}, {r("Cgs:lblShityuuAssyukuOuryokuSG"), r("Cgs:lblShityuuAssyukuOuryokuBF")})
+        Assert.Equal({"4.10 [N/mm²]", "232.48 [N/mm²]"}, {r("Si:lblKasagiHasseiSendanOuryoku"), r("Si:lblKasagiHasseiAssyukuOuryoku")})
+        Assert.Equal({"9.79 [N/mm²]", "29.67 [N/mm²]"}, {r("Si:lblShityuuAssyukuOuryokuSG"), r("Si:lblShityuuAssyukuOuryokuBF")})
+        ' 一つでも Not OK なら印刷させない
+        Assert.Equal("False", r("print"))
+    End Sub
+
+    <Fact>
+    Public Sub 荷重だけの結果画面から保存と印刷に進み前へで閉じる()
+        Dim inp = OpenInput()
+        Enter(inp, APillar)
+        Dim result As Form = Nothing
+        Dim r = Calc(inp, result)
+        Assert.IsType(Of FrmShityuuKajyuuResult)(result)
+        Assert.Equal({"1296.95", "12.72"}, {r("Cgs:lblSagyouSuityokuKajyu"), r("Si:lblSagyouSuityokuKajyu")})
+        Assert.False(modPrintFin.PINF_getCalcFin(modPrintFin.calcType.SHITUKYOUDO))
+
+        Dim f As New FrmShityuuKajyuuResult(True)
+        f.Show(inp)
+        Using a As New Answer(DialogResult.Cancel, "キャンセル", DialogResult.Cancel, DialogResult.No)
+            For Each b In {"btnPrint", "btnAllPrint", "btnFileSave", "btnGoBackToMainmenu"}
+                Click(f, b)
+            Next
+            Assert.Equal({"注釈の入力", "一括印刷", "保存先のファイルを選択してください", "メインメニューへ"}, a.Seen.Select(Function(x) x.Split(":"c)(0)))
+        End Using
+        Assert.False(f.IsGoBackToMainMenu)
+        Click(f, "btnPre")
+        Assert.True(f.IsDisposed)
+    End Sub
+
+    ''' <summary>ファイルの選択ダイアログ (Mono) のファイル名欄に順に書く</summary>
+    Private Shared Function FileName(ParamArray paths() As String) As Action(Of Form)
+        Dim q As New Queue(Of String)(paths)
+        Return Sub(f)
+                   If f.GetType().Name <> "DialogForm" Then Return
+                   f.Controls.OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = q.Dequeue()
+               End Sub
+    End Function
+
+    ''' <summary>画面の入力 (テキスト、コンボの表示と選択、チェック)</summary>
+    Private Shared Function Inputs(f As Control) As List(Of String)
+        Dim list As New List(Of String)
+        For Each c As Control In f.Controls
+            If TypeOf c Is TextBox OrElse TypeOf c Is CheckBox Then list.Add(c.Name & "=" & c.Text & If(TypeOf c Is CheckBox, CType(c, CheckBox).Checked.ToString(), ""))
+            If TypeOf c Is ComboBox Then list.Add(c.Name & "=" & c.Text & "#" & CType(c, ComboBox).SelectedIndex)
+            list.AddRange(Inputs(c))
+        Next
+        Return list
+    End Function
+
+    <Fact>
+    Public Sub 保存したcalkを開くと同じ入力と一覧の選択に戻る()
+        Dim inp = OpenInput()
+        Enter(inp, APillar)
+        Ctl(Of CheckBox)(inp, "ckbNtTowerKyoudKentou").Checked = True
+        Enter(inp, NtTower)
+        Enter(inp, MonPillar)
+        Dim saved = Inputs(inp)
+        Dim file = Path.Combine(_dir, "門型.calk")
+        Using a As New Answer("Save", DialogResult.OK)
+            a.Fill = FileName(file)
+            Click(inp, "btnFileSave")
+            Assert.StartsWith("保存完了", a.Seen(1))
+        End Using
+        Using a As New Answer(DialogResult.Yes)
+            Menu(inp, "tsmAllInputClear")
+        End Using
+        Assert.NotEqual(saved, Inputs(inp))
+        Using a As New Answer("Open", DialogResult.OK)
+            a.Fill = FileName(file)
+            Click(inp, "btnFileOpen")
+            Assert.StartsWith("読込み完了", a.Seen(1))
+        End Using
+        Assert.Equal(saved, Inputs(inp))
+    End Sub
+
+    <Fact>
+    Public Sub 壊れたcalkや別の種類のファイルは開かない()
+        Dim inp = OpenInput()
+        Enter(inp, APillar)
+        File.WriteAllText(Path.Combine(_dir, "壊れ.calk"), "壊れたファイル")
+        File.Copy(Path.Combine(_dir, "試験.cal"), Path.Combine(_dir, "別.calk"))
+        Using a As New Answer("Open", DialogResult.OK, "Open", DialogResult.OK)
+            a.Fill = FileName(Path.Combine(_dir, "壊れ.calk"), Path.Combine(_dir, "別.calk"))
+            Click(inp, "btnFileOpen")
+            Click(inp, "btnFileOpen")
+            Assert.Contains("ファイルが壊れているため開けません。", a.Seen(1))
+            Assert.Contains("「ダブルエンドレス支柱の荷重及び強度検討」のファイルではありません", a.Seen(3))
+        End Using
+        Assert.Equal("300.0", Ctl(Of TextBox)(inp, "txtLongSpanLength").Text)
+    End Sub
+
+    <Fact>
+    Public Sub 参考図は一枚ずつ親の中央に開き前へで閉じる()
+        Dim inp = OpenInput()
+        Ctl(Of CheckBox)(inp, "ckbNtTowerKyoudKentou").Checked = True
+        Click(inp, "btnAShityuuSankouzuOpen")
+        Click(inp, "btnAShityuuSankouzuOpen")
+        Enter(inp, "cmbShityuSyubetsu=1")
+        Click(inp, "btnKasagiSankouzuOpen")
+        Click(inp, "btnMonShisenSankouzuOpen")
+        Click(inp, "btnMonShisenSankouzuOpen")
+        Pump()
+        Dim figs = Application.OpenForms.Cast(Of Form).Where(Function(f) f.Owner Is inp).ToList()
+        Assert.Equal({"FrmAShityuuSankouzu", "FrmKasagiSankouzu", "FrmShisenSankouzu"}, figs.Select(Function(f) f.GetType().Name))
+        For Each f In figs
+            Assert.InRange(f.Left + f.Width \ 2 - (inp.Left + inp.Width \ 2), -1, 1)
+            Assert.InRange(f.Top + f.Height \ 2 - (inp.Top + inp.Height \ 2), -1, 1)
+        Next
+        Click(inp, "btnGoBackToPreForm")
+        Assert.All(figs, Sub(f) Assert.True(f.IsDisposed))
+    End Sub
+
+    <Fact>
+    Public Sub ヘルプからバージョン情報を開く()
+        Dim inp = OpenInput()
+        Using a As New Answer(DialogResult.OK)
+            Menu(inp, "tsmVersion")
+            Assert.StartsWith("バージョン情報", a.Seen.Single())
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub 未入力の項目は項目名を示して計算しない()
+        Dim inp = OpenInput()
+        Enter(inp, APillar)
+        Enter(inp, "txtLongSpanLength=")
+        Ctl(Of CheckBox)(inp, "ckbNtTowerKyoudKentou").Checked = True
+        Enter(inp, NtTower)
+        Using a As New Answer(DialogResult.OK, DialogResult.OK)
+            Click(inp, "btnCalc")
+            Assert.Equal("txtLongSpanLength", inp.ActiveControl.Name)
+            Enter(inp, "txtLongSpanLength=300.0")
+            Click(inp, "btnCalc")
+            Assert.Equal(2, a.Seen.Count)
+            Assert.Contains("長径間側径間長S2が入力されていません。", a.Seen(0))
+            Assert.Contains("A型支柱間の角度が入力されていません。", a.Seen(1))
+        End Using
+        Assert.False(modPrintFin.PINF_getCalcFin(modPrintFin.calcType.SHITU))
+    End Sub
+
+    <Fact>
+    Public Sub 両端柱の短径間側支持点高低差は0_1以上でないと計算しない()
+        Dim inp = OpenInput()
+        Enter(inp, APillar)
+        Enter(inp, "cmbShityuSyubetsu=2", "txtShortShijitenSa=0.0")
+        Using a As New Answer(DialogResult.OK)
+            Click(inp, "btnCalc")
+            Assert.Contains("両端柱選択時の短径間側支持点高低差は【0.1以上】で入力してください。", a.Seen.Single())
+        End Using
+        Assert.Equal("txtShortShijitenSa", inp.ActiveControl.Name)
+        Assert.False(modPrintFin.PINF_getCalcFin(modPrintFin.calcType.SHITU))
     End Sub
 End Class
