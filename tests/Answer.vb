@@ -22,7 +22,7 @@ Public Class Answer
     End Sub
 
     Private Sub Tick(sender As Object, e As EventArgs)
-        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+        For Each f As Form In Application.OpenForms.Cast(Of Form).Reverse().ToList() ' 最後に開いた (一番上の) ダイアログから
             If Not f.Modal OrElse Not f.Visible OrElse _answers.Count = 0 Then Continue For
             Seen.Add(f.Text & ":" & String.Join(" ", Texts(f)))
             If Fill IsNot Nothing Then Fill(f)
