@@ -148,4 +148,33 @@ Public Class PrintTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub PrintButtonOpensThePrinter()
+        Using k = WireResult(True)
+            Dim seen As List(Of String) = Nothing
+            PrintFrom(k, "",
+                      Sub(v)
+                          Using p As New Answer(DialogResult.Cancel)
+                              Tool(v, "印刷").PerformClick()
+                              seen = p.Seen
+                          End Using
+                      End Sub)
+            ' 印刷の見出しの付いたボタンで、印刷の画面が開く
+            Assert.StartsWith("Print:", Assert.Single(seen))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub CancelledNoteOpensNoReport()
+        Using k = WireResult(True)
+            ModCommonSengen.frm = Nothing
+            Using a As New Answer("キャンセル")
+                Ctl(Of Button)(k, "btnPrint").PerformClick()
+                Assert.Single(a.Seen)
+            End Using
+            Assert.Null(ModCommonSengen.frm)
+            Assert.Empty(Application.OpenForms.OfType(Of FrmActRpt)())
+        End Using
+    End Sub
+
 End Class
