@@ -11,33 +11,14 @@ Imports Syubetsu = DoubleEndlessMethodCarrierSakudou.ClsShityuKajuSaveFile.Shity
 Public Class PillarPrintTests
 
     ' ワイヤ及び離隔検討が .cal に残す表のうち、支柱の計算と帳票が読む列 (行 0: CGS、行 1: SI)
+    ' ワイヤ及び離隔検討の合格する入力を計算した DS (登録される .cal と同じもの) を支柱の計算に使う
     Private Shared Sub LoadCal()
-        DSset()
-        DS.Tables("索道名").Columns.Add("索道名")
-        DS.Tables("索道名").Rows.Add("テスト索道")
-        Dim kekka = DS.Tables("計算結果データ")
-        For Each c In {"WS1", "PCHU", "HSCHU", "W1M", "L3", "ARUFA1", "TMAX0", "OTT", "THMAX", "HCHUTMAX", "W23N"}
-            kekka.Columns.Add(c, GetType(Double))
-        Next
-        kekka.Rows.Add(300, 200, 0.05, 1.0, 300, 0.1, 2000, 500, 400, 1500, 0.5)
-        kekka.Rows.Add(2.94, 1.96, 0.05, 0.0098, 300, 0.1, 19.6, 4.9, 3.92, 14.7, 0.0049)
-        DS.Tables("設計条件データ").Columns.Add("S", GetType(Double))
-        DS.Tables("設計条件データ").Rows.Add(0.05)
-        DS.Tables("設計条件データ").Rows.Add(0.05)
-        Dim wire = DS.Tables("入力ワイヤデータ")
-        For Each c In {"径", "計算断面積", "弾性係数_SI", "弾性係数_CGS", "単位重量_SI", "単位重量_CGS"}
-            wire.Columns.Add(c, GetType(Double))
-        Next
-        wire.Rows.Add(16, 60, 98, 10000, 1.0, 1.0)
-        wire.Rows.Add(10, 40, 98, 10000, 0.4, 0.4)
-        wire.Rows.Add(10, 40, 98, 10000, 0.4, 0.4)
-        wire.Rows.Add(8, 25, 98, 10000, 0.25, 0.25)
-        Dim path = System.IO.Path.GetTempFileName()
-        Using f As New FileStream(path, FileMode.Create)
-            Call New BinaryFormatter().Serialize(f, DS)
-        End Using
-        Assert.True(CalFileImport(path))
-        File.Delete(path)
+        Dim f = WireTests.OpenNew()
+        WireTests.Fill(f, 6, "300")
+        f.btnNext.PerformClick()
+        FrmWireKekka1.Dispose()
+        f.Dispose()
+        FrmWireRikakuKentouMenu1.Dispose()
     End Sub
 
     ' 支柱の入力 (SI 入力) を InputDataCollect の通りに詰め、Calculation と CheckZakutsu の通りに計算する

@@ -40,7 +40,7 @@ Public Class WireTests
     Private Const KekkaOK As String = "2357 27040 11.5 456 7850 17.2 295 7850 26.6 163 7850 48.1"
 
     ''' <summary>新規: ワイヤ及び離隔検討のメニューから入力画面を開く</summary>
-    Private Shared Function OpenNew() As FrmWireSakuRikakuJoken
+    Friend Shared Function OpenNew() As FrmWireSakuRikakuJoken
         FrmWireRikakuKentouMenu1 = New FrmWireRikakuKentouMenu
         FrmWireRikakuKentouMenu1.Show()
         Click(FrmWireRikakuKentouMenu1, "btnShinki")
@@ -48,7 +48,7 @@ Public Class WireTests
     End Function
 
     ''' <summary>自作の入力 (2 径間、離隔検討 1 か所、kgf)。syu: 主索のワイヤの番号、p1: 積載重量</summary>
-    Private Shared Sub Fill(f As FrmWireSakuRikakuJoken, syu As Integer, p1 As String)
+    Friend Shared Sub Fill(f As FrmWireSakuRikakuJoken, syu As Integer, p1 As String)
         Click(f, "rdoKgf")
         M(Of TextBox)(f, "txtSakudoumei").Text = "試験索道"
         M(Of ComboBox)(f, "cmbKeikan").SelectedIndex = 1
