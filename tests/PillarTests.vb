@@ -122,7 +122,7 @@ Public Class PillarTests
                          shown = f
                          For Each unit In {"rdoCgs", "rdoSi"}
                              Ctl(Of RadioButton)(f, unit).Checked = True
-                             For Each l In AllLabels(f)
+                             For Each l In All(f).OfType(Of Label)()
                                  texts(unit.Substring(3) & ":" & l.Name) = l.Text
                              Next
                          Next
@@ -134,12 +134,8 @@ Public Class PillarTests
         Return texts
     End Function
 
-    Private Shared Function AllLabels(c As Control) As IEnumerable(Of Control)
-        Return c.Controls.Cast(Of Control).SelectMany(Function(x) If(TypeOf x Is Label, {x}, {}).Concat(AllLabels(x)))
-    End Function
-
-    Private Shared Function Num(s As String) As Double
-        Return Double.Parse(s.Split(" "c)(0))
+    Private Shared Function All(c As Control) As IEnumerable(Of Control)
+        Return c.Controls.Cast(Of Control).SelectMany(Function(x) {x}.Concat(All(x)))
     End Function
 
     <Fact>
@@ -149,8 +145,8 @@ Public Class PillarTests
         Assert.Contains("試験.cal:試験索道", names)
         Assert.Contains("壊れ.cal:ファイルが壊れています。", names)
 
-        ModPrintFin.PINF_setCalcFin(modPrintFin.calcType.SHITU, True)
-        ModPrintFin.PINF_setCalcFin(modPrintFin.calcType.SHITUKYOUDO, True)
+        modPrintFin.PINF_setCalcFin(modPrintFin.calcType.SHITU, True)
+        modPrintFin.PINF_setCalcFin(modPrintFin.calcType.SHITUKYOUDO, True)
         Dim inp = OpenInput()
         Assert.Equal("試験.cal", Ctl(Of Label)(_sansyo, "lblFile").Text)
         Assert.True(inp.Visible)
@@ -349,19 +345,18 @@ Public Class PillarTests
         Dim q As New Queue(Of String)(paths)
         Return Sub(f)
                    If f.GetType().Name <> "DialogForm" Then Return
+                   ' 前回の場所 (Mono の設定に残る) が消えていることもあるので、まず「Personal」(ホーム) へ移る
+                   Dim personal = All(f).First(Function(c) c.Text = "Personal")
+                   GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(personal, {EventArgs.Empty})
                    f.Controls.OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = q.Dequeue()
                End Sub
     End Function
 
     ''' <summary>画面の入力 (テキスト、コンボの表示と選択、チェック)</summary>
     Private Shared Function Inputs(f As Control) As List(Of String)
-        Dim list As New List(Of String)
-        For Each c As Control In f.Controls
-            If TypeOf c Is TextBox OrElse TypeOf c Is CheckBox Then list.Add(c.Name & "=" & c.Text & If(TypeOf c Is CheckBox, CType(c, CheckBox).Checked.ToString(), ""))
-            If TypeOf c Is ComboBox Then list.Add(c.Name & "=" & c.Text & "#" & CType(c, ComboBox).SelectedIndex)
-            list.AddRange(Inputs(c))
-        Next
-        Return list
+        Return All(f).Where(Function(c) TypeOf c Is TextBox OrElse TypeOf c Is CheckBox OrElse TypeOf c Is ComboBox) _
+            .Select(Function(c) c.Name & "=" & c.Text & If(TypeOf c Is ComboBox, "#" & CType(c, ComboBox).SelectedIndex, "") &
+                        If(TypeOf c Is CheckBox, "#" & CType(c, CheckBox).Checked, "")).ToList()
     End Function
 
     <Fact>
@@ -466,5 +461,20 @@ Public Class PillarTests
         End Using
         Assert.Equal("txtShortShijitenSa", inp.ActiveControl.Name)
         Assert.False(modPrintFin.PINF_getCalcFin(modPrintFin.calcType.SHITU))
+    End Sub
+    <Fact>
+    Public Sub 笠木の細長比が200を超えると強度検討を止める()
+        Dim inp = OpenInput()
+        Enter(inp, APillar)
+        Ctl(Of CheckBox)(inp, "ckbNtTowerKyoudKentou").Checked = True
+        Enter(inp, NtTower)
+        Enter(inp, MonPillar)
+        Enter(inp, "cmbKasagi=0", "txtKasagiLength=700", "txtKasagiShijitenLength=400")
+        Using a As New Answer(DialogResult.OK)
+            Click(inp, "btnCalc")
+            Assert.Contains("笠木の細長比が「270」であり、「0～200」の範囲外である為計算を続行できません。", a.Seen.Single())
+        End Using
+        Assert.True(inp.Visible)
+        Assert.False(modPrintFin.PINF_getCalcFin(modPrintFin.calcType.SHITUKYOUDO))
     End Sub
 End Class
