@@ -337,6 +337,7 @@ Partial Public Class FrmShityuuInput
         ' Material is reloaded together with the crossbeam table because the crossbeam material
         ' name is read from the Material table.
         taMaterial.Fill(dsMainte.Material)
+        cmbKasagi.SelectedIndex = 0 '読み直した一覧は先頭を選ぶ
       End If
     End Using
   End Sub
@@ -346,6 +347,7 @@ Partial Public Class FrmShityuuInput
       Dim dr As DialogResult = frm.ShowDialog(Me)
       If dr = DialogResult.Yes Then
         taNTTower.FillCust(dsMainte.NTTower)
+        cmbShityuuType.SelectedIndex = 0 '読み直した一覧は先頭を選ぶ
       End If
     End Using
   End Sub
@@ -355,6 +357,8 @@ Partial Public Class FrmShityuuInput
       Dim dr As DialogResult = frm.ShowDialog(Me)
       If dr = DialogResult.Yes Then
         taWireData.FillCust(dsMainte.WireData)
+        cmbShisenVertical.SelectedIndex = 0 '読み直した一覧は先頭を選ぶ
+        cmbShisenHorizontal.SelectedIndex = 0
       End If
     End Using
   End Sub
