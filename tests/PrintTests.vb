@@ -18,7 +18,7 @@ Public Class PrintTests
 
     ''' <summary>
     ''' ワイヤ及び離隔検討のメニューの新規から、通る入力 (2 径間、離隔検討 1 か所、kgf。ワイヤは DMWire の一覧の
-    ''' 6: 6×24 特種 20mm と 1: 6×19 A種 12mm) を入れて計算し、全索OKの画面で単位を選ぶ
+    ''' 6×24 特種 20[mm] と 6×19 A種 12[mm]) を入れて計算し、全索OKの画面で単位を選ぶ
     ''' </summary>
     Private Shared Function WireResult(kgf As Boolean) As FrmZensakuKekkaOK
         FrmWireRikakuKentouMenu1 = New FrmWireRikakuKentouMenu
@@ -33,7 +33,9 @@ Public Class PrintTests
         Ctl(Of DataGridView)(f, "DataGridView2").Rows(0).SetValues("1", "100.0", "1.0", "40.0")
         For Each w In {"Syu", "Yoko", "Maki", "Ni"}
             Dim cmb = Ctl(Of ComboBox)(f, "cmbWire" & w)
-            cmb.SelectedIndex = cmb.FindStringExact(If(w = "Syu", "6×24 特種 φ20mm", "6×19 A種 φ12mm"))
+            Dim i = cmb.FindStringExact(If(w = "Syu", "6×24 特種 20[mm]", "6×19 A種 12[mm]"))
+            Assert.True(i >= 0)
+            cmb.SelectedIndex = i
             Ctl(Of DataGridView)(f, "DataGridView_" & w).Rows(0).Cells(4).Value = "13.000"
         Next
         Ctl(Of ComboBox)(f, "cmbAh").SelectedIndex = 0
