@@ -5,7 +5,7 @@ cd "$(dirname "$0")/.."
 dotnet build tests/Tests.vbproj -nologo -v q -clp:ErrorsOnly || exit 1
 runner=$(ls ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe)
 out=$(mktemp)
-MONO_IOMAP=all xvfb-run -a mono "$runner" tests/bin/Debug/Tests.dll -noappdomain -parallel none 2>&1 | tee "$out"
+MONO_IOMAP=all timeout 1800 xvfb-run -a mono "$runner" tests/bin/Debug/Tests.dll -noappdomain -parallel none 2>&1 | tee "$out"
 rc=${PIPESTATUS[0]}
 # xunit の集計行から "N passed, N failed" を出す
 sed -n 's/.*Total: \([0-9]*\), Errors: \([0-9]*\), Failed: \([0-9]*\), Skipped: \([0-9]*\).*/\1 \2 \3 \4/p' "$out" | tail -1 |
