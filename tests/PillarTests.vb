@@ -16,6 +16,8 @@ Public Class PillarTests
 
     Public Sub New()
         Directory.CreateDirectory(_dir)
+        ' マスターデータは初期データから作り直したものを使う
+        AppDomain.CurrentDomain.SetData("DataDirectory", _dir)
         MakeCal()
         File.WriteAllText(Path.Combine(_dir, "壊れ.cal"), "壊れたファイル")
         _menu.Show()
@@ -30,6 +32,7 @@ Public Class PillarTests
         ModCommonSengen.FrmShitsuInput = Nothing
         _sansyo.Dispose()
         _menu.Dispose()
+        AppDomain.CurrentDomain.SetData("DataDirectory", Nothing)
         Directory.Delete(_dir, True)
     End Sub
 
@@ -87,12 +90,17 @@ Public Class PillarTests
         Pump()
     End Sub
 
-    ''' <summary>"名前=値" の組で入力する (コンボは番号)</summary>
+    ''' <summary>"名前=値" の組で入力する (コンボは番号か一覧の表示)</summary>
     Private Shared Sub Enter(f As Form, ParamArray items() As String)
         For Each it In items
             Dim kv = it.Split("="c)
             Dim c = f.Controls.Find(kv(0), True)(0)
-            If TypeOf c Is ComboBox Then CType(c, ComboBox).SelectedIndex = CInt(kv(1)) Else c.Text = kv(1)
+            Dim cmb = TryCast(c, ComboBox)
+            If cmb Is Nothing Then
+                c.Text = kv(1)
+            Else
+                cmb.SelectedIndex = If(IsNumeric(kv(1)), CInt(kv(1)), cmb.FindStringExact(kv(1)))
+            End If
         Next
     End Sub
 
@@ -100,8 +108,8 @@ Public Class PillarTests
         "txtShortShijitenSa=10.0", "txtLongShijitenSa=20.0", "txtShityuNo=1", "cmbShityuSyubetsu=0"}
     Private Shared ReadOnly NtTower() As String = {"txtShityuuHeight=10.0", "txtJyuhuuMenseki=0.200", "txtYokoJyuhuuMenseki=0.200",
         "txtSGWindPress=20", "txtBFWindPress=240", "txtShijikiWeight=50", "txtShisenAnzenritsu=3.5"}
-    Private Shared ReadOnly MonPillar() As String = {"cmbShityuSyubetsu=1", "cmbShityuuType=1", "txtKasagiLength=300", "cmbKasagi=1",
-        "txtKasagiShijitenLength=200", "txtShijikiSetPoint=60", "cmbShisenVertical=2", "cmbShisenHorizontal=1",
+    Private Shared ReadOnly MonPillar() As String = {"cmbShityuSyubetsu=1", "cmbShityuuType=NT-40（主材 L-65×65×6）", "txtKasagiLength=300", "cmbKasagi=H-125×125×6.5×9（SS400）",
+        "txtKasagiShijitenLength=200", "txtShijikiSetPoint=60", "cmbShisenVertical=5：6×24 C種 18[mm]", "cmbShisenHorizontal=4：6×19 B種 16[mm]",
         "txtShisenSetKakudoVertical=45.0", "txtShisenSetKakudoHorizontal=45.0", "cmbShisenHorMonShisenJyousuu=1"}
 
     ''' <summary>一覧で試験索道のファイルを選び、選択で入力画面を開く</summary>
@@ -182,9 +190,9 @@ Public Class PillarTests
     <Fact>
     Public Sub 入力画面は一覧に笠木とNTタワーとワイヤを並べヘルプとEnterで案内する()
         Dim inp = OpenInput()
-        Assert.Equal("H-100×100×6×8 (SM490)", Ctl(Of ComboBox)(inp, "cmbKasagi").GetItemText(Ctl(Of ComboBox)(inp, "cmbKasagi").Items(1)))
-        Assert.Equal(2, Ctl(Of ComboBox)(inp, "cmbShityuuType").Items.Count)
-        Assert.Equal("B種：6×7 9mm", Ctl(Of ComboBox)(inp, "cmbShisenVertical").Text)
+        Assert.Equal("H-125×125×6.5×9（SS400）", Ctl(Of ComboBox)(inp, "cmbKasagi").GetItemText(Ctl(Of ComboBox)(inp, "cmbKasagi").Items(1)))
+        Assert.Equal(3, Ctl(Of ComboBox)(inp, "cmbShityuuType").Items.Count)
+        Assert.Equal("2：6×19 A種 12[mm]", Ctl(Of ComboBox)(inp, "cmbShisenVertical").Text)
 
         inp.Activate()
         Ctl(Of TextBox)(inp, "txtShortSpanLength").Focus()
@@ -276,19 +284,19 @@ Public Class PillarTests
         Enter(inp, APillar)
         Ctl(Of CheckBox)(inp, "ckbNtTowerKyoudKentou").Checked = True
         Enter(inp, NtTower)
-        Enter(inp, "txtAShityuuKakudo=26")
+        Enter(inp, "txtAShityuuKakudo=26", "txtShityuuHeight=8.0")
         Dim result As Form = Nothing
         Dim r = Calc(inp, result)
         Assert.IsType(Of FrmShityuuKyoudoResultA)(result)
         ' 期待値は計算式を別に手で追ったもの (入力の風圧 20・240 kgf/m² は SI で 0.196・2.35 kN/m²)
         Assert.Equal({"1296.95", "77.39", "901.77", "1573.64", "3821.53"}, {"lblSagyouSuityokuKajyu", "lblSagyouSuiheiTateKajyu",
                      "lblSagyouSuiheiYokoKajyu", "lblBouhuSuityokuKajyu", "lblBouhuSuiheiYokoKajyu"}.Select(Function(n) r("Cgs:" & n)))
-        Assert.Equal("35.16", r("Cgs:lblShisenVerHasseiAnritsu"))
-        Assert.Equal("288.3 [kgf/cm²]", r("Cgs:lblShityuuAssyukuOuryokuSG"))
-        Assert.Equal("1284.0 [kgf/cm²]", r("Cgs:lblShityuuAssyukuOuryokuBF"))
+        Assert.Equal("71.72", r("Cgs:lblShisenVerHasseiAnritsu"))
+        Assert.Equal("292.8 [kgf/cm²]", r("Cgs:lblShityuuAssyukuOuryokuSG"))
+        Assert.Equal("1295.4 [kgf/cm²]", r("Cgs:lblShityuuAssyukuOuryokuBF"))
         Assert.Equal("12.72", r("Si:lblSagyouSuityokuKajyu"))
-        Assert.Equal("28.27 [N/mm²]", r("Si:lblShityuuAssyukuOuryokuSG"))
-        Assert.Equal("125.26 [N/mm²]", r("Si:lblShityuuAssyukuOuryokuBF"))
+        Assert.Equal("28.71 [N/mm²]", r("Si:lblShityuuAssyukuOuryokuSG"))
+        Assert.Equal("126.35 [N/mm²]", r("Si:lblShityuuAssyukuOuryokuBF"))
         Assert.Equal("True", r("print"))
         Assert.True(modPrintFin.PINF_getCalcFin(modPrintFin.calcType.SHITU) And modPrintFin.PINF_getCalcFin(modPrintFin.calcType.SHITUKYOUDO))
         Assert.True(inp.Visible)
@@ -301,18 +309,20 @@ Public Class PillarTests
         Ctl(Of CheckBox)(inp, "ckbNtTowerKyoudKentou").Checked = True
         Enter(inp, NtTower)
         Enter(inp, MonPillar)
+        Enter(inp, "txtShisenAnzenritsu=6.0")
         Dim result As Form = Nothing
         Dim r = Calc(inp, result)
         Assert.IsType(Of FrmShityuuKyoudoResultMon)(result)
-        Assert.Equal("H-100×100×6×8 (SM490)", r("Cgs:lblKasagi"))
+        Assert.Equal("H-125×125×6.5×9（SS400）", r("Cgs:lblKasagi"))
         Assert.Equal("168.81", r("Cgs:lblSagyouSuiheiTateKajyu"))
-        Assert.Equal("41.8 [kgf/cm²]", r("Cgs:lblKasagiHasseiSendanOuryoku"))
-        Assert.Equal("2371.3 [kgf/cm²]", r("Cgs:lblKasagiHasseiAssyukuOuryoku"))
-        Assert.EndsWith("Not OK", r("Cgs:lblKasagiAssyukuOuryokuResult"))
-        Assert.Equal({"46.04", "5.51", "2.41"}, {r("Cgs:lblShisenVerHasseiAnritsu"), r("Cgs:lblShisenHorHasseiAnritsuSG"), r("Cgs:lblShisenHorHasseiAnritsuBF")})
-        Assert.Equal({"99.8 [kgf/cm²]", "303.9 [kgf/cm²]"}, {r("Cgs:lblShityuuAssyukuOuryokuSG"), r("Cgs:lblShityuuAssyukuOuryokuBF")})
-        Assert.Equal({"4.10 [N/mm²]", "232.48 [N/mm²]"}, {r("Si:lblKasagiHasseiSendanOuryoku"), r("Si:lblKasagiHasseiAssyukuOuryoku")})
-        Assert.Equal({"9.79 [N/mm²]", "29.67 [N/mm²]"}, {r("Si:lblShityuuAssyukuOuryokuSG"), r("Si:lblShityuuAssyukuOuryokuBF")})
+        Assert.Equal("30.5 [kgf/cm²]", r("Cgs:lblKasagiHasseiSendanOuryoku"))
+        Assert.Equal("1339.3 [kgf/cm²]", r("Cgs:lblKasagiHasseiAssyukuOuryoku"))
+        Assert.EndsWith("～ OK", r("Cgs:lblKasagiAssyukuOuryokuResult"))
+        Assert.Equal({"86.59", "11.44", "5.01"}, {r("Cgs:lblShisenVerHasseiAnritsu"), r("Cgs:lblShisenHorHasseiAnritsuSG"), r("Cgs:lblShisenHorHasseiAnritsuBF")})
+        Assert.EndsWith("Not OK", r("Cgs:lblShisenHorResultBF"))
+        Assert.Equal({"99.0 [kgf/cm²]", "351.3 [kgf/cm²]"}, {r("Cgs:lblShityuuAssyukuOuryokuSG"), r("Cgs:lblShityuuAssyukuOuryokuBF")})
+        Assert.Equal({"2.99 [N/mm²]", "131.30 [N/mm²]"}, {r("Si:lblKasagiHasseiSendanOuryoku"), r("Si:lblKasagiHasseiAssyukuOuryoku")})
+        Assert.Equal("34.31 [N/mm²]", r("Si:lblShityuuAssyukuOuryokuBF"))
         ' 一つでも Not OK なら印刷させない
         Assert.Equal("False", r("print"))
     End Sub
@@ -469,10 +479,10 @@ Public Class PillarTests
         Ctl(Of CheckBox)(inp, "ckbNtTowerKyoudKentou").Checked = True
         Enter(inp, NtTower)
         Enter(inp, MonPillar)
-        Enter(inp, "cmbKasagi=0", "txtKasagiLength=700", "txtKasagiShijitenLength=400")
+        Enter(inp, "cmbKasagi=[-150×75×6.5×10（SS400）", "txtKasagiLength=700", "txtKasagiShijitenLength=500")
         Using a As New Answer(DialogResult.OK)
             Click(inp, "btnCalc")
-            Assert.Contains("笠木の細長比が「270」であり、「0～200」の範囲外である為計算を続行できません。", a.Seen.Single())
+            Assert.Contains("笠木の細長比が「225」であり、「0～200」の範囲外である為計算を続行できません。", a.Seen.Single())
         End Using
         Assert.True(inp.Visible)
         Assert.False(modPrintFin.PINF_getCalcFin(modPrintFin.calcType.SHITUKYOUDO))
