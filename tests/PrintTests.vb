@@ -84,7 +84,7 @@ Public Class PrintTests
     End Function
 
     <Fact>
-    Public Sub WirePrintInKgf()
+    Public Sub ワイヤの帳票をkgfで出す()
         Dim k = WireResult(True)
         Dim doc As AR.Document.Document = Nothing
         PrintFrom(k, "注釈の試験", Sub(v) doc = v.Document)
@@ -102,7 +102,7 @@ Public Class PrintTests
     End Sub
 
     <Fact>
-    Public Sub PdfButtonSavesTheReportInKn()
+    Public Sub PDFボタンはkNの帳票をファイルに書く()
         Dim k = WireResult(False)
         Dim pdf = IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString("N") & ".pdf")
         Dim seen As List(Of String) = Nothing
@@ -134,7 +134,7 @@ Public Class PrintTests
     End Sub
 
     <Fact>
-    Public Sub PrintButtonOpensThePrinter()
+    Public Sub 印刷ボタンは印刷のダイアログを開く()
         Dim k = WireResult(True)
         Dim seen As List(Of String) = Nothing
         PrintFrom(k, "",
@@ -149,7 +149,7 @@ Public Class PrintTests
     End Sub
 
     <Fact>
-    Public Sub CancelledNoteOpensNoReport()
+    Public Sub 注釈を取り消すと帳票を開かない()
         Dim k = WireResult(True)
         ModCommonSengen.frm = Nothing
         Using a As New Answer("キャンセル")

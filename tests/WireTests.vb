@@ -118,7 +118,7 @@ Public Class WireTests
     End Sub
 
     <Fact>
-    Public Sub NewOpensClearedInputScreenWithHelp()
+    Public Sub 新規は消去した入力画面を開きヘルプを出す()
         Dim f = OpenNew()
         Assert.True(f.Visible)
         Assert.False(FrmWireRikakuKentouMenu1.Visible)
@@ -131,7 +131,7 @@ Public Class WireTests
     End Sub
 
     <Fact>
-    Public Sub PassingInputReachesAllOK()
+    Public Sub 合格する入力は全索OKの画面に進む()
         Dim f = OpenNew()
         Fill(f, 6, "300")
         Click(f, "btnNext")
@@ -142,7 +142,7 @@ Public Class WireTests
     End Sub
 
     <Fact>
-    Public Sub MainRopeFailureReachesMainRopeResult()
+    Public Sub 主索が不合格の入力は主索の結果画面に進む()
         Dim f = OpenNew()
         Fill(f, 0, "1000")
         Click(f, "tsmCalc")
@@ -154,7 +154,7 @@ Public Class WireTests
     End Sub
 
     <Fact>
-    Public Sub ClearanceFailureReachesClearanceResult()
+    Public Sub 離隔が不足する入力は離隔の結果画面に進む()
         Dim f = OpenNew()
         Fill(f, 6, "300")
         M(Of DataGridView)(f, "DataGridView2").Rows(0).Cells(2).Value = "40.0"
@@ -164,7 +164,7 @@ Public Class WireTests
     End Sub
 
     <Fact>
-    Public Sub ResultUnitRadiosRedisplayAndPreReturns()
+    Public Sub 結果画面の単位を切り替えて前へで入力に戻る()
         Dim f = OpenNew()
         Fill(f, 6, "300")
         Click(f, "btnNext")
@@ -178,7 +178,7 @@ Public Class WireTests
     End Sub
 
     <Fact>
-    Public Sub SavedCalIsListedLoadedAndCalculatesTheSame()
+    Public Sub 登録したcalは登録データに並び読み込むと同じ結果になる()
         SaveCal()
         Click(FrmWireKekka1, "btnPre")
         Click(FrmRikakuJoken1, "btnPre")
@@ -193,7 +193,7 @@ Public Class WireTests
 
     ''' <summary>登録データのワイヤが今のワイヤの一覧にないとき (一覧は未選択) も、ファイルのワイヤで計算する</summary>
     <Fact>
-    Public Sub LoadedRopeMissingFromListStillCalculates()
+    Public Sub 一覧にないロープのcalも読み込んで計算できる()
         Dim file = SaveCal()
         Dim ds As DataSet
         Using s As New FileStream(file, FileMode.Open)
@@ -213,7 +213,7 @@ Public Class WireTests
     End Sub
 
     <Fact>
-    Public Sub EmptyFieldIsRefusedWithItsMessage()
+    Public Sub 未入力の項目はメッセージで拒む()
         Dim f = OpenNew()
         Fill(f, 6, "300")
         M(Of TextBox)(f, "txtP2").Text = ""
@@ -228,7 +228,7 @@ Public Class WireTests
 
     ''' <summary>計算を続けられないときは、計算のメッセージが利用者に届く</summary>
     <Fact>
-    Public Sub CalculationMessageReachesUser()
+    Public Sub 計算のメッセージを利用者に示す()
         Dim f = OpenNew()
         Fill(f, 6, "300")
         M(Of DataGridView)(f, "DataGridView1").Rows(0).SetValues(1, "2.0", "0.0")
@@ -243,7 +243,7 @@ Public Class WireTests
     End Sub
 
     <Fact>
-    Public Sub InputScreenCommands()
+    Public Sub 入力画面のコマンド()
         Dim f = OpenNew()
         Fill(f, 6, "300")
         Dim syu = M(Of DataGridView)(f, "DataGridView_Syu").Rows(0)
