@@ -93,10 +93,6 @@ Public Class FormControl
     ''' <param name="frm">対象のForm</param>
     Public Shared Sub CenterOfTheParentForm(ByVal frm As Form)
         Dim parent As Form = frm.Owner
-        If parent Is Nothing Then
-            CenterPosition(frm)
-            Return
-        End If
         frm.StartPosition = FormStartPosition.Manual
         frm.Location = New Point(parent.Left + (parent.Width - frm.Width) \ 2, parent.Top + (parent.Height - frm.Height) \ 2)
     End Sub
