@@ -35,6 +35,7 @@ Public Class PillarPrintTests
         k.ShityuSGWindPressCGS = Gslsn08.Sys.ConvertSn.TaniTrans(k.ShityuSGWindPressSI, Gslsn08.Sys.ConvertSn.TaniTrans_Type.NewtonPerSquareMeters_Kgf52)
         k.ShityuBFWindPressCGS = Gslsn08.Sys.ConvertSn.TaniTrans(k.ShityuBFWindPressSI, Gslsn08.Sys.ConvertSn.TaniTrans_Type.NewtonPerSquareMeters_Kgf52)
         If ss = Syubetsu.A_BothEnds Then
+            tower.ShityuWeight = 30 : k.ShityuShijikiWeight = 60
             k.NtTowerATyoukakuDeg = 30
             k.ShisenSetKakudoVerticalRad = CDec(Math.Atan(g_sShityuJoken.SSW / g_sShityuJoken.SHW))
             k.ShisenSetKakudoVerticalDeg = Convert.ToDecimal((k.ShisenSetKakudoVerticalRad * 180 / Math.PI).ToString("0.0"))
@@ -106,7 +107,7 @@ Public Class PillarPrintTests
     End Sub
 
     <Fact>
-    Public Sub A型の支柱の印刷は支線の安全率までCGS単位で出す()
+    Public Sub A型の支柱の印刷は支線の安全率までCGS単位で出しSI単位では重量をkNで出す()
         Calc(Syubetsu.A_BothEnds, True)
         Dim r = g_sshityukekkaCGS
         Dim doc = PrintFrom(New FrmShityuuKyoudoResultA(True), True)
@@ -117,6 +118,12 @@ Public Class PillarPrintTests
         Assert.Contains(r.shityuuBFAssyukuOuryoku.ToString("0.0") & " [kgf/cm²]", all)
         Assert.Contains(String.Format("∴　sf1(= {0} ) > sf(= 2.5 ) ・・・・・ OK", r.shisenSGAnritsuVer.ToString("0.00")), all)
         Assert.DoesNotContain("[kN]", all)
+        ' SI の軸荷重の頁: 支柱重量 30 kg/m と指揮荷重 60 kg は kN (×9.81×10⁻³) で、暴風時の Pk も同じ
+        Dim si = PrintFrom(New FrmShityuuKyoudoResultA(True), False)
+        Dim sagyou = si.Pages.First(Function(p) p.Texts.Contains("     (Wt' = Wt×9.81×10  )")).Texts
+        Assert.Contains("0.29", sagyou)
+        Assert.Contains("0.59", sagyou)
+        Assert.Contains("0.59", si.Pages.First(Function(p) p.Texts.Contains("Vsb + ――")).Texts)
     End Sub
 
     <Fact>

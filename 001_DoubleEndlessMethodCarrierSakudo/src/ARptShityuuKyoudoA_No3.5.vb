@@ -92,7 +92,7 @@ Partial Public Class ARptShityuuKyoudoA_No3
 #Region "SG 軸加重の計算式　表示クラス　SI単位"
     Private Sub ViewSG_AssyukuKajyuuSI()
         ' Input weights are held in kgf; the CGS routine prints them unchanged. For SI they are
-        ' converted to newtons before formatting.
+        ' converted to kN (Wt×9.81×10⁻³, as the legend shows) before formatting.
         Dim shityuWeightSI As String = Sys.ConvertSn.TaniTrans(Me._shityuKyoudoInput.ShityuType.ShityuWeight, Sys.ConvertSn.TaniTrans_Type.KgfSI_N).ToString("0.00")   '支柱重量
         Dim shijikiWeight1SI As String = Sys.ConvertSn.TaniTrans(Me._shityuKyoudoInput.ShityuShijikiWeight, Sys.ConvertSn.TaniTrans_Type.KgfSI_N).ToString("0.00")  '指揮荷重
 
@@ -194,7 +194,7 @@ Partial Public Class ARptShityuuKyoudoA_No3
     '　機能：BF 軸加重の計算式　表示クラス　SI単位
     '-------------------------------------------------------------
     Private Sub ViewBF_AssyukuOuryokuResultSI()
-        ' This uses the same kgf-to-SI conversion as the SG weight, so the BF and SG sections show
+        ' This uses the same kgf-to-kN conversion as the SG weight, so the BF and SG sections show
         ' the same converted weight.
         Dim shijikiWeightTon As Double = CDbl(Sys.ConvertSn.TaniTrans(Me._shityuKyoudoInput.ShityuShijikiWeight, Sys.ConvertSn.TaniTrans_Type.KgfSI_N))
 

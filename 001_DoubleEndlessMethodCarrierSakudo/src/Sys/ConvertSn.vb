@@ -95,7 +95,7 @@ Public Class ConvertSn
         NewtonPerSquareMeters_Kgf52 '30 kN/m2 → kgf/m2 (風圧)
         Kgf52_NewtonPerSquareMeters '31 kgf/m2 → kN/m2 (風圧)
         kgf_to_Kw       '32 kgf → kN
-        KgfSI_N         '33 kgf → N
+        KgfSI_N         '33 kgf → kN (SI)
         Metoric         '34 kgf → kN (SI)
     End Enum
 
@@ -174,9 +174,7 @@ Public Class ConvertSn
                 retValue = value * 1000
             Case TaniTrans_Type.NewtonPerSquareMeters_Kgf52
                 retValue = value * kgfVal * 1000
-            Case TaniTrans_Type.KgfSI_N
-                retValue = value / kgfVal
-            Case TaniTrans_Type.Kgf52_NewtonPerSquareMeters, TaniTrans_Type.kgf_to_Kw, TaniTrans_Type.Metoric
+            Case TaniTrans_Type.Kgf52_NewtonPerSquareMeters, TaniTrans_Type.kgf_to_Kw, TaniTrans_Type.KgfSI_N, TaniTrans_Type.Metoric
                 retValue = value / kgfVal * 0.001D
         End Select
 
