@@ -55,7 +55,15 @@ Public Class WireTests
         M(Of DataGridView)(f, "DataGridView1").Rows(0).SetValues(1, "150.0", "10.0")
         M(Of DataGridView)(f, "DataGridView1").Rows(1).SetValues(2, "200.0", "20.0")
         M(Of ComboBox)(f, "cmbRikakuKeikan").SelectedIndex = 0
-        M(Of DataGridView)(f, "DataGridView2").Rows(0).SetValues("2", "100.0", "5.0", "10.0")
+        ' 離隔の表は利用者のように打ち込む: セルを選び、編集を始め、編集中の欄に書いて、編集を終える
+        Dim rikaku = M(Of DataGridView)(f, "DataGridView2")
+        Dim cells = {"2", "100.0", "5.0", "10.0"}
+        For c = 0 To cells.Length - 1
+            rikaku.CurrentCell = rikaku(c, 0)
+            Assert.True(rikaku.BeginEdit(True), "離隔の表の列 " & c & " に打ち込めない")
+            rikaku.EditingControl.Text = cells(c)
+            rikaku.EndEdit()
+        Next
         For Each w In {"Syu", "Yoko", "Maki", "Ni"}
             M(Of ComboBox)(f, "cmbWire" & w).SelectedIndex = If(w = "Syu", syu, 1)
             M(Of DataGridView)(f, "DataGridView_" & w).Rows(0).Cells(4).Value = "8.000"

@@ -116,9 +116,12 @@ Partial Public Class FrmWireSakuRikakuJoken
 
     Private Sub cmbRikakuKeikan_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbRikakuKeikan.SelectedIndexChanged
         DataGridView2.RowCount = CInt(cmbRikakuKeikan.Text)
-        ' Only column 0 stays editable, and every later column is read-only.
-        For i As Integer = 1 To DataGridView2.Columns.Count - 1
-            DataGridView2.Columns(i).ReadOnly = True
+        ' In every row only column 0 stays editable, and every later cell is read-only until
+        ' DataGridView2_CellValidating opens columns 1 to 3 of a row with a span number.
+        For Each row As DataGridViewRow In DataGridView2.Rows
+            For i As Integer = 1 To DataGridView2.Columns.Count - 1
+                row.Cells(i).ReadOnly = True
+            Next
         Next
     End Sub
 
