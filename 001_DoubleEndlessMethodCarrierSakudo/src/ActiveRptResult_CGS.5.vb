@@ -82,7 +82,7 @@ Partial Public Class ActiveRptResult_CGS
                       "  +  " + Format(Sengen_Mod.WireRikakuResult.Rows(0).Item("W23N"), "#####0.000")
 
 
-        c_i_p2.Text = Format(Sengen_Mod.WireRikakuResult.Rows(1).Item("LK1"), "##0.0")
+        c_i_p2.Text = Format(Sengen_Mod.WireRikakuResult.Rows(0).Item("LK1"), "##0.0")
 
         c_i_p3.Text = Format(Sengen_Mod.WireRikakuResult.Rows(0).Item("WP1N"), "#####0.00") + " + " + _
                       Format(Sengen_Mod.SekkeiJokendt.Rows(0).Item("Ar"), "##0.00")
@@ -90,7 +90,7 @@ Partial Public Class ActiveRptResult_CGS
         c_i_p4.Text = Format(Sengen_Mod.SekkeiJokendt.Rows(0).Item("Ah"), "#####0.00") + " + " + _
                       Format(Sengen_Mod.WireRikakuResult.Rows(0).Item("D23N"), "#####0.000")
 
-        c_i_p5.Text = Format(Sengen_Mod.WireRikakuResult.Rows(1).Item("LK1"), "##0.0")
+        c_i_p5.Text = Format(Sengen_Mod.WireRikakuResult.Rows(0).Item("LK1"), "##0.0")
 
         c_i_p6.Text = Format(Sengen_Mod.WireRikakuResult.Rows(0).Item("PSAKU"), "#####0.00") & "  (kgf)"
 
