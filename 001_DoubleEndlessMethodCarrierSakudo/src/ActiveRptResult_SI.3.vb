@@ -44,6 +44,7 @@ Partial Public Class ActiveRptResult_SI
         r_Ts.Text = Format(Sys.MathSn.MyRoundDown(cmbWiredt.Rows(0).Item("切断荷重_SI"), 3), "##0.000")
         r_Es.Text = Format(Sys.MathSn.MyRoundDown(cmbWiredt.Rows(0).Item("弾性係数_SI"), 2), "##0.00")
 
+        szstr = ""
         Select Case cmbWiredt.Rows(1).Item("線種")
             Case 0
                 szstr = ""
@@ -67,6 +68,7 @@ Partial Public Class ActiveRptResult_SI
         r_To.Text = Format(Sys.MathSn.MyRoundDown(cmbWiredt.Rows(1).Item("切断荷重_SI"), 3), "##0.000")
         r_Eo.Text = Format(Sys.MathSn.MyRoundDown(cmbWiredt.Rows(1).Item("弾性係数_SI"), 2), "##0.00")
 
+        szstr = ""
         Select Case cmbWiredt.Rows(2).Item("線種")
             Case 0
                 szstr = ""
@@ -90,6 +92,7 @@ Partial Public Class ActiveRptResult_SI
         r_Tm.Text = Format(Sys.MathSn.MyRoundDown(cmbWiredt.Rows(2).Item("切断荷重_SI"), 3), "##0.000")
         r_Em.Text = Format(Sys.MathSn.MyRoundDown(cmbWiredt.Rows(2).Item("弾性係数_SI"), 2), "##0.00")
 
+        szstr = ""
         Select Case cmbWiredt.Rows(3).Item("線種")
             Case 0
                 szstr = ""
