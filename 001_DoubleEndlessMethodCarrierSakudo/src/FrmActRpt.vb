@@ -25,6 +25,12 @@ Public Class FrmActRpt
         End Try
     End Sub
 
+    Private Sub FrmActRpt_FormClosed(ByVal sender As Object, ByVal e As FormClosedEventArgs) Handles MyBase.FormClosed
+        If Not m_report Is Nothing Then
+            m_report.Dispose() : m_report = Nothing
+        End If
+    End Sub
+
     Private Sub Setting()
         Me.Icon = My.Resources.icon                 'ｱｲｺﾝを設定する
         Sys.FormControl.ChangeFormSize(Me, False, 1000, 860, 50, 50)
@@ -127,7 +133,6 @@ Public Class FrmActRpt
             ' Finally also runs on the cancel path's Exit Sub, so these disposals happen whether
             ' the user saves, cancels or the export fails.
             _sfd.Dispose()
-            m_report.Dispose()
             printer.Dispose()
         End Try
         ' Reached only after a successful export, because both the cancel and the failure paths
@@ -291,6 +296,9 @@ Public Class FrmActRpt
         End If
         If Not report2 Is Nothing Then
             report2.Dispose() : report2 = Nothing
+        End If
+        If Not reportKyoudo Is Nothing Then
+            reportKyoudo.Dispose() : reportKyoudo = Nothing
         End If
         If Not report3 Is Nothing Then
             report3.Dispose() : report3 = Nothing
