@@ -85,6 +85,7 @@ Public Class FrmAllPrint
         Dim fm As New dlgTyuusyaku
         fm.TaniServe(False, 3)
         Dim d As System.Windows.Forms.DialogResult = fm.ShowDialog
+        fm.Dispose()
 
         If d = System.Windows.Forms.DialogResult.Cancel Then Return False
         ' Set only after the notes dialog is confirmed, so cancelling there leaves printing
@@ -92,14 +93,16 @@ Public Class FrmAllPrint
         cFlag = 1
 
         'プリントビューを表示--------------------------------------------------
-        Using frmP As Object = New FrmActRpt
-            ' chkInt is the unit code: 0 for CGS (kgf), 1 for SI (kN). frmP is typed Object, so
-            ' this call is resolved at run time.
-            ret = frmP.itemPrint(chkInt, chkWire.Checked, chkShityu.Checked, False, False)
-        End Using
-        'プリントビューを表示--------------------------------------------------
-
-        cFlag = 0
+        Try
+            Using frmP As Object = New FrmActRpt
+                ' chkInt is the unit code: 0 for CGS (kgf), 1 for SI (kN). frmP is typed Object, so
+                ' this call is resolved at run time.
+                ret = frmP.itemPrint(chkInt, chkWire.Checked, chkShityu.Checked, False, False)
+            End Using
+            'プリントビューを表示--------------------------------------------------
+        Finally
+            cFlag = 0
+        End Try
         Return ret
 
     End Function
@@ -140,7 +143,7 @@ Public Class FrmAllPrint
         If Not modPrintFin.PINF_getCalcFin(modPrintFin.calcType.SHITU) Then
             chkShityu.Enabled = False
         ElseIf modPrintFin.PINF_getCalcFin(modPrintFin.calcType.SHITU) Then
-            chkWire.Enabled = True
+            chkShityu.Enabled = True
         End If
 
     End Sub
