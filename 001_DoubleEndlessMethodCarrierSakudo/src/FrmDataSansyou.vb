@@ -113,6 +113,7 @@ Public Class FrmDataSansyou
                     Exit Sub
                 End If
 
+                If Me.DataGridView_Cust1.CurrentRow Is Nothing Then Exit Sub
                 Dim tb As Boolean = CalFileImport(CStr(Me.DataGridView_Cust1.Rows(Me.DataGridView_Cust1.CurrentRow.Index).Cells(2).Value))
                 If tb = False Then
                     Exit Sub
@@ -175,9 +176,10 @@ Public Class FrmDataSansyou
         Str = FilePass(1)
         For idx = 1 To i
             Str = FilePass(idx)
-            Dim MyFileStream As FileStream = New FileStream(Str, FileMode.Open)
+            Dim MyFileStream As FileStream = Nothing
 
             Try
+                MyFileStream = New FileStream(Str, FileMode.Open, FileAccess.Read)
                 DS = CType(Bf.Deserialize(MyFileStream), System.Data.DataSet)
                 If Not DS.Tables("索道名") Is Nothing AndAlso DS.Tables("索道名").Rows.Count > 0 AndAlso Not DS.Tables("索道名").Rows(0)("索道名") Is Nothing Then
                     DataGridView_Cust1.RowCount = j
@@ -196,7 +198,7 @@ Public Class FrmDataSansyou
                 j = j + 1
             End Try
 
-            MyFileStream.Close()
+            If MyFileStream IsNot Nothing Then MyFileStream.Close()
         Next
 
     End Sub
