@@ -131,15 +131,16 @@ Public Class FrmMaruSansyo
             For j = 1 To i
                 CalFilePass = FilePass(j)
 
-                FileStream = New System.IO.FileStream(CalFilePass, System.IO.FileMode.Open)
+                FileStream = Nothing
 
-                ReDim Preserve NeedValue_CGS(2, k)
-                ReDim Preserve NeedValue_SI(2, k)
-                ReDim Preserve CalDataExist(k)
+                ReDim Preserve NeedValue_CGS(2, i)
+                ReDim Preserve NeedValue_SI(2, i)
+                ReDim Preserve CalDataExist(i)
 
                 Try
 
 
+                    FileStream = New System.IO.FileStream(CalFilePass, System.IO.FileMode.Open, System.IO.FileAccess.Read)
                     DS = CType(ReadBinaly.Deserialize(FileStream), DataSet)
 
                     '結果表示
@@ -173,7 +174,7 @@ Public Class FrmMaruSansyo
                     CalDataExist(k - 1) = False
                     k += 1
                 End Try
-                FileStream.Close()
+                If FileStream IsNot Nothing Then FileStream.Close()
             Next
         End With
     End Sub
