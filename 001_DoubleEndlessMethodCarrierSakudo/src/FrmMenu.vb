@@ -148,7 +148,7 @@ Public Class FrmMenu
     End Sub
 
     Private Sub Button1_MouseHover(ByVal sender As System.Object, ByVal e As System.EventArgs) _
-    Handles btnWIre.MouseHover, btnWIre.Enter, btnShityuu.MouseEnter, btnShityuu.Enter, btnKisaku.MouseEnter, btnKisaku.Enter, btnAllPrint.MouseEnter, btnAllPrint.Enter
+    Handles btnWIre.MouseEnter, btnWIre.Enter, btnShityuu.MouseEnter, btnShityuu.Enter, btnKisaku.MouseEnter, btnKisaku.Enter, btnAllPrint.MouseEnter, btnAllPrint.Enter
 
         ' Only Buttons are wired to this handler, so the cast holds.
         Dim btn As System.Windows.Forms.Button = CType(sender, System.Windows.Forms.Button)
