@@ -18,6 +18,7 @@ Public Class FrmShityuSasnsyo
                 Me.Hide()
 
             Case 1 '選択
+                If fileView.CurrentRow Is Nothing Then Exit Sub
                 If CalFileImport(fileView.Rows(fileView.CurrentRow.Index).Cells(2).Value) = False Then Exit Sub
 
                 PINF_setCalcFin(calcType.SHITU, False)
@@ -77,9 +78,10 @@ Public Class FrmShityuSasnsyo
         For j = 1 To i
             Ritu1 = FilePass(j)
 
-            f = New System.IO.FileStream(Ritu1, IO.FileMode.Open)
+            f = Nothing
 
             Try
+                f = New System.IO.FileStream(Ritu1, IO.FileMode.Open, IO.FileAccess.Read)
                 '逆シリアル化して読み込み
                 DS = CType(bf.Deserialize(f), System.Data.DataSet)
 
@@ -101,7 +103,7 @@ Public Class FrmShityuSasnsyo
 
             End Try
 
-            f.Close()
+            If f IsNot Nothing Then f.Close()
         Next
 
     End Sub
