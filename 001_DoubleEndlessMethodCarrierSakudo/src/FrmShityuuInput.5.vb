@@ -263,6 +263,7 @@ Partial Public Class FrmShityuuInput
         CalcKumitatezaiSeinou()
 
         If Not CheckZakutsu() Then
+          PINF_setCalcFin(SHITUKYOUDO, False)
           Return False
         End If
 
