@@ -24,6 +24,7 @@ Public Class FrmZensakuKekkaOK
                 Case Windows.Forms.DialogResult.No
                     e.Cancel = True
                 Case Windows.Forms.DialogResult.Cancel
+                    e.Cancel = True
             End Select
         End If
     End Sub
@@ -60,6 +61,7 @@ Public Class FrmZensakuKekkaOK
                     dlgRireki.TaniServe(False, 1)
                 End If
                 dlgRireki.ShowDialog()
+                dlgRireki.Dispose()
             Case 5 '登録
                 ' Cleared first so that a save which throws leaves no earlier path behind.
                 savaPath = ""
