@@ -351,8 +351,8 @@ Module Keisan
         WireRikakuResult.Rows(1)("T1") = WireRikakuResult.Rows(1)("TMAX1") - WireRikakuResult.Rows(1)("TMAX0")
 
         WireRikakuResult.Columns.Add("DELE_2", GetType(System.Decimal))
-        WireRikakuResult.Rows(0)("DELE_2") = WireRikakuResult.Rows(0)("T1") / cmbWiredt.Rows(0)("計算断面積") / (100 * 100)
-        WireRikakuResult.Rows(1)("DELE_2") = WireRikakuResult.Rows(1)("T1") / cmbWiredt.Rows(0)("計算断面積") / (100 * 100)
+        WireRikakuResult.Rows(0)("DELE_2") = WireRikakuResult.Rows(0)("T1") / (cmbWiredt.Rows(0)("計算断面積") * cmbWiredt.Rows(0)("弾性係数_CGS"))
+        WireRikakuResult.Rows(1)("DELE_2") = WireRikakuResult.Rows(1)("T1") / (cmbWiredt.Rows(0)("計算断面積") * cmbWiredt.Rows(0)("弾性係数_SI"))
 
         WireRikakuResult.Columns.Add("EE_2", GetType(System.Decimal)) 'v110
         WireRikakuResult.Rows(0)("EE_2") = (1 + Math.Sqrt(1 + (1 + WireRikakuResult.Rows(0)("Z2_2")) * WireRikakuResult.Rows(0)("DELE_2"))) / 2
