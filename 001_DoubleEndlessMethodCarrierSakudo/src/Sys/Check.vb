@@ -36,7 +36,9 @@ Public Class Check
             If Integer.TryParse(scpStart, s) = False OrElse Integer.TryParse(scpEnd, e) = False Then Return False
 
             'セッティングより、10～20を入力可能と設定した場合
-            If s > Integer.Parse(textBox.Text) OrElse Integer.Parse(textBox.Text) > e Then
+            ' 数値として読めない入力 (「-」だけなど) も範囲外として扱う
+            Dim v As Integer
+            If Integer.TryParse(textBox.Text, v) = False OrElse s > v OrElse v > e Then
                 MessageBoxCust.Show("入力値が範囲外です。" & Environment.NewLine & _
                                     "【入力可能範囲:" & scpStart.ToString & "～" & scpEnd & "】", _
                                     "入力値の規定オーバー", MessageBoxButtons.OK, MessageBoxIcon.Information)
@@ -58,7 +60,9 @@ Public Class Check
             If Decimal.TryParse(scpStart, s) = False OrElse Decimal.TryParse(scpEnd, e) = False Then Return False
 
             'セッティングより、10～20を入力可能と設定した場合
-            If s > Decimal.Parse(textBox.Text) OrElse Decimal.Parse(textBox.Text) > e Then
+            ' 数値として読めない入力 (「-」だけなど) も範囲外として扱う
+            Dim v As Decimal
+            If Decimal.TryParse(textBox.Text, v) = False OrElse s > v OrElse v > e Then
                 MessageBoxCust.Show("入力値が範囲外です。" & Environment.NewLine & _
                                     "【入力可能範囲:" & scpStart.ToString & "～" & scpEnd & "】", _
                                     "入力値の規定オーバー", MessageBoxButtons.OK, MessageBoxIcon.Information)
