@@ -41,7 +41,7 @@ Public Class FormControl
         ElseIf ScreenWidth >= frm.Width AndAlso ScreenHeight < frm.Height Then
             If WorkingX = 0 AndAlso WorkingY <> 0 Then
                 X = Convert.ToInt32(MathSn.MyRoundDown(CDec(ScreenWidth - frm.Width) / 2, 0, False, ""))
-                Y = 0
+                Y = WorkingY
             ElseIf WorkingX <> 0 AndAlso WorkingY = 0 Then
                 X = Convert.ToInt32(MathSn.MyRoundDown(CDec(ScreenWidth - frm.Width) / 2, 0, False, "")) + WorkingX
                 Y = WorkingY
