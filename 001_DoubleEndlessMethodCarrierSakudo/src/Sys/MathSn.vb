@@ -106,11 +106,13 @@ Namespace Sys
 
                 If bln Then
                     Dim Max As Decimal
+                    Dim found As Boolean = False
                     For k As Integer = 0 To p - 1
                         If scopeStart <= Decimal.Parse(value(k).ToString) AndAlso _
                            scopeEnd > Decimal.Parse(value(k).ToString) Then
-                            If Max = 0 Then
+                            If Not found Then
                                 Max = Decimal.Parse(value(k).ToString)
+                                found = True
                             Else
                                 If Max < Decimal.Parse(value(k).ToString) Then
                                     Max = Decimal.Parse(value(k).ToString)
@@ -121,10 +123,12 @@ Namespace Sys
                     Return Max
                 ElseIf Not bln Then
                     Dim Min As Decimal
+                    Dim found As Boolean = False
                     For k As Integer = 0 To p - 1
                         If scopeEnd <= Decimal.Parse(value(k).ToString) Then
-                            If Min = 0 Then
+                            If Not found Then
                                 Min = Decimal.Parse(value(k).ToString)
+                                found = True
                             Else
                                 If Min > Decimal.Parse(value(k).ToString) Then
                                     Min = Decimal.Parse(value(k).ToString)
@@ -368,7 +372,7 @@ Namespace Sys
             Dim result As Decimal
             b = True
             If startIndex > endIndex OrElse count < startIndex OrElse count < endIndex Then
-                Return Nothing
+                Return -1
             End If
             For i As Integer = startIndex To endIndex
                 If Decimal.TryParse(column.Table.Rows(i).Item(column.ColumnName).ToString, columnValue(i)) Then
@@ -670,7 +674,7 @@ Namespace Sys
         ''' </returns>
         Public Shared Function DecPointUC(ByVal value As Decimal) As Integer
             Dim Result As Integer
-            Dim v As Integer = Math.Floor(value)
+            Dim v As Decimal = Math.Floor(value)
             Dim ResultDec As Decimal = value - v
 
             If ResultDec = 0 Then
