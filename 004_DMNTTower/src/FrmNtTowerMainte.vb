@@ -418,9 +418,11 @@ Public Class FrmNtTowerMainte
 
             Case clm.Equals(clmSKJyuushinPosition)
                 '重心位置の上限は支柱幅の半分-1
-                dblJyuushinMax = Convert.ToDouble(dgvNtTowerMainte.CurrentRow.Cells(clmShityuWidth.Name).Value) / 2 - 1
-                strValue = MathSn.NumHalfConvert(e.FormattedValue.ToString())
-                isError = Not Check.CheckValueScope(strValue, "1.000", dblJyuushinMax.ToString("0.000"), False)
+                If Not IsDBNull(dgvNtTowerMainte.CurrentRow.Cells(clmShityuWidth.Name).Value) Then
+                    dblJyuushinMax = Convert.ToDouble(dgvNtTowerMainte.CurrentRow.Cells(clmShityuWidth.Name).Value) / 2 - 1
+                    strValue = MathSn.NumHalfConvert(e.FormattedValue.ToString())
+                    isError = Not Check.CheckValueScope(strValue, "1.000", dblJyuushinMax.ToString("0.000"), False)
+                End If
 
             Case clm.Equals(clmSKDanmen2Moment)
                 strValue = MathSn.NumHalfConvert(e.FormattedValue.ToString())
@@ -428,9 +430,11 @@ Public Class FrmNtTowerMainte
 
             Case clm.Equals(clmSKDanmen2Radius)
                 '断面二次半径の上限は補助材間隔/20
-                dblRadiusMax = Convert.ToInt32(dgvNtTowerMainte.CurrentRow.Cells(clmHojyozaiSpan.Name).Value) / 20
-                strValue = MathSn.NumHalfConvert(e.FormattedValue.ToString())
-                isError = Not Check.CheckValueScope(strValue, "0.10", dblRadiusMax.ToString("0.00"), False)
+                If Not IsDBNull(dgvNtTowerMainte.CurrentRow.Cells(clmHojyozaiSpan.Name).Value) Then
+                    dblRadiusMax = Convert.ToInt32(dgvNtTowerMainte.CurrentRow.Cells(clmHojyozaiSpan.Name).Value) / 20
+                    strValue = MathSn.NumHalfConvert(e.FormattedValue.ToString())
+                    isError = Not Check.CheckValueScope(strValue, "0.10", dblRadiusMax.ToString("0.00"), False)
+                End If
 
         End Select
 
@@ -566,7 +570,7 @@ Public Class FrmNtTowerMainte
         Try
             cn = Me.taNTTower.OpenConnection()
             tran = Me.taNTTower.BeginTransaction(cn)
-            Me.taNTTower.Update(Me.dsNtTower.NTTower)
+            Me.taNTTower.Update(CType(Me.dsNtTower.NTTower.GetChanges(), DMNTTower.dsNtTower.NTTowerDataTable))
             tran.Commit()
             ' This is set only after Commit succeeds. FormClosing hands it back as the
             ' DialogResult, so the caller sees Yes if any save succeeded during the session.
