@@ -33,9 +33,7 @@ Partial Public Class ActiveRptResult_CGS
             Case 5
                 Sansyou = " 特殊"
             Case Else
-                ' After the message, the label is still filled. The suffix keeps whatever value
-                ' Sansyou already held, which is blank for the first rope and the previous rope's
-                ' suffix for the others.
+                ' After the message, the label is still filled, with no suffix.
                 MsgBox("データベースエラー")
         End Select
         SyuWire.Text = cmbWiredt.Rows(0)("種別") & Sansyou
@@ -50,6 +48,7 @@ Partial Public Class ActiveRptResult_CGS
         r_Es.Text = Format(Sys.MathSn.MyRoundDown(CDec(cmbWiredt.Rows(0)("弾性係数_CGS")), 2), "######0")
 
         '支索  -------------------------------
+        Sansyou = ""
         Select Case cmbWiredt.Rows(1)("線種")
             Case 0
                 Sansyou = ""
@@ -74,6 +73,7 @@ Partial Public Class ActiveRptResult_CGS
         r_Eo.Text = Format(Sys.MathSn.MyRoundDown(CDec(cmbWiredt.Rows(1)("弾性係数_CGS")), 2), "######0")
 
         '曲引  -------------------------------
+        Sansyou = ""
         Select Case cmbWiredt.Rows(2)("線種")
             Case 0
                 Sansyou = ""
@@ -98,6 +98,7 @@ Partial Public Class ActiveRptResult_CGS
         r_Em.Text = Format(Sys.MathSn.MyRoundDown(CDec(cmbWiredt.Rows(2)("弾性係数_CGS")), 2), "######0")
 
         '控索  -------------------------------
+        Sansyou = ""
         Select Case cmbWiredt.Rows(3)("線種")
             Case 0
                 Sansyou = ""
