@@ -30,6 +30,9 @@ Public MustInherit Class TableAdapterBase
         _adapter.InsertCommand.UpdatedRowSource = UpdateRowSource.FirstReturnedRecord
         _adapter.UpdateCommand = NewCommand("UPDATE " & table & " SET " & String.Join(", ", columns.Select(Function(c) """" & c & """ = ?")) & " WHERE " & key & " = ?", columns, key)
         _adapter.DeleteCommand = NewCommand("DELETE FROM " & table & " WHERE " & key & " = ?", {}, key)
+        ' 行の変更は書き込んだあとも残す: 途中の行で失敗してロールバックしても、送った行の変更が失われない
+        ' (成功したら呼び出し側が読み直す)
+        _adapter.AcceptChangesDuringUpdate = False
     End Sub
 
     ' 列の値を順に ? に渡すコマンド。キーは変更前の値を渡す
