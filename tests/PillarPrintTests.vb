@@ -183,9 +183,12 @@ Public Class PillarPrintTests
     <Fact>
     Public Sub 一括印刷は単位か項目を選ばないと断る()
         Calc(Syubetsu.MON_Middle, False)
+        ' 支柱だけを計算した (ワイヤは計算していない) ときは、ワイヤを選べない
+        modPrintFin.PINF_setCalcFin(modPrintFin.calcType.WIRE, False)
         Using f As New FrmAllPrint(False), a As New Answer(DialogResult.OK, DialogResult.OK)
             f.Show()
             Application.DoEvents()
+            Assert.False(f.chkWire.Enabled)
             Assert.Equal("支柱の荷重計算", f.chkShityu.Text)
             f.rdoKgf.Checked = False
             f.chkShityu.Checked = True

@@ -236,6 +236,14 @@ Public Class PillarTests
             Assert.Contains("【入力可能範囲:0～90】", a.Seen.Single())
         End Using
         Assert.Equal("", kakudo.Text)
+        ' 数値として読めない入力も範囲外として消す
+        kakudo.Focus() : kakudo.Text = "-"
+        Using a As New Answer(DialogResult.OK)
+            span.Focus()
+            Pump()
+            Assert.Contains("【入力可能範囲:0～90】", a.Seen.Single())
+        End Using
+        Assert.Equal("", kakudo.Text)
     End Sub
 
     <Fact>
@@ -480,6 +488,8 @@ Public Class PillarTests
         Enter(inp, NtTower)
         Enter(inp, MonPillar)
         Enter(inp, "cmbKasagi=[-150×75×6.5×10（SS400）", "txtKasagiLength=700", "txtKasagiShijitenLength=500")
+        ' 前の計算で強度検討を終えていても、止めた計算は終えたことにならない
+        modPrintFin.PINF_setCalcFin(modPrintFin.calcType.SHITUKYOUDO, True)
         Using a As New Answer(DialogResult.OK)
             Click(inp, "btnCalc")
             Assert.Contains("笠木の細長比が「225」であり、「0～200」の範囲外である為計算を続行できません。", a.Seen.Single())
