@@ -104,7 +104,6 @@ Public Class FrmActRpt
             _sfd.DefaultExt = "pdf"
             _sfd.Filter = "PDFファイル(*.pdf)|*.pdf"
             'ダイアログのデフォルトのファイル名
-            '#3691⑧ 印刷と帳票表題（Excel出力）と帳票のタイトルを同じにしてください
             Select Case NoReportTitle
                 'ワイヤーと離隔検討結果
                 Case 1
@@ -146,7 +145,6 @@ Public Class FrmActRpt
     Private Sub Viewer1_ToolClick(ByVal sender As Object, ByVal e As DataDynamics.ActiveReports.Toolbar.ToolClickEventArgs) Handles Viewer1.ToolClick
         Try
             Select Case e.Tool.Id
-                '#4624 印刷画面から独自の保存を行ってください。
                 Case &H3E8
                     PdfExport()
 

@@ -77,14 +77,14 @@ Public Class FrmDataSansyou
 
             If isForcusExclusionCtrl = False Then
                 Dim isNext As Boolean = (e.Modifiers <> Keys.Shift)
-                Me.TopLevelControl.SelectNextControl(Me, False, True, True, True)    '改造13(フォームが入ってしまうのでTopLevelControl)
+                Me.TopLevelControl.SelectNextControl(Me, False, True, True, True)    'フォームが入ってしまうのでTopLevelControl
             End If
 
         End If
 
     End Sub
 
-    '改造1050（新旧変換モードでのボタン動作を行う)
+    '新旧変換モードでのボタン動作を行う
     Private Sub btnMenu_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnMenu.Click, btnTouroku.Click, Button1.Click
 
         Select Case sender.tag
@@ -164,7 +164,7 @@ Public Class FrmDataSansyou
 
     End Function
 
-    Public Sub SakudouNameShow(ByVal FilePass() As String, ByVal i As Integer)  '改造 ByVal i As Integer を追加
+    Public Sub SakudouNameShow(ByVal FilePass() As String, ByVal i As Integer)
 
         Dim Bf As BinaryFormatter = New BinaryFormatter()                       'セーブ・ロード管理クラス
 
@@ -203,7 +203,6 @@ Public Class FrmDataSansyou
 
     End Sub
 
-    '改造198(メッセージ)は不要
     Private Sub DataGridView_Cust1_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles DataGridView_Cust1.Enter
         SakudouMessage()
     End Sub

@@ -7,7 +7,6 @@ Partial Public Class FrmWireSakuRikakuJoken
     Private Sub FrmWireSakuRikakuJoken_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
 
         'All Save Check Change
-        'Bug No.99 20120206 S
         If tsmAutoSaveSetting.Checked = True Then
             ' Settings are saved on every close, and the menu check state is passed on as the
             ' argument.
@@ -15,7 +14,6 @@ Partial Public Class FrmWireSakuRikakuJoken
         Else
             SaveSetting(False)
         End If
-        'Bug NO.99 20120206 E
 
 
     End Sub
@@ -34,7 +32,6 @@ Partial Public Class FrmWireSakuRikakuJoken
     End Sub
     'GotFocus Move-Next ControlBox
     Private Sub FrmWireSakuRikakuJoken_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
-        'Bug No.99 20120216 S
         If e.KeyCode = Keys.Enter Then
             Dim flg As Boolean = False
             ' Enter is left to the grids and the combo editing control, so it keeps its meaning
@@ -49,9 +46,7 @@ Partial Public Class FrmWireSakuRikakuJoken
                 Me.SelectNextControl(Me.ActiveControl, blnForward, True, True, True)
             End If
         End If
-        'Bug No.99 20120216 E
 
-        'Bug No.99 20120209 S
         If e.KeyCode = Keys.Shift + Keys.Enter Then
             Dim flg As Boolean = False
             If TypeOf Me.ActiveControl Is DataGridView_Cust OrElse _
@@ -63,7 +58,6 @@ Partial Public Class FrmWireSakuRikakuJoken
                 Me.TopLevelControl.SelectNextControl(Me, False, True, True, True)
             End If
         End If
-        'Bug No.99 20120209 E
     End Sub
 
     Private Sub FrmWireSakuRikakuJoken_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
