@@ -157,7 +157,7 @@ Partial Public Class FrmWireSakuRikakuJoken
                 cmbWiredt.Rows(i).Item("単位重量_CGS") = dt.Rows(cmbWireSetDt(i)).Item("単位重量")
                 ' Gravitational to SI: multiply by 9.80665 and divide by 1000. For example, 2.0
                 ' becomes 0.0196133.
-                cmbWiredt.Rows(i).Item("単位重量_SI") = dt.Rows(cmbWireSetDt(i)).Item("単位重量") * 9.80665D * 0.001
+                cmbWiredt.Rows(i).Item("単位重量_SI") = dt.Rows(cmbWireSetDt(i)).Item("単位重量") * HENKAN * 0.001
                 cmbWiredt.Rows(i).Item("計算断面積") = dt.Rows(cmbWireSetDt(i)).Item("計算断面積")
                 cmbWiredt.Rows(i).Item("切断荷重_CGS") = dt.Rows(cmbWireSetDt(i)).Item("切断荷重_CGS")
                 cmbWiredt.Rows(i).Item("切断荷重_SI") = dt.Rows(cmbWireSetDt(i)).Item("切断荷重_SI")
@@ -174,30 +174,30 @@ Partial Public Class FrmWireSakuRikakuJoken
                 Select Case i
                     Case 0
                         cmbWiredt.Rows(i).Item("弾性係数_CGS") = DataGridView_Syu.Rows(0).Cells(4).Value * 1000.0
-                        cmbWiredt.Rows(i).Item("弾性係数_SI") = DataGridView_Syu.Rows(0).Cells(4).Value * 9.80665D
+                        cmbWiredt.Rows(i).Item("弾性係数_SI") = DataGridView_Syu.Rows(0).Cells(4).Value * HENKAN
                     Case 1
                         cmbWiredt.Rows(i).Item("弾性係数_CGS") = DataGridView_Yoko.Rows(0).Cells(4).Value * 1000.0
-                        cmbWiredt.Rows(i).Item("弾性係数_SI") = DataGridView_Yoko.Rows(0).Cells(4).Value * 9.80665D
+                        cmbWiredt.Rows(i).Item("弾性係数_SI") = DataGridView_Yoko.Rows(0).Cells(4).Value * HENKAN
                     Case 2
                         cmbWiredt.Rows(i).Item("弾性係数_CGS") = DataGridView_Maki.Rows(0).Cells(4).Value * 1000.0
-                        cmbWiredt.Rows(i).Item("弾性係数_SI") = DataGridView_Maki.Rows(0).Cells(4).Value * 9.80665D
+                        cmbWiredt.Rows(i).Item("弾性係数_SI") = DataGridView_Maki.Rows(0).Cells(4).Value * HENKAN
                     Case 3
                         cmbWiredt.Rows(i).Item("弾性係数_CGS") = DataGridView_Ni.Rows(0).Cells(4).Value * 1000.0
-                        cmbWiredt.Rows(i).Item("弾性係数_SI") = DataGridView_Ni.Rows(0).Cells(4).Value * 9.80665D
+                        cmbWiredt.Rows(i).Item("弾性係数_SI") = DataGridView_Ni.Rows(0).Cells(4).Value * HENKAN
                 End Select
             Else
                 Select Case i
                     Case 0
-                        cmbWiredt.Rows(i).Item("弾性係数_CGS") = (DataGridView_Syu.Rows(0).Cells(4).Value / 9.80665D) * 1000.0
+                        cmbWiredt.Rows(i).Item("弾性係数_CGS") = (DataGridView_Syu.Rows(0).Cells(4).Value / HENKAN) * 1000.0
                         cmbWiredt.Rows(i).Item("弾性係数_SI") = DataGridView_Syu.Rows(0).Cells(4).Value
                     Case 1
-                        cmbWiredt.Rows(i).Item("弾性係数_CGS") = (DataGridView_Yoko.Rows(0).Cells(4).Value / 9.80665D) * 1000.0
+                        cmbWiredt.Rows(i).Item("弾性係数_CGS") = (DataGridView_Yoko.Rows(0).Cells(4).Value / HENKAN) * 1000.0
                         cmbWiredt.Rows(i).Item("弾性係数_SI") = DataGridView_Yoko.Rows(0).Cells(4).Value
                     Case 2
-                        cmbWiredt.Rows(i).Item("弾性係数_CGS") = (DataGridView_Maki.Rows(0).Cells(4).Value / 9.80665D) * 1000.0
+                        cmbWiredt.Rows(i).Item("弾性係数_CGS") = (DataGridView_Maki.Rows(0).Cells(4).Value / HENKAN) * 1000.0
                         cmbWiredt.Rows(i).Item("弾性係数_SI") = DataGridView_Maki.Rows(0).Cells(4).Value
                     Case 3
-                        cmbWiredt.Rows(i).Item("弾性係数_CGS") = (DataGridView_Ni.Rows(0).Cells(4).Value / 9.80665D) * 1000.0
+                        cmbWiredt.Rows(i).Item("弾性係数_CGS") = (DataGridView_Ni.Rows(0).Cells(4).Value / HENKAN) * 1000.0
                         cmbWiredt.Rows(i).Item("弾性係数_SI") = DataGridView_Ni.Rows(0).Cells(4).Value
                 End Select
             End If
@@ -252,15 +252,15 @@ Partial Public Class FrmWireSakuRikakuJoken
 
         SekkeiJokendt.Columns.Add("P1", System.Type.GetType("System.Decimal"))
         SekkeiJokendt.Rows(0).Item("P1") = CDec(txtP1.Text)
-        SekkeiJokendt.Rows(1).Item("P1") = CDec(txtP1.Text) * 9.80665D * 0.001
+        SekkeiJokendt.Rows(1).Item("P1") = CDec(txtP1.Text) * HENKAN * 0.001
 
         SekkeiJokendt.Columns.Add("P2", System.Type.GetType("System.Decimal"))
         SekkeiJokendt.Rows(0).Item("P2") = CDec(txtP2.Text)
-        SekkeiJokendt.Rows(1).Item("P2") = CDec(txtP2.Text) * 9.80665D * 0.001
+        SekkeiJokendt.Rows(1).Item("P2") = CDec(txtP2.Text) * HENKAN * 0.001
 
         SekkeiJokendt.Columns.Add("P3", System.Type.GetType("System.Decimal"))
         SekkeiJokendt.Rows(0).Item("P3") = CDec(txtP3.Text)
-        SekkeiJokendt.Rows(1).Item("P3") = CDec(txtP3.Text) * 9.80665D * 0.001
+        SekkeiJokendt.Rows(1).Item("P3") = CDec(txtP3.Text) * HENKAN * 0.001
 
         SekkeiJokendt.Columns.Add("ht", System.Type.GetType("System.Decimal"))
         SekkeiJokendt.Rows(0).Item("ht") = CDec(txtht.Text)

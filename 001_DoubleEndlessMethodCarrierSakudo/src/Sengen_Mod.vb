@@ -25,7 +25,7 @@ Module Sengen_Mod
     ''' <summary>
     ''' The upper bound is 10, so this holds 11 elements, one more than MAXLINE.
     ''' </summary>
-    Public line(10) As String
+    Public line(MAXLINE) As String
     Public Const MAXLINE As Integer = 10 '１ページの行数
     Public linecnt As Integer '行数カウント用
     Public Const CGS As Integer = 0

@@ -60,7 +60,7 @@ Module modShityuKeisan
 
         '支柱用++++++++++++++++++++++++++++++++++
         g_sShityuKekkaSI.WBEM =
-            CDbl(Math.Sqrt(CDbl((9.80665D * DS.Tables("入力ワイヤデータ").Rows(1).Item("単位重量_SI") * 0.001) ^ 2 +
+            CDbl(Math.Sqrt(CDbl((HENKAN * DS.Tables("入力ワイヤデータ").Rows(1).Item("単位重量_SI") * 0.001) ^ 2 +
                                                     (2.35 * DS.Tables("入力ワイヤデータ").Rows(1).Item("径") * 0.001) ^ 2)))
         ' The factor 1 stands where HBB uses EEB, so these rope tensions get no elastic
         ' correction.
@@ -73,7 +73,7 @@ Module modShityuKeisan
         ' Wire data row 2 is handled exactly like row 1 above. Its unit weight is multiplied by
         ' 9.80665 × 0.001, while row 0 uses W1M directly.
         g_sShityuKekkaSI.WBMM =
-            CDbl(Math.Sqrt(CDbl((9.80665D * DS.Tables("入力ワイヤデータ").Rows(2).Item("単位重量_SI") * 0.001) ^ 2 +
+            CDbl(Math.Sqrt(CDbl((HENKAN * DS.Tables("入力ワイヤデータ").Rows(2).Item("単位重量_SI") * 0.001) ^ 2 +
                                                     (2.35 * DS.Tables("入力ワイヤデータ").Rows(2).Item("径") * 0.001) ^ 2)))
 
         g_sShityuKekkaSI.HBBM =
