@@ -524,9 +524,9 @@ Module modShityuKeisan
             ' Resultant of vertical and horizontal shear. The SI value is multiplied by 10, the
             ' CGS value is not. Passing needs a value strictly below the allowable stress.
             kekkao.kasagiSendanOuryoku = CDbl(Math.Sqrt(kekkao.kasagiRvQv ^ 2 + kekkao.kasagiRyQy ^ 2) / .Kasagi.CrossSection * 10)
-            kekkao.kasagiSendanOuryokuResult = CBool(IIf(kekkao.kasagiSendanOuryoku < CDbl(.Kasagi.ShearStressSI), True, False))
+            kekkao.kasagiSendanOuryokuResult = kekkao.kasagiSendanOuryoku < CDbl(.Kasagi.ShearStressSI)
             kekkap.kasagiSendanOuryoku = CDbl(Math.Sqrt(kekkap.kasagiRvQv ^ 2 + kekkap.kasagiRyQy ^ 2) / .Kasagi.CrossSection)
-            kekkap.kasagiSendanOuryokuResult = CBool(IIf(kekkap.kasagiSendanOuryoku < CDbl(.Kasagi.ShearStressCGS), True, False))
+            kekkap.kasagiSendanOuryokuResult = kekkap.kasagiSendanOuryoku < CDbl(.Kasagi.ShearStressCGS)
 
             '応力度計算
             Dim compressKajyu, mageMoment1, compressKajyu1, mageMoment2 As Double
@@ -537,14 +537,14 @@ Module modShityuKeisan
             compressKajyu = CDbl(.KasagiZakutsuKeisuu * (kekkao.SHX / .Kasagi.CrossSection) * 10)
             mageMoment1 = (kekkao.kasagiMageMomentMv / .Kasagi.ModulaOfSectionZv + kekkao.kasagiMageMomentMy / .Kasagi.ModulaOfSectionZy) * 1000
             kekkao.kasagiAssyukuOuryoku = CDbl(compressKajyu + mageMoment1)
-            kekkao.kasagiAssyukuOuryokuResult = CBool(IIf(kekkao.kasagiAssyukuOuryoku < CDbl(.Kasagi.CompressiveStressSI), True, False))
+            kekkao.kasagiAssyukuOuryokuResult = kekkao.kasagiAssyukuOuryoku < CDbl(.Kasagi.CompressiveStressSI)
 
 
             '++++++++++++++++++++CGS++++++++++++++++++++++++++++++++++
             compressKajyu1 = CDbl(.KasagiZakutsuKeisuu * (kekkap.SHX / .Kasagi.CrossSection))
             mageMoment2 = CDbl(kekkap.kasagiMageMomentMv / .Kasagi.ModulaOfSectionZv + kekkap.kasagiMageMomentMy / .Kasagi.ModulaOfSectionZy)
             kekkap.kasagiAssyukuOuryoku = compressKajyu1 + mageMoment2
-            kekkap.kasagiAssyukuOuryokuResult = CBool(IIf(kekkap.kasagiAssyukuOuryoku < CDbl(.Kasagi.CompressiveStressCGS), True, False))
+            kekkap.kasagiAssyukuOuryokuResult = kekkap.kasagiAssyukuOuryoku < CDbl(.Kasagi.CompressiveStressCGS)
         End With
         g_sShityuKekkaSI = kekkao
         g_sshityukekkaCGS = kekkap
@@ -569,18 +569,18 @@ Module modShityuKeisan
                     ' passes only when strictly greater than ShisenAnzenritsu. The CGS breaking
                     ' load is multiplied by 1000.
                     kekkao.shisenSGAnritsuVer = MathSn.MyRoundDown(CDbl(shisenV.切断荷重_SI) / kekkao.shisenSGTensionVer, 2, False, "")
-                    kekkao.shisenSGVerResult = CBool(IIf(kekkao.shisenSGAnritsuVer > CDbl(.ShisenAnzenritsu), True, False))
+                    kekkao.shisenSGVerResult = kekkao.shisenSGAnritsuVer > CDbl(.ShisenAnzenritsu)
                     kekkap.shisenSGAnritsuVer = MathSn.MyRoundDown(CDbl(shisenV.切断荷重_CGS * 1000) / kekkap.shisenSGTensionVer, 2, False, "")
-                    kekkap.shisenSGVerResult = CBool(IIf(kekkap.shisenSGAnritsuVer > CDbl(.ShisenAnzenritsu), True, False))
+                    kekkap.shisenSGVerResult = kekkap.shisenSGAnritsuVer > CDbl(.ShisenAnzenritsu)
                 Case ClsShityuKajuSaveFile.ShityuSyubetsu.MON_Middle, ClsShityuKajuSaveFile.ShityuSyubetsu.MON_BothEnds
                     Dim shisenH = .ShisenHorizontal
                     kekkao.shisenSGTensionHor = (kekkao.SHX + .ShityuSGWindPressSI * .ShityuYokoJyuhuMenseki * .ShityuHeight) / Math.Sin(.ShisenSetKakudoHorizontalRad)
                     kekkap.shisenSGTensionHor = (kekkap.SHX + .ShityuSGWindPressCGS * .ShityuYokoJyuhuMenseki * .ShityuHeight) / Math.Sin(.ShisenSetKakudoHorizontalRad)
 
                     kekkao.shisenSGAnritsuHor = MathSn.MyRoundDown(CDbl(shisenH.切断荷重_SI) / kekkao.shisenSGTensionHor, 2, False, "")
-                    kekkao.shisenSGHorResult = CBool(IIf(kekkao.shisenSGAnritsuHor > CDbl(.ShisenAnzenritsu), True, False))
+                    kekkao.shisenSGHorResult = kekkao.shisenSGAnritsuHor > CDbl(.ShisenAnzenritsu)
                     kekkap.shisenSGAnritsuHor = MathSn.MyRoundDown(CDbl(shisenH.切断荷重_CGS * 1000) / kekkap.shisenSGTensionHor, 2, False, "")
-                    kekkap.shisenSGHorResult = CBool(IIf(kekkap.shisenSGAnritsuHor > CDbl(.ShisenAnzenritsu), True, False))
+                    kekkap.shisenSGHorResult = kekkap.shisenSGAnritsuHor > CDbl(.ShisenAnzenritsu)
 
                     ' Uses kasagiRyQy from CalcKasagiKyoudo. The version without wind pressure is
                     ' the one CalcShityuuKyoudoSagyou adds to the tower load.
@@ -590,9 +590,9 @@ Module modShityuKeisan
                     kekkap.shisenSGTensionVerNonWindPress = kekkap.kasagiRyQy / Math.Sin(.ShisenSetKakudoVerticalRad)
 
                     kekkao.shisenSGAnritsuVer = MathSn.MyRoundDown(CDbl(shisenV.切断荷重_SI) / kekkao.shisenSGTensionVer, 2, False, "")
-                    kekkao.shisenSGVerResult = CBool(IIf(kekkao.shisenSGAnritsuVer > CDbl(.ShisenAnzenritsu), True, False))
+                    kekkao.shisenSGVerResult = kekkao.shisenSGAnritsuVer > CDbl(.ShisenAnzenritsu)
                     kekkap.shisenSGAnritsuVer = MathSn.MyRoundDown(CDbl(shisenV.切断荷重_CGS * 1000) / kekkap.shisenSGTensionVer, 2, False, "")
-                    kekkap.shisenSGVerResult = CBool(IIf(kekkap.shisenSGAnritsuVer > CDbl(.ShisenAnzenritsu), True, False))
+                    kekkap.shisenSGVerResult = kekkap.shisenSGAnritsuVer > CDbl(.ShisenAnzenritsu)
             End Select
         End With
         g_sShityuKekkaSI = kekkao
@@ -614,9 +614,9 @@ Module modShityuKeisan
                     ' The breaking load is multiplied by ShisenHorMonShisenJyousuu here but not in
                     ' the working-wind check.
                     kekkao.shisenBFAnritsuHor = MathSn.MyRoundDown(CDbl(shisenH.切断荷重_SI * .ShisenHorMonShisenJyousuu) / kekkao.shisenBFTensionHor, 2, False, "")
-                    kekkao.shisenBFHorResult = CBool(IIf(kekkao.shisenBFAnritsuHor > CDbl(.ShisenAnzenritsu), True, False))
+                    kekkao.shisenBFHorResult = kekkao.shisenBFAnritsuHor > CDbl(.ShisenAnzenritsu)
                     kekkap.shisenBFAnritsuHor = MathSn.MyRoundDown(CDbl(shisenH.切断荷重_CGS * 1000 * .ShisenHorMonShisenJyousuu) / kekkap.shisenBFTensionHor, 2, False, "")
-                    kekkap.shisenBFHorResult = CBool(IIf(kekkap.shisenBFAnritsuHor > CDbl(.ShisenAnzenritsu), True, False))
+                    kekkap.shisenBFHorResult = kekkap.shisenBFAnritsuHor > CDbl(.ShisenAnzenritsu)
             End Select
         End With
         g_sShityuKekkaSI = kekkao
@@ -653,8 +653,8 @@ Module modShityuKeisan
                     kekkap.shityuuSGAssyukuOuryoku = CDbl(.NtTowerZakutsuKeisuu * kekkap.shityuuSGAssyukuKajyuu / .NtTowerDanmenseki)
                     ' Stress is rounded down before comparing: SI to two decimals, CGS to one.
                     ' Passing needs a value strictly below the allowable.
-                    kekkao.shityuuSGResult = CBool(IIf(MathSn.MyRoundDown(kekkao.shityuuSGAssyukuOuryoku, 2, False, "") < CDbl(shityuType.ShityuPermitCompressOuryokuSI), True, False))
-                    kekkap.shityuuSGResult = CBool(IIf(MathSn.MyRoundDown(kekkap.shityuuSGAssyukuOuryoku, 1, False, "") < shityuType.ShityuPermitCompressOuryokuCGS, True, False))
+                    kekkao.shityuuSGResult = MathSn.MyRoundDown(kekkao.shityuuSGAssyukuOuryoku, 2, False, "") < CDbl(shityuType.ShityuPermitCompressOuryokuSI)
+                    kekkap.shityuuSGResult = MathSn.MyRoundDown(kekkap.shityuuSGAssyukuOuryoku, 1, False, "") < shityuType.ShityuPermitCompressOuryokuCGS
                 Case ClsShityuKajuSaveFile.ShityuSyubetsu.MON_Middle, ClsShityuKajuSaveFile.ShityuSyubetsu.MON_BothEnds
                     complessOuryoku1_CGS = CDbl(.ShityuType.ShityuWeight * .ShityuHeight)
                     KUDOUKAJYUU2_CGS = ConvertSn.TaniTrans(complessOuryoku1_CGS, ConvertSn.TaniTrans_Type.kgf_to_Kw)
@@ -668,8 +668,8 @@ Module modShityuKeisan
                     kekkap.shityuuSGAssyukuKajyuu = kekkap.kasagiRvQv + complessOuryoku1_CGS + shityuuStBunKajyuu1_CGS / 2 + kekkap.shisenSGTensionVerNonWindPress * Math.Cos(.ShisenSetKakudoVerticalRad) + kekkap.shisenSGTensionHor * Math.Cos(.ShisenSetKakudoHorizontalRad)
                     kekkao.shityuuSGAssyukuOuryoku = .NtTowerZakutsuKeisuu * kekkao.shityuuSGAssyukuKajyuu / (.NtTowerDanmenseki) * 10
                     kekkap.shityuuSGAssyukuOuryoku = .NtTowerZakutsuKeisuu * kekkap.shityuuSGAssyukuKajyuu / .NtTowerDanmenseki
-                    kekkao.shityuuSGResult = CBool(IIf(MathSn.MyRoundDown(kekkao.shityuuSGAssyukuOuryoku, 2, False, "") < CDbl(shityuType.ShityuPermitCompressOuryokuSI), True, False))
-                    kekkap.shityuuSGResult = CBool(IIf(MathSn.MyRoundDown(kekkap.shityuuSGAssyukuOuryoku, 1, False, "") < shityuType.ShityuPermitCompressOuryokuCGS, True, False))
+                    kekkao.shityuuSGResult = MathSn.MyRoundDown(kekkao.shityuuSGAssyukuOuryoku, 2, False, "") < CDbl(shityuType.ShityuPermitCompressOuryokuSI)
+                    kekkap.shityuuSGResult = MathSn.MyRoundDown(kekkap.shityuuSGAssyukuOuryoku, 1, False, "") < shityuType.ShityuPermitCompressOuryokuCGS
 
             End Select
         End With
@@ -709,8 +709,8 @@ Module modShityuKeisan
                     shisenN2 = (kekkap.SHXB + .ShityuBFWindPressCGS * .ShityuYokoJyuhuMenseki * .ShityuHeight) / Math.Sin(.NtTowerAHalfTyoukakuRad)
                     assyukuOuryoku_CGS = .NtTowerZakutsuKeisuu * (kudouKajyuu1_CGS + shisenN2) / .NtTowerDanmenseki + kekkap.shityuuBFMageMoment / .NtTowerDanmenKeisuu
                     kekkap.shityuuBFAssyukuOuryoku = assyukuOuryoku_CGS
-                    kekkao.shityuuBFResult = CBool(IIf(MathSn.MyRoundDown(kekkao.shityuuBFAssyukuOuryoku, 2, False, "") < CDbl(shityuType.ShityuPermitCompressOuryokuSI), True, False))
-                    kekkap.shityuuBFResult = CBool(IIf(MathSn.MyRoundDown(kekkap.shityuuBFAssyukuOuryoku, 1, False, "") < shityuType.ShityuPermitCompressOuryokuCGS, True, False))
+                    kekkao.shityuuBFResult = MathSn.MyRoundDown(kekkao.shityuuBFAssyukuOuryoku, 2, False, "") < CDbl(shityuType.ShityuPermitCompressOuryokuSI)
+                    kekkap.shityuuBFResult = MathSn.MyRoundDown(kekkap.shityuuBFAssyukuOuryoku, 1, False, "") < shityuType.ShityuPermitCompressOuryokuCGS
                 Case ClsShityuKajuSaveFile.ShityuSyubetsu.MON_Middle, ClsShityuKajuSaveFile.ShityuSyubetsu.MON_BothEnds
                     ' Vertical storm load reaches the tower through the same set-point ratio used
                     ' in CalcKasagiKyoudo.
@@ -737,8 +737,8 @@ Module modShityuKeisan
                     kudouKajyuu2_CGS = kekkap.shityuuBFSuityokuKajyuu + kekkap.shisenBFTensionHor * Math.Cos(.ShisenSetKakudoHorizontalRad) + (shityuuKajyuu1_CGS_kgf / 2)
                     sudeFuhuMoment_CGS = (kekkap.shityuuBFMageMoment / (.NtTowerDanmenKeisuu))
                     kekkap.shityuuBFAssyukuOuryoku = (doutyou1_CGS * kudouKajyuu2_CGS) + sudeFuhuMoment_CGS
-                    kekkao.shityuuBFResult = CBool(IIf(MathSn.MyRoundDown(kekkao.shityuuBFAssyukuOuryoku, 2, False, "") < CDbl(shityuType.ShityuPermitCompressOuryokuSI), True, False))
-                    kekkap.shityuuBFResult = CBool(IIf(MathSn.MyRoundDown(kekkap.shityuuBFAssyukuOuryoku, 1, False, "") < shityuType.ShityuPermitCompressOuryokuCGS, True, False))
+                    kekkao.shityuuBFResult = MathSn.MyRoundDown(kekkao.shityuuBFAssyukuOuryoku, 2, False, "") < CDbl(shityuType.ShityuPermitCompressOuryokuSI)
+                    kekkap.shityuuBFResult = MathSn.MyRoundDown(kekkap.shityuuBFAssyukuOuryoku, 1, False, "") < shityuType.ShityuPermitCompressOuryokuCGS
             End Select
         End With
         g_sShityuKekkaSI = kekkao
