@@ -94,9 +94,8 @@ Public Class FrmAllPrint
 
         'プリントビューを表示--------------------------------------------------
         Try
-            Using frmP As Object = New FrmActRpt
-                ' chkInt is the unit code: 0 for CGS (kgf), 1 for SI (kN). frmP is typed Object, so
-                ' this call is resolved at run time.
+            Using frmP As New FrmActRpt
+                ' chkInt is the unit code: 0 for CGS (kgf), 1 for SI (kN).
                 ret = frmP.itemPrint(chkInt, chkWire.Checked, chkShityu.Checked, False, False)
             End Using
             'プリントビューを表示--------------------------------------------------
