@@ -147,7 +147,7 @@ Public Class FrmMenu
         Me.rtxtMessage.Text = StrMsg
     End Sub
 
-    Private Sub Button1_MouseHover(ByVal sender As System.Object, ByVal e As System.EventArgs) _
+    Private Sub MenuButton_MouseEnter(ByVal sender As System.Object, ByVal e As System.EventArgs) _
     Handles btnWIre.MouseEnter, btnWIre.Enter, btnShityuu.MouseEnter, btnShityuu.Enter, btnKisaku.MouseEnter, btnKisaku.Enter, btnAllPrint.MouseEnter, btnAllPrint.Enter
 
         ' Only Buttons are wired to this handler, so the cast holds.
