@@ -84,7 +84,7 @@ Public Class BaseForm
     ''' Enter moves focus forward and Shift+Enter moves it back. Only Shift alone reverses, so
     ''' Ctrl+Shift+Enter still moves forward.
     ''' </summary>
-    Private Sub Form1_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
+    Private Sub BaseForm_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         If Not (e.KeyCode = Keys.Enter) Then Exit Sub
 
         'SHIFTキーを押されたらFalse

@@ -5,7 +5,7 @@ Imports Gslsn08.Win.Forms
 Public Class FrmDataSansyou
 
     'クローズイベント
-    Private Sub FrmDataTouroku_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+    Private Sub FrmDataSansyou_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         If e.CloseReason = CloseReason.UserClosing Then
             Dim tb As DialogResult = PLCMessage.S008DblEndless.MSG_ProgramExit()
             If tb = Windows.Forms.DialogResult.Yes Then
@@ -17,7 +17,7 @@ Public Class FrmDataSansyou
     End Sub
 
     '画面ロード時に発生するイベント
-    Private Sub FrmSekkeiJoukenDataTouroku_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub FrmDataSansyou_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Me.KeyPreview = True
         DataGridSetting1()
@@ -39,7 +39,7 @@ Public Class FrmDataSansyou
     End Sub
 
     'エンターキーでフォーム上の次のコントロールにフォーカスを移動する
-    Private Sub FrmDataTouroku_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
+    Private Sub FrmDataSansyou_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
 
         If e.KeyCode = Keys.Enter Then
 

@@ -46,7 +46,7 @@ Public Class FrmShityuSasnsyo
     End Sub
 
 
-    Private Sub FrmDataSansyo_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+    Private Sub FrmShityuSasnsyo_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
 
         If e.CloseReason <> CloseReason.UserClosing Then Exit Sub
 

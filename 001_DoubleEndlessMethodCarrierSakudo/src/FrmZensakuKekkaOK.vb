@@ -11,7 +11,7 @@ Public Class FrmZensakuKekkaOK
     ''' <param name="sender"></param>
     ''' <param name="e"></param>
     ''' <remarks></remarks>
-    Private Sub FrmRIkakuKentouResultOK_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
+    Private Sub FrmZensakuKekkaOK_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
         ' Only a close started by the user prompts. Application.Exit closes the other forms with a
         ' different CloseReason, so this form is not asked twice.
         If e.CloseReason = CloseReason.UserClosing Then
