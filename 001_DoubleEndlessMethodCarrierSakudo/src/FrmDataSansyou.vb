@@ -76,7 +76,6 @@ Public Class FrmDataSansyou
             End If
 
             If isForcusExclusionCtrl = False Then
-                Dim isNext As Boolean = (e.Modifiers <> Keys.Shift)
                 Me.TopLevelControl.SelectNextControl(Me, False, True, True, True)    'フォームが入ってしまうのでTopLevelControl
             End If
 
