@@ -570,7 +570,7 @@ Public Class FrmNtTowerMainte
         Try
             cn = Me.taNTTower.OpenConnection()
             tran = Me.taNTTower.BeginTransaction(cn)
-            Me.taNTTower.Update(CType(Me.dsNtTower.NTTower.GetChanges(), DMNTTower.dsNtTower.NTTowerDataTable))
+            Me.taNTTower.Update(Me.dsNtTower.NTTower)
             tran.Commit()
             ' This is set only after Commit succeeds. FormClosing hands it back as the
             ' DialogResult, so the caller sees Yes if any save succeeded during the session.
