@@ -229,21 +229,16 @@ Public Class PillarTests
         kakudo.Focus()
         Pump()
         Assert.Equal("123.4", span.Text)
-        kakudo.Text = "95"
-        Using a As New Answer(DialogResult.OK)
-            span.Focus()
-            Pump()
-            Assert.Contains("【入力可能範囲:0～90】", a.Seen.Single())
-        End Using
-        Assert.Equal("", kakudo.Text)
-        ' 数値として読めない入力も範囲外として消す
-        kakudo.Focus() : kakudo.Text = "-"
-        Using a As New Answer(DialogResult.OK)
-            span.Focus()
-            Pump()
-            Assert.Contains("【入力可能範囲:0～90】", a.Seen.Single())
-        End Using
-        Assert.Equal("", kakudo.Text)
+        ' 範囲外の値も、数値として読めない入力も、範囲を示して消す
+        For Each bad In {"95", "-"}
+            kakudo.Focus() : kakudo.Text = bad
+            Using a As New Answer(DialogResult.OK)
+                span.Focus()
+                Pump()
+                Assert.Contains("【入力可能範囲:0～90】", a.Seen.Single())
+            End Using
+            Assert.Equal("", kakudo.Text)
+        Next
     End Sub
 
     <Fact>
