@@ -166,6 +166,7 @@ Public Class FrmDataSansyou
     Public Sub SakudouNameShow(ByVal FilePass() As String, ByVal i As Integer)
 
         Dim Bf As BinaryFormatter = New BinaryFormatter()                       'セーブ・ロード管理クラス
+        Bf.Binder = New Sys.SaveFileBinder()
 
         Dim idx As Integer
         Dim Str As String

@@ -117,6 +117,7 @@ Public Class FrmMaruSansyo
     Public Sub SakudouNameShow(ByVal FilePass() As String, ByVal i As Integer)
 
         Dim ReadBinaly As New System.Runtime.Serialization.Formatters.Binary.BinaryFormatter()
+        ReadBinaly.Binder = New Sys.SaveFileBinder()
         Dim FileStream As System.IO.FileStream
 
 

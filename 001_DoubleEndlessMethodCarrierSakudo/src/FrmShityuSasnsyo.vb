@@ -68,6 +68,7 @@ Public Class FrmShityuSasnsyo
 
         Dim f As System.IO.FileStream
         Dim bf As New System.Runtime.Serialization.Formatters.Binary.BinaryFormatter()
+        bf.Binder = New Sys.SaveFileBinder()
 
         Dim Ritu1 As String
         Dim j As Integer

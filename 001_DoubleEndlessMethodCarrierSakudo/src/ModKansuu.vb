@@ -29,7 +29,7 @@ Public Module ModKansuu
     Public Function CalFileImport(ByVal path As String) As Boolean
         Try
             Using f As New FileStream(path, FileMode.Open, FileAccess.Read)
-                DS = CType(New BinaryFormatter().Deserialize(f), DataSet)
+                DS = CType(New BinaryFormatter() With {.Binder = New Sys.SaveFileBinder()}.Deserialize(f), DataSet)
             End Using
             Return True
         Catch ex As Exception

@@ -122,6 +122,7 @@ namespace DblSakuCal
 				l.Text = si ? "[kN]" : "[kgf]";
 			}
 			BinaryFormatter bf = new BinaryFormatter();
+			bf.Binder = new Gslsn08.Sys.SaveFileBinder();
 			List<object[]> rows = new List<object[]>();
 			foreach (string f in files) {
 				try {

@@ -149,6 +149,7 @@ Namespace Sys
             ' バイナリファイルに格納するためのFileStream,BinaryFormatterオブジェクト生成
             Using fs As New FileStream(ofdlg.FileName, FileMode.Open, FileAccess.Read)
                 Dim bf As New BinaryFormatter
+                bf.Binder = New SaveFileBinder()
                 Try
                     Dim result As Object = bf.Deserialize(fs)
                     Return result
