@@ -142,7 +142,7 @@ Public Class FrmZensakuKekkaOK
                 DataGridView_Cust1.Rows(i).Cells(3).Value = Format(sWireRikakuKekkadt_CGS.Rows(i).Item("FX2"), "######0.00")
                 DataGridView_Cust1.Rows(i).Cells(4).Value = Format(sWireRikakuKekkadt_CGS.Rows(i).Item("FF2"), "######0.00")
                 DataGridView_Cust1.Rows(i).Cells(5).Value = Format(sWireRikakuKekkadt_CGS.Rows(i).Item("FF3"), "######0.00")
-                DataGridView_Cust1.Rows(i).Cells(6).Value = Format(sWireRikakuKekkadt_SI.Rows(i).Item("C1"), "######0.00")
+                DataGridView_Cust1.Rows(i).Cells(6).Value = Format(sWireRikakuKekkadt_CGS.Rows(i).Item("C1"), "######0.00")
             Else
                 DataGridView_Cust1.Rows(i).Cells(0).Value = KenKeidt.Rows(i).Item("KNO")
                 DataGridView_Cust1.Rows(i).Cells(1).Value = Format(sWireRikakuKekkadt_SI.Rows(i).Item("K2"), "######0.00")
