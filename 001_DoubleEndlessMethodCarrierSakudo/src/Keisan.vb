@@ -2,13 +2,13 @@ Module Keisan
     ''' <summary>
     ''' Returns 0 until a check fails or the run ends: 1 when SF2 fails, 2 when a clearance C1 is
     ''' negative, 4 for SF6, 5 for SF5, 3 for SF4, and 6 when every check passes. The checks run in
-    ''' that order. The L6 exit and the error handler can also leave 0. Each early exit leaves later
+    ''' that order. The L6 exit and the error handler return 0. Each early exit leaves later
     ''' columns and tables unbuilt, so callers must read the return code before reading results. Row
     ''' 0 of every result holds the CGS figures and row 1 the SI figures.
     ''' </summary>
     Public Function WireKeisanKekka(ByRef strMsg As String) As Integer
         ' Any runtime error jumps to the handler, including a Decimal column that cannot hold an
-        ' infinite or NaN result. The return value is then whatever was set before the failure.
+        ' infinite or NaN result. The handler returns 0 with the error text in strMsg.
         On Error GoTo DoubleEndlessPlus_WireKeisanKekka_Error
         Windows.Forms.Cursor.Current = Cursors.WaitCursor
 
@@ -643,7 +643,7 @@ Module Keisan
         End If
         WireRikakuResult.Columns.Add("PS", GetType(System.Decimal))
         ' η is a percentage. Example for the SI row: OTT - OTQ = 10, v = 30 and η = 80 give 300 /
-        ' 48 = 6.25. An error here returns the 3 or 6 already set.
+        ' 48 = 6.25.
         WireRikakuResult.Rows(0)("PS") = (WireRikakuResult.Rows(0)("OTT") - WireRikakuResult.Rows(0)("OTQ")) * SekkeiJokendt.Rows(0)("v") / (4500 * System.Convert.ToDouble(SekkeiJokendt.Rows(0)("η")) / 100)
         WireRikakuResult.Rows(1)("PS") = (WireRikakuResult.Rows(1)("OTT") - WireRikakuResult.Rows(1)("OTQ")) * SekkeiJokendt.Rows(1)("v") / (60 * System.Convert.ToDouble(SekkeiJokendt.Rows(1)("η")) / 100)
         Windows.Forms.Cursor.Current = Cursors.Default
@@ -653,6 +653,7 @@ Module Keisan
 DoubleEndlessPlus_WireKeisanKekka_Error:
         ' Every exit resets the cursor, and any new exit must do the same.
         Windows.Forms.Cursor.Current = Cursors.Default
+        WireKeisanKekka = 0
         strMsg = Err.Description
     End Function
 
